@@ -2427,7 +2427,7 @@ Public Class CPUIDSDK
 
         Try
 
-            Dim pointer As IntPtr = CPUIDSDK.QueryInterface(1081551113)
+            Dim pointer As IntPtr = CPUIDSDK.QueryInterface(1081551114)
 
             If pointer <> IntPtr.Zero Then
 
@@ -2651,7 +2651,7 @@ Public Class CPUIDSDK
 
                 Dim GetDisplayAdapterClock As CPUIDSDK_fp_GetDisplayAdapterClock = DirectCast(Marshal.GetDelegateForFunctionPointer(pointer, GetType(CPUIDSDK_fp_GetDisplayAdapterClock)), CPUIDSDK_fp_GetDisplayAdapterClock)
 
-                Return GetDisplayAdapterClock.Invoke(Me.MainPointer, AdapterIndex, PerformanceLevel, Source)
+                Return GetDisplayAdapterClock.Invoke(Me.MainPointer, PerformanceLevel, AdapterIndex, Source)
 
             End If
 
@@ -2673,7 +2673,7 @@ Public Class CPUIDSDK
 
                 Dim GetDisplayAdapterStockClock As CPUIDSDK_fp_GetDisplayAdapterStockClock = DirectCast(Marshal.GetDelegateForFunctionPointer(pointer, GetType(CPUIDSDK_fp_GetDisplayAdapterStockClock)), CPUIDSDK_fp_GetDisplayAdapterStockClock)
 
-                Return GetDisplayAdapterStockClock.Invoke(Me.MainPointer, AdapterIndex, PerformanceLevel, Source)
+                Return GetDisplayAdapterStockClock.Invoke(Me.MainPointer, PerformanceLevel, AdapterIndex, Source)
 
             End If
 

@@ -163,7 +163,7 @@ Partial Public Class gövde
 
                 ' Counter slot 1 holds the memory counter and slot 0 is read as overall load, so
                 ' cores start at slot 2. cpu_realtime reads the same i + 2.
-                CounterCreate(i + 2, "Processor", "% Processor Time", cpu_indx)
+                CounterCreate(i + 2, "Processor", "% Processor Time", i)
                 With cpu_core.Items(i)
                     .ImageIndex = 1
                     .ForeColor = SystemColors.ControlText
@@ -196,7 +196,7 @@ Partial Public Class gövde
             End With
         Next
 
-        DynamicDataBind(cpu_vcore, dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.SENSOR_VOLTAGE_VCORE, 0, 0), " V", "#0.00")
+        DynamicDataBind(cpu_vcore, dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.VoltageVCore, 0, 0), " V", "#0.00")
         ' A "-" is taken to mean there is no VCORE reading. The voltage ID is shown in its place,
         ' with three decimals.
         If (cpu_vcore.Text = "-") Then
@@ -207,17 +207,17 @@ Partial Public Class gövde
         ' object exists.
         Dim sensor_value As Single
         If (sensor_cputmp IsNot Nothing) Then
-            dd_sdk.HardwareMonitorSensorInfo(sensor_cputmp.Monitor, sensor_cputmp.Index, CPUIDSDK.SensorClasses.SENSOR_CLASS_TEMPERATURE, Nothing, Nothing, sensor_value, Nothing, Nothing)
+            dd_sdk.HardwareMonitorSensorInfo(sensor_cputmp.Monitor, sensor_cputmp.Index, CPUIDSDK.SensorClasses.Temprature, Nothing, Nothing, sensor_value, Nothing, Nothing)
             DynamicDataBind(cpu_ısı, sensor_value, " °C", "#0.0")
         End If
 
         If (sensor_cpufan IsNot Nothing) Then
-            dd_sdk.HardwareMonitorSensorInfo(sensor_cpufan.Monitor, sensor_cpufan.Index, CPUIDSDK.SensorClasses.SENSOR_CLASS_FAN, Nothing, Nothing, sensor_value, Nothing, Nothing)
+            dd_sdk.HardwareMonitorSensorInfo(sensor_cpufan.Monitor, sensor_cpufan.Index, CPUIDSDK.SensorClasses.Fan, Nothing, Nothing, sensor_value, Nothing, Nothing)
             DynamicDataBind(cpu_fan, sensor_value, " RPM", "#0")
         End If
 
         If (sensor_cputdp IsNot Nothing) Then
-            dd_sdk.HardwareMonitorSensorInfo(sensor_cputdp.Monitor, sensor_cputdp.Index, CPUIDSDK.SensorClasses.SENSOR_CLASS_POWER, Nothing, Nothing, sensor_value, Nothing, Nothing)
+            dd_sdk.HardwareMonitorSensorInfo(sensor_cputdp.Monitor, sensor_cputdp.Index, CPUIDSDK.SensorClasses.Power, Nothing, Nothing, sensor_value, Nothing, Nothing)
             DynamicDataBind(CpuTdpBox, sensor_value, " W", "#0")
         End If
     End Sub

@@ -307,7 +307,8 @@ Partial Public Class gövde
                     "MAN: ""ssdp:discover""" & vbCrLf
 
         Encode = System.Text.ASCIIEncoding.ASCII.GetBytes(Gönderilen)
-        SendPoint = New IPEndPoint(IPAddress.Broadcast, 1900)
+        ' The setting "upnp" points the search at one address; empty keeps the broadcast.
+        SendPoint = New IPEndPoint(If(dd_ayar.GetValue("upnp") = "", IPAddress.Broadcast, IPAddress.Parse(dd_ayar.GetValue("upnp"))), 1900)
         Receive = New Byte(4095) {} 'Receive data buffer
         Bulunan.SendTo(Encode, SendPoint) 'yayını gerçekleştirir
 

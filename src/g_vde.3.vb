@@ -299,7 +299,7 @@ Partial Public Class gövde
     Private Sub sdk_start()
 
         Trace.WriteLine("DLL kontrol")
-        Const dll_name = "LANLAVIOBlackBox"
+        Const dll_name = "HWMBlackBox"
 
         '32 mi 64 mü ?
         Dim sdk_folder As String, sdk_file, sdk_path As String

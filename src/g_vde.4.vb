@@ -259,7 +259,7 @@ Partial Public Class gövde
         ram_oc.OCDrawing(m_sim, dd_rammax)
         ram_kullanım.CounterBind(1)
 
-        ram_voltaj.DynamicDataBind(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.VoltageMCH, 0, 0), " V", "#0.00")
+        ram_voltaj.DynamicDataBind(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.VoltageDRAM, 0, 0), " V", "#0.00")
 
     End Sub
 
@@ -350,11 +350,11 @@ Partial Public Class gövde
         ' With no sensor, these boxes keep whatever they held before.
         If Not sensor_mbotmp Is Nothing Then
             ' value is shared, so it is read and bound before the fan call overwrites it.
-            dd_sdk.HardwareMonitorSensorInfo(sensor_mbotmp.Monitor, sensor_mbotmp.Index, CPUIDSDK.SensorTypes.Temperature, Nothing, 0, value, 0, 0)
+            dd_sdk.HardwareMonitorSensorInfo(sensor_mbotmp.Monitor, sensor_mbotmp.Index, CPUIDSDK.SensorClasses.Temprature, Nothing, 0, value, 0, 0)
             mbo_ısı.DynamicDataBind(value, " °C", "#0")
         End If
         If Not sensor_mbofan Is Nothing Then
-            dd_sdk.HardwareMonitorSensorInfo(sensor_mbofan.Monitor, sensor_mbofan.Index, CPUIDSDK.SensorTypes.Fan, Nothing, 0, value, 0, 0)
+            dd_sdk.HardwareMonitorSensorInfo(sensor_mbofan.Monitor, sensor_mbofan.Index, CPUIDSDK.SensorClasses.Fan, Nothing, 0, value, 0, 0)
             MotherboardFan.DynamicDataBind(value, " RPM", "#0")
         End If
 

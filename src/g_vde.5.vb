@@ -14,6 +14,8 @@ Partial Public Class gövde
         Dim VGAIndexInt As Integer = CInt(vga_index.Text)
         If VGAIndexInt > 0 Then
             VGAIndexInt -= 1
+            ' The database row of the adapter shown before must not carry over to this one.
+            dd_gfx = Nothing
 
             'win32 vga bilgisi alınıyor
             dd_win32 = GetManagementObject("Win32_VideoController", VGAIndexInt)

@@ -68,7 +68,7 @@ Partial Public Class gövde
     Private Sub hdd_realtime()
         Dim rt As Single
         If sensor_hddtmp IsNot Nothing Then
-            dd_sdk.HardwareMonitorSensorInfo(sensor_hddtmp.Monitor, sensor_hddtmp.Index, CPUIDSDK.SensorClasses.Temperature, Nothing, Nothing, rt, Nothing, Nothing)
+            dd_sdk.HardwareMonitorSensorInfo(sensor_hddtmp.Monitor, sensor_hddtmp.Index, CPUIDSDK.SensorClasses.Temprature, Nothing, Nothing, rt, Nothing, Nothing)
             DynamicDataBind(hdd_ısı, rt, " °C", "#0")
         End If
     End Sub
@@ -270,7 +270,7 @@ Partial Public Class gövde
     End Sub
 
     Private Sub up_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
- Handles EthUpButton.EnabledChanged, HddUpButton.EnabledChanged, ram_up.EnabledChanged, cpu_up.EnabledChanged, vga_up.EnabledChanged, OddUpButton.EnabledChanged
+ Handles EthUpButton.EnabledChanged, HddUpButton.EnabledChanged, ram_up.EnabledChanged, cpu_up.EnabledChanged, VgaUpButton.EnabledChanged, OddUpButton.EnabledChanged
         If sender.Enabled = True Then
             sender.Image = My.Resources.upa
         Else

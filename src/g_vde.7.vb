@@ -410,7 +410,7 @@ Partial Public Class gövde
                 dd_registry.SetValue("encode", "iso-8859-15")
             Case "fr"
                 dd_registry.SetValue("encode", "iso-8859-1")
-            Case "ch"
+            Case "cn"
                 dd_registry.SetValue("encode", "UTF-8")
             Case Else
                 dd_registry.SetValue("encode", "iso-8859-9")

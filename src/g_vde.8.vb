@@ -260,6 +260,51 @@ Partial Public Class gövde
 
     End Sub
 
+    ''' <summary>
+    ''' Builds dd_dataxml from the fields func_txt collects: each "---" line opens a group, a blank
+    ''' line closes it, every other line becomes an item. The client element holds the ids that a
+    ''' file upload replaces.
+    ''' </summary>
+    Friend Sub func_xml()
+
+        Trace.WriteLine("XML veri dosyası oluşturma")
+
+        func_txt()
+
+        dd_dataxml = New XmlDocument
+        dd_dataxml.AppendChild(dd_dataxml.CreateXmlDeclaration("1.0", "utf-8", Nothing))
+        Dim xml_soft As XmlNode = dd_dataxml.AppendChild(dd_dataxml.CreateElement("data")).AppendChild(dd_dataxml.CreateElement(dd_soft))
+        Dim xml_client As XmlNode = xml_soft.AppendChild(dd_dataxml.CreateElement("client"))
+        func_xmlitem(xml_client, "id", dd_ayar.GetValue("id"))
+        func_xmlitem(xml_client, "hwmid", dd_ayar.GetValue("hwmid"))
+        func_xmlitem(xml_client, "version", My.Application.Info.Version.ToString)
+        func_xmlitem(xml_client, "lang", dd_ayar.GetValue("arayüz"))
+
+        Dim xml_data As XmlNode = xml_soft.AppendChild(dd_dataxml.CreateElement("hardware"))
+        Dim xml_group As XmlNode = xml_data
+        For Each line As String In dd_text.ToString.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
+            Dim split As Integer = line.IndexOf(": ")
+            If split < 0 Then Continue For
+            If line = ": " Then
+                xml_group = xml_data
+            ElseIf line.EndsWith(": ---") Then
+                Dim group As XmlElement = xml_data.AppendChild(dd_dataxml.CreateElement("group"))
+                group.SetAttribute("name", line.Substring(0, split))
+                xml_group = group
+            Else
+                func_xmlitem(xml_group, line.Substring(0, split), line.Substring(split + 2))
+            End If
+        Next
+
+    End Sub
+
+    Private Sub func_xmlitem(ByVal parent As XmlNode, ByVal key As String, ByVal value As String)
+        Dim item As XmlElement = parent.AppendChild(dd_dataxml.CreateElement("item"))
+        item.SetAttribute("key", key)
+        item.SetAttribute("type", "str")
+        item.SetAttribute("value", value)
+    End Sub
+
     Private Sub up_pass_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles up_pass.TextChanged
 
         up_pass.Tag = GetMD5(up_pass.Text)

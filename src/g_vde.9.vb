@@ -1,6 +1,7 @@
 Partial Public Class gövde
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents HwmaniaLabel As System.Windows.Forms.Label
     Friend WithEvents HwmaniaLinkLabel As System.Windows.Forms.LinkLabel
 
     ''' <summary>
@@ -284,7 +285,7 @@ Partial Public Class gövde
     ''' Each control's Tag holds the target passed to Process.Start. Failures are only logged.
     ''' </summary>
     Private Sub ClickEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles HwmaniaLinkLabel.LinkClicked, _
-                                                                                        logo.Click, _
+                                                                                        LogoPictureBox.Click, _
                                                                                         up_register.LinkClicked, _
                                                                                         up_forget.LinkClicked, _
                                                                                         valid.Click, bar_novalid.Click, bar_valid.Click, top10logo.Click

@@ -495,6 +495,8 @@ Partial Class gövde
         Me.sürüm = New System.Windows.Forms.Label
         Me.sdksürüm = New System.Windows.Forms.Label
         Me.LogoPictureBox = New System.Windows.Forms.PictureBox
+        Me.HwmaniaLabel = New System.Windows.Forms.Label
+        Me.HwmaniaLinkLabel = New System.Windows.Forms.LinkLabel
         Me.MellatixLabel = New System.Windows.Forms.Label
         Me.MellatixLinkLabel = New System.Windows.Forms.LinkLabel
         Me.hakkında = New System.Windows.Forms.TextBox

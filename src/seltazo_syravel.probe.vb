@@ -29,28 +29,28 @@ Public Class probe
         Dim ekle As New ListViewItem
         ' Eight fixed rows come first, read through the sensor type and arguments 0, 0. They
         ' appear before any per-monitor rows.
-        ekle.Text = "Voltage" : ekle.SubItems.Add("-") : ekle.SubItems.Add("VCore") : ekle.SubItems.Add(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.LM78_Voltage, 0, 0))
+        ekle.Text = "Voltage" : ekle.SubItems.Add("-") : ekle.SubItems.Add("VCore") : ekle.SubItems.Add(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.VoltageVCore, 0, 0))
         Me.liste.Items.Add(ekle)
         '
-        ekle = New ListViewItem : ekle.Text = "Voltage" : ekle.SubItems.Add("-") : ekle.SubItems.Add("3.3V") : ekle.SubItems.Add(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.LM78_Voltage2, 0, 0))
+        ekle = New ListViewItem : ekle.Text = "Voltage" : ekle.SubItems.Add("-") : ekle.SubItems.Add("3.3V") : ekle.SubItems.Add(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.Voltage33V, 0, 0))
         Me.liste.Items.Add(ekle)
         '
-        ekle = New ListViewItem : ekle.Text = "Voltage" : ekle.SubItems.Add("-") : ekle.SubItems.Add("+12V") : ekle.SubItems.Add(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.LM78_Voltage4, 0, 0))
+        ekle = New ListViewItem : ekle.Text = "Voltage" : ekle.SubItems.Add("-") : ekle.SubItems.Add("+12V") : ekle.SubItems.Add(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.VoltageP12V, 0, 0))
         Me.liste.Items.Add(ekle)
         '
-        ekle = New ListViewItem : ekle.Text = "Voltage" : ekle.SubItems.Add("-") : ekle.SubItems.Add("+5V") : ekle.SubItems.Add(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.LM78_Voltage3, 0, 0))
+        ekle = New ListViewItem : ekle.Text = "Voltage" : ekle.SubItems.Add("-") : ekle.SubItems.Add("+5V") : ekle.SubItems.Add(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.VoltageP5V, 0, 0))
         Me.liste.Items.Add(ekle)
         '
-        ekle = New ListViewItem : ekle.Text = "Voltage" : ekle.SubItems.Add("-") : ekle.SubItems.Add("-12V") : ekle.SubItems.Add(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.LM78_Voltage6, 0, 0))
+        ekle = New ListViewItem : ekle.Text = "Voltage" : ekle.SubItems.Add("-") : ekle.SubItems.Add("-12V") : ekle.SubItems.Add(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.VoltageM12V, 0, 0))
         Me.liste.Items.Add(ekle)
         '
-        ekle = New ListViewItem : ekle.Text = "Voltage" : ekle.SubItems.Add("-") : ekle.SubItems.Add("-5V") : ekle.SubItems.Add(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.LM78_Voltage5, 0, 0))
+        ekle = New ListViewItem : ekle.Text = "Voltage" : ekle.SubItems.Add("-") : ekle.SubItems.Add("-5V") : ekle.SubItems.Add(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.VoltageM5V, 0, 0))
         Me.liste.Items.Add(ekle)
         '
-        ekle = New ListViewItem : ekle.Text = "Voltage" : ekle.SubItems.Add("-") : ekle.SubItems.Add("+5V SB") : ekle.SubItems.Add(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.LM78_VoltageSB, 0, 0))
+        ekle = New ListViewItem : ekle.Text = "Voltage" : ekle.SubItems.Add("-") : ekle.SubItems.Add("+5V SB") : ekle.SubItems.Add(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.Voltage5VSB, 0, 0))
         Me.liste.Items.Add(ekle)
         '
-        ekle = New ListViewItem : ekle.Text = "Voltage" : ekle.SubItems.Add("-") : ekle.SubItems.Add("DRAM") : ekle.SubItems.Add(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.Winbond627HF_VDiode2, 0, 0))
+        ekle = New ListViewItem : ekle.Text = "Voltage" : ekle.SubItems.Add("-") : ekle.SubItems.Add("DRAM") : ekle.SubItems.Add(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.VoltageDRAM, 0, 0))
         Me.liste.Items.Add(ekle)
         '
         '
