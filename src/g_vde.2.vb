@@ -243,7 +243,7 @@ Partial Public Class gövde
     Try
       hdd_start()
       odd_start()
-      winsat_start()
+      Invoke(New MethodInvoker(AddressOf winsat_start))
       Trace.WriteLine("Windows işlemleri")
       ' Must be set before the GetWin32String calls below.
       dd_win32 = GetManagementObject("Win32_OperatingSystem", 0)
@@ -389,7 +389,7 @@ Partial Public Class gövde
   Private Sub bw_yükleme_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bw_yükleme.RunWorkerCompleted
     ' Rethrows the worker error with its full text as the message.
     If bw_yükleme_hata IsNot Nothing Then
-      Throw New Exception(bw_yükleme_hata)
+      ErrorDialog(Me, New Threading.ThreadExceptionEventArgs(New Exception(bw_yükleme_hata))) : Exit Sub
     End If
     sdksürüm.Text = dd_lang("derleme") & ": " & dd_sürüm
     If dd_soft = "blackbox" Then

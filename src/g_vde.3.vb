@@ -59,54 +59,15 @@ Partial Public Class gövde
     Private Sub bw_info_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bw_info.DoWork
         Dim dd_index As Integer = 0
         Dim dd_title As String = ""
-        Dim info_icon As String = ""
-        Dim rss_node As XmlNode
 
         Do
 
             If info_check(dd_infobar(dd_index)) = True Then
-                rss_node = dd_infobar(dd_index).SelectSingleNode("title")
-                dd_title = rss_node.InnerText
-                info_icon = dd_infobar(dd_index).SelectSingleNode("icon").InnerText
-
-                bar_info.Text = ""
-                bar_info.Tag = dd_infobar(dd_index).SelectSingleNode("link").InnerText
-                If dd_infobar(dd_index).SelectSingleNode("description").InnerText = "" Then
-                    bar_icon.Tag = ""
-                Else
-                    bar_icon.Tag = dd_index
-                End If
-
-                bar_info.Font = New Font(bar_info.Font, CType(CInt(rss_node.Attributes("bold").Value), FontStyle))
-
-                If CDbl(rss_node.Attributes("red").Value) = 0 Then
-                    bar_info.ForeColor = SystemColors.ControlText
-                    bar_infopanel.ForeColor = SystemColors.ControlText
-                Else
-                    bar_info.ForeColor = Color.Red
-                    bar_infopanel.ForeColor = Color.Red
-                End If
-
-                'Icon ekle
-                Try
-                    Select Case info_icon
-                        Case "info"
-                            bar_icon.Image = My.Resources.info
-                        Case "warning"
-                            bar_icon.Image = My.Resources.warning
-                        Case "note"
-                            bar_icon.Image = My.Resources.note
-                        Case "tip"
-                            bar_icon.Image = My.Resources.tip
-                        Case Else
-                            bar_icon.ImageLocation = info_icon
-                    End Select
-                Catch ex As Exception
-                    dd_dynamic.AppendLine("Info logo:" & ex.ToString)
-                End Try
-
+                ' Shown on the UI thread: Mono's drawing library is not thread-safe.
+                Invoke(New Action(Of Integer)(AddressOf info_show), dd_index)
+                dd_title = dd_infobar(dd_index).SelectSingleNode("title").InnerText
                 For i As Integer = 1 To dd_title.Length
-                    bar_info.Text = dd_title.Substring(0, i)
+                    Invoke(New Action(Of String)(AddressOf info_text), dd_title.Substring(0, i))
                     Thread.Sleep(10)
                 Next
 
@@ -120,6 +81,52 @@ Partial Public Class gövde
             End If
 
         Loop Until dd_close
+
+    End Sub
+
+    Private Sub info_text(ByVal Text As String)
+        bar_info.Text = Text
+    End Sub
+
+    Private Sub info_show(ByVal dd_index As Integer)
+        Dim rss_node As XmlNode = dd_infobar(dd_index).SelectSingleNode("title")
+        Dim info_icon As String = dd_infobar(dd_index).SelectSingleNode("icon").InnerText
+
+        bar_info.Text = ""
+        bar_info.Tag = dd_infobar(dd_index).SelectSingleNode("link").InnerText
+        If dd_infobar(dd_index).SelectSingleNode("description").InnerText = "" Then
+            bar_icon.Tag = ""
+        Else
+            bar_icon.Tag = dd_index
+        End If
+
+        bar_info.Font = New Font(bar_info.Font, CType(CInt(rss_node.Attributes("bold").Value), FontStyle))
+
+        If CDbl(rss_node.Attributes("red").Value) = 0 Then
+            bar_info.ForeColor = SystemColors.ControlText
+            bar_infopanel.ForeColor = SystemColors.ControlText
+        Else
+            bar_info.ForeColor = Color.Red
+            bar_infopanel.ForeColor = Color.Red
+        End If
+
+        'Icon ekle
+        Try
+            Select Case info_icon
+                Case "info"
+                    bar_icon.Image = My.Resources.info
+                Case "warning"
+                    bar_icon.Image = My.Resources.warning
+                Case "note"
+                    bar_icon.Image = My.Resources.note
+                Case "tip"
+                    bar_icon.Image = My.Resources.tip
+                Case Else
+                    bar_icon.ImageLocation = info_icon
+            End Select
+        Catch ex As Exception
+            dd_dynamic.AppendLine("Info logo:" & ex.ToString)
+        End Try
 
     End Sub
 

@@ -277,7 +277,7 @@ Partial Public Class gövde
         DynamicDataBind(vga_ramhız, VGAMEMORYClock, " MHz", "#0.00")
         OCDrawing(vga_ramoc, VGAMEMORYClock, VGAMEMORYRated)
         DynamicDataBind(vga_ısı, dd_sdk.DisplayAdapterTemperature(VGAIndex, CPUIDSDK.DisplaySource.GPU), " °C", "#0")
-        DynamicDataBind(VideoFan, dd_sdk.DisplayAdapterFanSpeed(VGAIndex), " °C", "#0")
+        DynamicDataBind(VideoFan, dd_sdk.DisplayAdapterFanSpeed(VGAIndex), " RPM", "#0")
     End Sub
 
     Private Sub vga_down_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles vga_down.Click

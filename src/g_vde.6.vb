@@ -188,53 +188,8 @@ Partial Public Class gövde
             dd_dynamic.AppendLine("Refresh")
 
             dd_sdk.RefreshInformation()
-            ' Standart birimlerdeki (voltaj, sıcaklık, fan, bellek, v.s) bilgileri CPUIDSDK üzerinden denetlenmektedir.
-            ' Sensörler fiziki olarak değiştirilemediği için sadece ilk defa ekranda gösterilecek tanımları yapmak yeterlidir.
-            If dd_first Then
-                cpu_realtime()
-                ram_realtime()
-                vga_realtime()
-                mbo_realtime()
-                hdd_realtime()
-                dd_first = False
-
-                ' İlk açılış süresini görebilmek için
-                Trace.WriteLine(dd_dynamic.ToString)
-
-            Else
-                ' Ana gövdede bulunan TABLAR hangisi aktif ise sadece onda değişecek veriler çekiliyor.
-                ' Herkes her zaman çekilmek zorunda değil
-                Select Case Tabs.SelectedTab.Name
-                    Case "tab_cpu"
-                        cpu_realtime()
-                    Case "tab_ram"
-                        ram_realtime()
-                    Case "tab_vga"
-                        vga_realtime()
-                    Case "tab_system"
-                        mbo_realtime()
-                        hdd_realtime()
-                End Select
-
-                ' Eğer gadget aktif ise gadget'ı tazele
-                If dd_ayar.GetValue("gadget") = "ok" Then
-                    gadget_realtime()
-                End If
-            End If
-
-            ' Refresh durumunu menüde işaretle
-            Select Case iRefresh
-                Case -1
-                    menü_refresh_kapalı.Checked = True
-                Case 5000
-                    menü_refresh_yavaş.Checked = True
-                Case 1500
-                    menü_refresh_normal.Checked = True
-                Case 500
-                    menü_refresh_hızlı.Checked = True
-                Case 0
-                    menü_refresh_gerçek.Checked = True
-            End Select
+            ' The readings are shown on the UI thread: Mono's drawing library is not thread-safe.
+            Invoke(New MethodInvoker(AddressOf performans_show))
 
             ' Küçük bir uyku ki, tüm uğraşılar bu camların ardından seyredilsin
             If iRefresh > 0 Then
@@ -245,6 +200,57 @@ Partial Public Class gövde
         End Try
     End Sub
 
+    Private Sub performans_show()
+        Dim iRefresh As Integer = dd_ayar.GetValue("refresh")
+        ' Standart birimlerdeki (voltaj, sıcaklık, fan, bellek, v.s) bilgileri CPUIDSDK üzerinden denetlenmektedir.
+        ' Sensörler fiziki olarak değiştirilemediği için sadece ilk defa ekranda gösterilecek tanımları yapmak yeterlidir.
+        If dd_first Then
+            cpu_realtime()
+            ram_realtime()
+            vga_realtime()
+            mbo_realtime()
+            hdd_realtime()
+            dd_first = False
+
+            ' İlk açılış süresini görebilmek için
+            Trace.WriteLine(dd_dynamic.ToString)
+
+        Else
+            ' Ana gövdede bulunan TABLAR hangisi aktif ise sadece onda değişecek veriler çekiliyor.
+            ' Herkes her zaman çekilmek zorunda değil
+            Select Case Tabs.SelectedTab.Name
+                Case "tab_cpu"
+                    cpu_realtime()
+                Case "tab_ram"
+                    ram_realtime()
+                Case "tab_vga"
+                    vga_realtime()
+                Case "tab_system"
+                    mbo_realtime()
+                    hdd_realtime()
+            End Select
+
+            ' Eğer gadget aktif ise gadget'ı tazele
+            If dd_ayar.GetValue("gadget") = "ok" Then
+                gadget_realtime()
+            End If
+        End If
+
+        ' Refresh durumunu menüde işaretle
+        Select Case iRefresh
+            Case -1
+                menü_refresh_kapalı.Checked = True
+            Case 5000
+                menü_refresh_yavaş.Checked = True
+            Case 1500
+                menü_refresh_normal.Checked = True
+            Case 500
+                menü_refresh_hızlı.Checked = True
+            Case 0
+                menü_refresh_gerçek.Checked = True
+        End Select
+    End Sub
+
     Private Sub bw_performans_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bw_performans.RunWorkerCompleted
         If dd_close Then
             Me.Close()
@@ -252,7 +258,7 @@ Partial Public Class gövde
             ' Tüm işler öldükten sonra hataları ver
             If bw_performans_hata IsNot Nothing Then
                 Trace.WriteLine(dd_dynamic.ToString)
-                Throw New Exception(bw_performans_hata)
+                ErrorDialog(Me, New Threading.ThreadExceptionEventArgs(New Exception(bw_performans_hata))) : Exit Sub
             End If
             If dd_ayar.GetValue("refresh") > -1 Then
                 bw_performans.RunWorkerAsync()

@@ -268,8 +268,11 @@ Partial Public Class gövde
     Private Sub bw_winsat_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bw_winsat.DoWork
         Try
             Trace.WriteLine("Winsat DoWork")
-            winsat_run.Text = dd_lang("durdur")
-            winsat_spot.Tag = winsat_spot.Text
+            ' Controls are set on the UI thread: Mono's drawing library is not thread-safe.
+            Invoke(New MethodInvoker(Sub()
+                                         winsat_run.Text = dd_lang("durdur")
+                                         winsat_spot.Tag = winsat_spot.Text
+                                     End Sub))
             dd_cmd = New Process
             dd_cmd.StartInfo.FileName = "winsat.exe"
             ' The path is quoted so that an application folder containing spaces stays a single
@@ -288,11 +291,12 @@ Partial Public Class gövde
                     If dd_cmd.HasExited Then
                         Exit While
                     Else
-                        winsat_spot.Text = dd_cmd.StandardOutput.ReadLine
+                        Dim Line As String = dd_cmd.StandardOutput.ReadLine
+                        Invoke(New MethodInvoker(Sub() winsat_spot.Text = Line))
                     End If
                 End While
             Catch ex As Exception
-                winsat_spot.Text = ex.GetBaseException.Message
+                Invoke(New MethodInvoker(Sub() winsat_spot.Text = ex.GetBaseException.Message))
                 Trace.WriteLine("Winsat DoWork : " & ex.ToString)
             End Try
         Catch ex As Exception
@@ -305,7 +309,7 @@ Partial Public Class gövde
         ' thread. This happens before the resets below, so on that path the animation and button
         ' text are left as they were.
         If bw_winsat_hata IsNot Nothing Then
-            Throw New Exception(bw_winsat_hata)
+            ErrorDialog(Me, New Threading.ThreadExceptionEventArgs(New Exception(bw_winsat_hata))) : Exit Sub
         End If
         animasyon.Enabled = False
         winsat_run_l.Visible = False
@@ -346,7 +350,7 @@ Partial Public Class gövde
         If dd_windows > WindowsType.XP Then
 
             Trace.WriteLine("Gadget export")
-            Dim gadget_path As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\Microsoft\Windows Sidebar\Gadgets\BlackBox.Gadget\"
+            Dim gadget_path As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "Microsoft", "Windows Sidebar", "Gadgets", "BlackBox.Gadget") & Path.DirectorySeparatorChar
             Dim fs_writer As StreamWriter
 
             If Not Directory.Exists(gadget_path) Then Directory.CreateDirectory(gadget_path)
@@ -389,14 +393,14 @@ Partial Public Class gövde
 
         dd_dynamic.AppendLine("Gadget zaman")
         ' Date and time parts are stored as strings.
-        dd_registry.SetValue("year", Now.Year, RegistryValueKind.String)
-        dd_registry.SetValue("month", Now.Month, RegistryValueKind.String)
-        dd_registry.SetValue("day", Now.Day, RegistryValueKind.String)
-        dd_registry.SetValue("hour", Now.Hour, RegistryValueKind.String)
-        dd_registry.SetValue("minute", Now.Minute, RegistryValueKind.String)
+        dd_registry.SetValue("year", CStr(Now.Year), RegistryValueKind.String)
+        dd_registry.SetValue("month", CStr(Now.Month), RegistryValueKind.String)
+        dd_registry.SetValue("day", CStr(Now.Day), RegistryValueKind.String)
+        dd_registry.SetValue("hour", CStr(Now.Hour), RegistryValueKind.String)
+        dd_registry.SetValue("minute", CStr(Now.Minute), RegistryValueKind.String)
         ' Seconds are written five ahead without wrapping into the minute, so this value ranges
         ' from 5 to 64.
-        dd_registry.SetValue("second", Now.Second + 5, RegistryValueKind.String)
+        dd_registry.SetValue("second", CStr(Now.Second + 5), RegistryValueKind.String)
 
         dd_dynamic.AppendLine("Gadget etiketler")
         ' The gadget's encoding follows the interface language. en and fr share iso-8859-1, and

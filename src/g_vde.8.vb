@@ -269,6 +269,7 @@ Partial Public Class gövde
 
         Trace.WriteLine("XML veri dosyası oluşturma")
 
+        dd_textitems.Clear()
         func_txt()
 
         dd_dataxml = New XmlDocument
@@ -282,17 +283,15 @@ Partial Public Class gövde
 
         Dim xml_data As XmlNode = xml_soft.AppendChild(dd_dataxml.CreateElement("hardware"))
         Dim xml_group As XmlNode = xml_data
-        For Each line As String In dd_text.ToString.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
-            Dim split As Integer = line.IndexOf(": ")
-            If split < 0 Then Continue For
-            If line = ": " Then
+        For Each line As String() In dd_textitems
+            If line(0) = "" AndAlso line(1) = "" Then
                 xml_group = xml_data
-            ElseIf line.EndsWith(": ---") Then
+            ElseIf line(1) = "---" Then
                 Dim group As XmlElement = xml_data.AppendChild(dd_dataxml.CreateElement("group"))
-                group.SetAttribute("name", line.Substring(0, split))
+                group.SetAttribute("name", line(0).Trim)
                 xml_group = group
             Else
-                func_xmlitem(xml_group, line.Substring(0, split), line.Substring(split + 2))
+                func_xmlitem(xml_group, line(0).Trim, line(1))
             End If
         Next
 
@@ -336,8 +335,8 @@ Partial Public Class gövde
 
         Trace.WriteLine("Yükleme dosyası seçme")
 
-        open_file.DefaultExt = "lanlavio"
-        open_file.Filter = dd_lang.Item("hwmfile") & "|*.lanlavio"
+        open_file.DefaultExt = "dat"
+        open_file.Filter = dd_lang.Item("hwmfile") & "|*.dat"
         open_file.FileName = ""
 
         Dim open_file_result = open_file.ShowDialog()

@@ -9,7 +9,7 @@ Partial Public Class gövde
     ''' before the animation and label are reset, so both stay visible when it throws.
     ''' </summary>
     Private Sub bw_upload_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bw_upload.RunWorkerCompleted
-        If bw_upload_hata IsNot Nothing Then Throw New Exception(bw_upload_hata)
+        If bw_upload_hata IsNot Nothing Then ErrorDialog(Me, New Threading.ThreadExceptionEventArgs(New Exception(bw_upload_hata))) : Exit Sub
 
         animasyon.Enabled = False
         up_run_l.Visible = False
@@ -190,7 +190,7 @@ Partial Public Class gövde
         dd_ayar.SetValue("refresh", 5000)
         ' The worker starts only from the off state. Starting it again while it is busy would
         ' throw InvalidOperationException.
-        If lastrun = -1 Then bw_performans.RunWorkerAsync()
+        If lastrun = -1 AndAlso Not bw_performans.IsBusy Then bw_performans.RunWorkerAsync()
     End Sub
     Private Sub menü_refresh_normal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menü_refresh_normal.Click
         For Each item As ToolStripMenuItem In menü_refresh.DropDownItems
@@ -200,7 +200,7 @@ Partial Public Class gövde
 
         Dim lastrun As Integer = dd_ayar.GetValue("refresh")
         dd_ayar.SetValue("refresh", 1500)
-        If lastrun = -1 Then bw_performans.RunWorkerAsync()
+        If lastrun = -1 AndAlso Not bw_performans.IsBusy Then bw_performans.RunWorkerAsync()
     End Sub
     Private Sub menü_refresh_hızlı_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menü_refresh_hızlı.Click
         For Each item As ToolStripMenuItem In menü_refresh.DropDownItems
@@ -210,7 +210,7 @@ Partial Public Class gövde
 
         Dim lastrun As Integer = dd_ayar.GetValue("refresh")
         dd_ayar.SetValue("refresh", 500)
-        If lastrun = -1 Then bw_performans.RunWorkerAsync()
+        If lastrun = -1 AndAlso Not bw_performans.IsBusy Then bw_performans.RunWorkerAsync()
     End Sub
     Private Sub menü_refresh_gerçek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menü_refresh_gerçek.Click
         For Each item As ToolStripMenuItem In menü_refresh.DropDownItems
@@ -220,7 +220,7 @@ Partial Public Class gövde
 
         Dim lastrun As Integer = dd_ayar.GetValue("refresh")
         dd_ayar.SetValue("refresh", 0)
-        If lastrun = -1 Then bw_performans.RunWorkerAsync()
+        If lastrun = -1 AndAlso Not bw_performans.IsBusy Then bw_performans.RunWorkerAsync()
     End Sub
 
     ''' <summary>

@@ -33,6 +33,7 @@ Module modul
     Public dd_apppath As String = AppDomain.CurrentDomain.BaseDirectory
     Public dd_dynamic As New StringBuilder
     Public dd_text As StringBuilder
+    Public dd_textitems As New List(Of String())
     Public dd_dataxml As XmlDocument
     Public dd_win32 As ManagementObject
     Public dd_cpucore As Integer
@@ -395,8 +396,14 @@ Module modul
     ''' </summary>
     Public Sub CaptureForm(ByVal Form As Form, ByVal Name As String)
         Dim Picture As New Bitmap(Form.Width, Form.Height)
-        Form.DrawToBitmap(Picture, New Rectangle(0, 0, Form.Width, Form.Height))
-        Dim Dosya As String = My.Computer.FileSystem.SpecialDirectories.Desktop & "\" & Name & "-" & Now.Year & "-" & ZeroAddForName(Now.Month, 2) & "-" & ZeroAddForName(Now.Day, 2) & "-" & ZeroAddForName(Now.Hour, 2) & "-" & ZeroAddForName(Now.Minute, 2) & "-" & ZeroAddForName(Now.Second, 2) & ".png"
+        ' A copy of the screen (Mono's DrawToBitmap paints the form's background without its
+        ' controls), after repainting what a closed menu covered.
+        Form.Refresh()
+        Application.DoEvents()
+        Using Canvas As Graphics = Graphics.FromImage(Picture)
+            Canvas.CopyFromScreen(Form.Location, Point.Empty, Form.Size)
+        End Using
+        Dim Dosya As String = Path.Combine(My.Computer.FileSystem.SpecialDirectories.Desktop, Name & "-" & Now.Year & "-" & ZeroAddForName(Now.Month, 2) & "-" & ZeroAddForName(Now.Day, 2) & "-" & ZeroAddForName(Now.Hour, 2) & "-" & ZeroAddForName(Now.Minute, 2) & "-" & ZeroAddForName(Now.Second, 2) & ".png")
         Trace.WriteLine("Ekran görüntüsü: " & Dosya)
         Picture.Save(Dosya, Imaging.ImageFormat.Png)
         Picture.Dispose()
@@ -417,6 +424,10 @@ Module modul
         For Each Field As Reflection.FieldInfo In Form.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
             Dim Value As Object = Field.GetValue(Form)
             Dim Key As String
+            If TypeOf Value Is ListView Then
+                RemoveHandler DirectCast(Value, ListView).VisibleChanged, AddressOf ListShown
+                AddHandler DirectCast(Value, ListView).VisibleChanged, AddressOf ListShown
+            End If
             If TypeOf Value Is Control OrElse TypeOf Value Is ToolStripItem Then
                 Key = Value.Name
             ElseIf TypeOf Value Is ColumnHeader Then
@@ -433,8 +444,24 @@ Module modul
         Return Texts
     End Function
 
+    ''' <summary>
+    ''' Under Mono a list's column headers that change while the list sits on a hidden tab are drawn
+    ''' blank when the tab is shown again; hiding and showing the header control repaints them.
+    ''' </summary>
+    Private Sub ListShown(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Field As Reflection.FieldInfo = GetType(ListView).GetField("header_control", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        If Field Is Nothing OrElse Not sender.Visible Then Exit Sub
+        Dim Header As Control = Field.GetValue(sender)
+        If Header.Visible Then Header.Visible = False : Header.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Appends a "label: value" line to dd_text and the pair to dd_textitems (func_xml reads the
+    ''' pairs: labels and values may hold ": " themselves).
+    ''' </summary>
     Public Sub TextCollect(ByVal Label As String, ByVal Value As String)
         dd_text.AppendLine(Label & ": " & Value)
+        dd_textitems.Add(New String() {Label, Value})
     End Sub
 
     Public Sub TextCollect(ByVal Row As ListViewItem)

@@ -28,6 +28,7 @@ Public Module Harness
         Probe.Stop()
         Server = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(Bin, "WebServer.exe") & """ " & Port & " """ & ServerFolder & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Server.Kill()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Server.Kill()
         Server.StandardOutput.ReadLine()
         Call New Threading.Thread(Sub() Server.StandardOutput.ReadToEnd()) With {.IsBackground = True}.Start()
     End Sub
