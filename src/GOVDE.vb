@@ -61,12 +61,13 @@ Partial Public Class gövde
                 If (dd_sdk.ProcessorName(cpu_indx).IndexOf("AMD") >= 0) Then cpu_logo_value = "AMD"
             End If
 
+            cpu_fsb_l.Enabled = True : CpuQpi.Enabled = False : cpu_htlink.Enabled = False
             If (cpu_logo_value = "AMD") Then
                 cpu_fsb_l.Enabled = False
                 cpu_htlink.Enabled = True
             End If
 
-            If (cpu_aile_value = "Corei5" Or cpu_aile_value = "Corei7") Then
+            If (cpu_model_value.Contains("Corei5") Or cpu_model_value.Contains("Corei7")) Then
                 cpu_fsb_l.Enabled = False
                 CpuQpi.Enabled = True
             End If

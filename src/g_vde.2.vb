@@ -450,6 +450,8 @@ Partial Public Class gövde
       Location = New Point((Screen.PrimaryScreen.Bounds.Width / 2) - (Size.Width / 2), (Screen.PrimaryScreen.Bounds.Height / 2) - (Size.Height / 2))
       ControlBox = True
     End If
+    ' The WMI worker showed the first disk before sensor_start had found the disk sensors.
+    hdd_index_TextChanged(hdd_index, EventArgs.Empty)
     menü.Visible = True
     Tabs.Visible = True
     notify.Visible = True

@@ -32,7 +32,7 @@ Partial Public Class gövde
 
             Dim month As Integer
             Dim year As Integer
-            modul.dd_sdk.SPDModuleManufacturingDate(mod_sayac, month, year)
+            modul.dd_sdk.SPDModuleManufacturingDate(mod_sayac, year, month)
             ' Year is shown before month, each passed to ZeroAddForName with width 2.
             ram_üretim.DataBind(modul.ZeroAddForName(year, 2) & " / " & modul.ZeroAddForName(month, 2))
 
@@ -51,19 +51,19 @@ Partial Public Class gövde
             Dim expo As Double
             Dim freq As Double
             Dim voltaj As Double
-            Dim timingcl As Integer
-            Dim timingtr As Integer
-            Dim timingras As Integer
-            Dim timingrc As Integer
+            Dim timingcl As Single
+            Dim timingtr As Single
+            Dim timingras As Single
+            Dim timingrc As Single
 
             profiles = modul.dd_sdk.SPDModuleProfilesCount(mod_sayac)
 
             ' These base timings feed only the SPD rows. The EPP and XMP calls below write their
             ' own timings into the same variables, so the SPD loop must run first.
-            timingcl = CInt(modul.dd_sdk.SPDModuleMinTRCD(mod_sayac))
-            timingtr = CInt(modul.dd_sdk.SPDModuleMinTRP(mod_sayac))
-            timingras = CInt(modul.dd_sdk.SPDModuleMinTRAS(mod_sayac))
-            timingrc = CInt(modul.dd_sdk.SPDModuleMinTRC(mod_sayac))
+            timingcl = modul.dd_sdk.SPDModuleMinTRCD(mod_sayac)
+            timingtr = modul.dd_sdk.SPDModuleMinTRP(mod_sayac)
+            timingras = modul.dd_sdk.SPDModuleMinTRAS(mod_sayac)
+            timingrc = modul.dd_sdk.SPDModuleMinTRC(mod_sayac)
 
             ' Rows of the previously shown module are dropped before this module's profiles are
             ' added.

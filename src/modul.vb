@@ -35,7 +35,7 @@ Module modul
     Public dd_text As StringBuilder
     Public dd_textitems As New List(Of String())
     Public dd_dataxml As XmlDocument
-    Public dd_win32 As ManagementObject
+    <ThreadStatic()> Public dd_win32 As ManagementObject
     Public dd_cpucore As Integer
     Public dd_cpumax As Single
     Public dd_rammax As Single
@@ -239,7 +239,7 @@ Module modul
     ''' A timing in ns times the clock in GHz gives clock cycles, rounded up to a whole cycle.
     ''' </summary>
     Public Function MathSPD(ByVal Timing As Double, ByVal Factor As Double) As Integer
-        Return CInt(Math.Ceiling(Math.Round(Timing * Factor, 3)))
+        Return CInt(Math.Ceiling(Math.Round(Timing * Factor, 1)))
     End Function
 
     Public Function MathWinsat(ByVal Score As Single, ByVal Best As Single, ByVal Width As Integer) As Integer
