@@ -38,7 +38,11 @@ Partial Public Class gövde
                 If dd_uyarı = DialogResult.Yes Then
                     Dim dd_download As String = dd_dataxml.DocumentElement.SelectSingleNode("latestVersion/downloadUri").InnerText.Trim
                     If link_check(dd_download) Then
-                        Process.Start(dd_download)
+                        Try
+                            Process.Start(dd_download)
+                        Catch ex As Exception
+                            Trace.WriteLine("Download: " & ex.GetBaseException.Message)
+                        End Try
                     End If
                 End If
             End If
@@ -46,7 +50,7 @@ Partial Public Class gövde
             dd_infobar = dd_dataxml.DocumentElement.SelectSingleNode("infobar/messages").ChildNodes
             bw_info.RunWorkerAsync()
 
-            bar_loading.Visible = False
+            Invoke(New MethodInvoker(Sub() bar_loading.Visible = False))
         Catch ex As Exception
             Trace.WriteLine("Web veri alma hatası; " & ex.GetBaseException.ToString)
         End Try 'Web kontrol ve notice
@@ -209,7 +213,7 @@ Partial Public Class gövde
 
                     Case "lastupdate"
                         If IsDate(dd_ayar.GetValue("lastupdate")) = True Then
-                            If dd_ayar.GetValue("lastupdate") < dd_info.Attributes("value").Value Then
+                            If CDate(dd_ayar.GetValue("lastupdate")) < Date.Parse(dd_info.Attributes("value").Value, Globalization.CultureInfo.InvariantCulture) Then
                                 Return True
                             Else
                                 Return False

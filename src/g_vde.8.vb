@@ -352,6 +352,7 @@ Partial Public Class gövde
 
         If (Not (bw_upload.IsBusy)) Then
 
+            If up_güncel.Checked Then func_xml()
             bw_upload.RunWorkerAsync()
             animasyon.Enabled = True
 
@@ -455,8 +456,6 @@ Partial Public Class gövde
                         dd_ayar.SetValue("hwmid", dd_account.Attributes("id").Value)
                         dd_ayar.SetValue("nick", dd_account.Attributes("nickname").Value)
 
-                        valid.Visible = True
-
                     Else
 
                         Dim dd_identifiers As XmlNode
@@ -471,11 +470,6 @@ Partial Public Class gövde
                         dd_ayar.SetValue(dd_soft & "-nick", dd_account.Attributes("nickname").Value)
 
                     End If
-
-
-                    bar_validicon.Image = My.Resources.Resources.ok
-                    bar_valid.Visible = True
-                    bar_novalid.Visible = False
 
                 Else
 
@@ -512,38 +506,38 @@ Partial Public Class gövde
 
                 dd_xml.LoadXml(dd_data)
 
-                Dim dd_clientnode As XmlNode = dd_xml.SelectSingleNode("//" & dd_soft & "/client")
-                Dim dd_element As XmlElement
-
-                dd_element = dd_clientnode.SelectSingleNode("item[@key='id']")
-                If dd_element Is Nothing Then
-
-                    dd_element = dd_clientnode.AppendChild(dd_xml.CreateElement("item"))
-                    dd_element.SetAttribute("key", "id")
-                    dd_element.SetAttribute("type", "str")
-
-                End If
-                dd_element.SetAttribute("value", dd_ayar.GetValue("id"))
-
-                dd_element = dd_clientnode.SelectSingleNode("item[@key='hwmid']")
-                If dd_element Is Nothing Then
-
-                    dd_element = dd_clientnode.AppendChild(dd_xml.CreateElement("item"))
-                    dd_element.SetAttribute("key", "hwmid")
-                    dd_element.SetAttribute("type", "str")
-
-                End If
-                dd_element.SetAttribute("value", dd_ayar.GetValue("hwmid"))
-
             Else
 
                 Trace.WriteLine("Yükleme XML derlemesi")
 
-                func_xml()
-
+                ' func_xml ran in up_run_Click on the UI thread.
                 dd_xml.LoadXml(dd_dataxml.InnerXml)
 
             End If
+
+            ' The client ids are the ones saved now, for the shown data and for a file alike.
+            Dim dd_clientnode As XmlNode = dd_xml.SelectSingleNode("//" & dd_soft & "/client")
+            Dim dd_element As XmlElement
+
+            dd_element = dd_clientnode.SelectSingleNode("item[@key='id']")
+            If dd_element Is Nothing Then
+
+                dd_element = dd_clientnode.AppendChild(dd_xml.CreateElement("item"))
+                dd_element.SetAttribute("key", "id")
+                dd_element.SetAttribute("type", "str")
+
+            End If
+            dd_element.SetAttribute("value", dd_ayar.GetValue("id"))
+
+            dd_element = dd_clientnode.SelectSingleNode("item[@key='hwmid']")
+            If dd_element Is Nothing Then
+
+                dd_element = dd_clientnode.AppendChild(dd_xml.CreateElement("item"))
+                dd_element.SetAttribute("key", "hwmid")
+                dd_element.SetAttribute("type", "str")
+
+            End If
+            dd_element.SetAttribute("value", dd_ayar.GetValue("hwmid"))
 
 
             Trace.WriteLine("Yükleme verisi")

@@ -5,14 +5,30 @@ Partial Public Class gövde
     Friend WithEvents HwmaniaLinkLabel As System.Windows.Forms.LinkLabel
 
     ''' <summary>
-    ''' Runs on the UI thread. An error saved by the worker in bw_upload_hata is rethrown here
-    ''' before the animation and label are reset, so both stay visible when it throws.
+    ''' Runs on the UI thread. An error saved by the worker in bw_upload_hata opens the crash
+    ''' dialog and is cleared, so the next upload starts clean.
     ''' </summary>
     Private Sub bw_upload_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bw_upload.RunWorkerCompleted
-        If bw_upload_hata IsNot Nothing Then ErrorDialog(Me, New Threading.ThreadExceptionEventArgs(New Exception(bw_upload_hata))) : Exit Sub
-
         animasyon.Enabled = False
         up_run_l.Visible = False
+
+        If bw_upload_hata IsNot Nothing Then
+            Dim dd_hata As New Exception(bw_upload_hata)
+            bw_upload_hata = Nothing
+            ErrorDialog(Me, New Threading.ThreadExceptionEventArgs(dd_hata))
+            Exit Sub
+        End If
+
+        ' The valid state and its links follow the saved login, as after loading.
+        If dd_soft = "blackbox" Then
+            Dim dd_member As Boolean = dd_ayar.GetValue("post") = "lanlavio"
+            valid.Visible = dd_member
+            valid.Tag = "http://go.validation.example/validate/" & dd_ayar.GetValue("nick")
+            bar_valid.Tag = valid.Tag
+            bar_validicon.Image = If(dd_member, My.Resources.ok, My.Resources.warning)
+            bar_valid.Visible = dd_member
+            bar_novalid.Visible = Not dd_member
+        End If
 
         ' A non-empty dd_uploadmesaj takes priority and is shown as it stands; the server result
         ' is then ignored.

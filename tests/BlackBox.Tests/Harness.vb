@@ -22,10 +22,16 @@ Public Module Harness
     ''' </summary>
     Public Sub StartServer()
         If Server IsNot Nothing Then Exit Sub
-        Dim Probe As New TcpListener(IPAddress.Loopback, 0)
-        Probe.Start()
-        Port = CType(Probe.LocalEndpoint, IPEndPoint).Port
-        Probe.Stop()
+        ' A free port that the proxy dialog takes (up to 10000).
+        For Port = 9000 + Process.GetCurrentProcess().Id Mod 900 To 9999
+            Try
+                Dim Probe As New TcpListener(IPAddress.Loopback, Port)
+                Probe.Start()
+                Probe.Stop()
+                Exit For
+            Catch ex As SocketException
+            End Try
+        Next
         Server = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(Bin, "WebServer.exe") & """ " & Port & " """ & ServerFolder & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Server.Kill()
         AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Server.Kill()
