@@ -12,6 +12,7 @@ Partial Public Class gövde
         Trace.WriteLine("TXT veri dosyası oluşturma")
 
         dd_text = New System.Text.StringBuilder
+        dd_textitems.Clear()
         Dim cpu_i, cpu_core_i, ram_i, count As Integer
         Dim item_list As ListViewItem
         Dim vga_i, hdd_i, odd_i, eth_i As Integer
@@ -269,7 +270,6 @@ Partial Public Class gövde
 
         Trace.WriteLine("XML veri dosyası oluşturma")
 
-        dd_textitems.Clear()
         func_txt()
 
         dd_dataxml = New XmlDocument
