@@ -61,7 +61,6 @@ Partial Public Class gövde
                 If (dd_sdk.ProcessorName(cpu_indx).IndexOf("AMD") >= 0) Then cpu_logo_value = "AMD"
             End If
 
-            cpu_fsb_l.Enabled = True : CpuQpi.Enabled = False : cpu_htlink.Enabled = False
             If (cpu_logo_value = "AMD") Then
                 cpu_fsb_l.Enabled = False
                 cpu_htlink.Enabled = True

@@ -350,6 +350,7 @@ Partial Public Class gövde
         If dd_windows > WindowsType.XP Then
 
             Trace.WriteLine("Gadget export")
+            ' Built with the system's separator: the images are saved by GDI+, which Mono's path mapping does not reach.
             Dim gadget_path As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "Microsoft", "Windows Sidebar", "Gadgets", "BlackBox.Gadget") & Path.DirectorySeparatorChar
             Dim fs_writer As StreamWriter
 

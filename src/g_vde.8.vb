@@ -12,7 +12,6 @@ Partial Public Class gövde
         Trace.WriteLine("TXT veri dosyası oluşturma")
 
         dd_text = New System.Text.StringBuilder
-        dd_textitems.Clear()
         Dim cpu_i, cpu_core_i, ram_i, count As Integer
         Dim item_list As ListViewItem
         Dim vga_i, hdd_i, odd_i, eth_i As Integer
@@ -270,6 +269,7 @@ Partial Public Class gövde
 
         Trace.WriteLine("XML veri dosyası oluşturma")
 
+        dd_textitems.Clear()
         func_txt()
 
         dd_dataxml = New XmlDocument
@@ -278,8 +278,6 @@ Partial Public Class gövde
         Dim xml_client As XmlNode = xml_soft.AppendChild(dd_dataxml.CreateElement("client"))
         func_xmlitem(xml_client, "id", dd_ayar.GetValue("id"))
         func_xmlitem(xml_client, "hwmid", dd_ayar.GetValue("hwmid"))
-        func_xmlitem(xml_client, "version", My.Application.Info.Version.ToString)
-        func_xmlitem(xml_client, "lang", dd_ayar.GetValue("arayüz"))
 
         Dim xml_data As XmlNode = xml_soft.AppendChild(dd_dataxml.CreateElement("hardware"))
         Dim xml_group As XmlNode = xml_data
@@ -352,7 +350,6 @@ Partial Public Class gövde
 
         If (Not (bw_upload.IsBusy)) Then
 
-            If up_güncel.Checked Then func_xml()
             bw_upload.RunWorkerAsync()
             animasyon.Enabled = True
 
@@ -456,6 +453,8 @@ Partial Public Class gövde
                         dd_ayar.SetValue("hwmid", dd_account.Attributes("id").Value)
                         dd_ayar.SetValue("nick", dd_account.Attributes("nickname").Value)
 
+                        Invoke(New MethodInvoker(Sub() valid.Visible = True))
+
                     Else
 
                         Dim dd_identifiers As XmlNode
@@ -470,6 +469,14 @@ Partial Public Class gövde
                         dd_ayar.SetValue(dd_soft & "-nick", dd_account.Attributes("nickname").Value)
 
                     End If
+
+
+                    ' Controls are set on the UI thread: Mono's drawing library is not thread-safe.
+                    Invoke(New MethodInvoker(Sub()
+                                                 bar_validicon.Image = My.Resources.Resources.ok
+                                                 bar_valid.Visible = True
+                                                 bar_novalid.Visible = False
+                                             End Sub))
 
                 Else
 
@@ -506,38 +513,38 @@ Partial Public Class gövde
 
                 dd_xml.LoadXml(dd_data)
 
+                Dim dd_clientnode As XmlNode = dd_xml.SelectSingleNode("//" & dd_soft & "/client")
+                Dim dd_element As XmlElement
+
+                dd_element = dd_clientnode.SelectSingleNode("item[@key='id']")
+                If dd_element Is Nothing Then
+
+                    dd_element = dd_clientnode.AppendChild(dd_xml.CreateElement("item"))
+                    dd_element.SetAttribute("key", "id")
+                    dd_element.SetAttribute("type", "str")
+
+                End If
+                dd_element.SetAttribute("value", dd_ayar.GetValue("id"))
+
+                dd_element = dd_clientnode.SelectSingleNode("item[@key='hwmid']")
+                If dd_element Is Nothing Then
+
+                    dd_element = dd_clientnode.AppendChild(dd_xml.CreateElement("item"))
+                    dd_element.SetAttribute("key", "hwmid")
+                    dd_element.SetAttribute("type", "str")
+
+                End If
+                dd_element.SetAttribute("value", dd_ayar.GetValue("hwmid"))
+
             Else
 
                 Trace.WriteLine("Yükleme XML derlemesi")
 
-                ' func_xml ran in up_run_Click on the UI thread.
+                Invoke(New MethodInvoker(AddressOf func_xml))
+
                 dd_xml.LoadXml(dd_dataxml.InnerXml)
 
             End If
-
-            ' The client ids are the ones saved now, for the shown data and for a file alike.
-            Dim dd_clientnode As XmlNode = dd_xml.SelectSingleNode("//" & dd_soft & "/client")
-            Dim dd_element As XmlElement
-
-            dd_element = dd_clientnode.SelectSingleNode("item[@key='id']")
-            If dd_element Is Nothing Then
-
-                dd_element = dd_clientnode.AppendChild(dd_xml.CreateElement("item"))
-                dd_element.SetAttribute("key", "id")
-                dd_element.SetAttribute("type", "str")
-
-            End If
-            dd_element.SetAttribute("value", dd_ayar.GetValue("id"))
-
-            dd_element = dd_clientnode.SelectSingleNode("item[@key='hwmid']")
-            If dd_element Is Nothing Then
-
-                dd_element = dd_clientnode.AppendChild(dd_xml.CreateElement("item"))
-                dd_element.SetAttribute("key", "hwmid")
-                dd_element.SetAttribute("type", "str")
-
-            End If
-            dd_element.SetAttribute("value", dd_ayar.GetValue("hwmid"))
 
 
             Trace.WriteLine("Yükleme verisi")

@@ -19,17 +19,6 @@ Partial Public Class gövde
             Exit Sub
         End If
 
-        ' The valid state and its links follow the saved login, as after loading.
-        If dd_soft = "blackbox" Then
-            Dim dd_member As Boolean = dd_ayar.GetValue("post") = "lanlavio"
-            valid.Visible = dd_member
-            valid.Tag = "http://go.validation.example/validate/" & dd_ayar.GetValue("nick")
-            bar_valid.Tag = valid.Tag
-            bar_validicon.Image = If(dd_member, My.Resources.ok, My.Resources.warning)
-            bar_valid.Visible = dd_member
-            bar_novalid.Visible = Not dd_member
-        End If
-
         ' A non-empty dd_uploadmesaj takes priority and is shown as it stands; the server result
         ' is then ignored.
         If dd_uploadmesaj = "" Then

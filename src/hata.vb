@@ -11,9 +11,9 @@ Public Class hata
     End Sub
 
     Private Sub rapor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rapor.Click
-        ' Flushing lets the log be read in full while it stays open for the rest of the session.
-        Trace.Flush()
-        Dim sr As New IO.StreamReader(New IO.FileStream(dd_trace, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite))
+        ' Closing Trace flushes the listeners so the log in dd_trace can be read in full.
+        Trace.Close()
+        Dim sr As New IO.StreamReader(dd_trace)
         Dim izler As String = sr.ReadToEnd
         sr.Close()
 

@@ -93,18 +93,6 @@ static const char *T(const char *v, int i) { /* text field i, kept in a per-thre
   return trim(tb);
 }
 static const char *str(const char *v) { return v ? v : ""; }
-static int setf(const char *sec, const char *key, int i, double x) { /* writes field i of a list */
-  Ent *e = find(sec, key);
-  char o[1024] = "", *p;
-  if (!e || i < 0 || i >= nf(e->val) || strlen(e->val) > 900) return 0;
-  for (int n = 0; n < nf(e->val); n++) {
-    p = o + strlen(o);
-    if (n == i) sprintf(p, "%s%g", n ? ", " : "", x);
-    else sprintf(p, "%s%s", n ? ", " : "", T(e->val, n));
-  }
-  free(e->val), e->val = strdup(o);
-  return 1;
-}
 
 #define P(i, k) get(S("processor", i), k)
 #define D(i, k) get(S("dimm", i), k)
@@ -135,10 +123,6 @@ static int cpus(H h) { return nsec("processor"); }
 INT(cores, P, "cores")
 INT(threads, P, "threads")
 static int corethreads(H h, int p, int c) { return c < cores(h, p) && cores(h, p) ? threads(h, p) / cores(h, p) : 0; }
-static int apicid(H h, int p, int c, int t) {
-  int tpc = corethreads(h, p, c);
-  return t < tpc ? (p * cores(h, p) + c) * tpc + t : 0;
-}
 TXT(cpuname, P, "name")
 TXT(cpucode, P, "codename")
 TXT(cpuspec, P, "specification")
@@ -161,16 +145,9 @@ static void cache(H h, int p, int level, int type, int *n, int *size) {
   snprintf(k, sizeof k, "l%d_%s", level, type > 0 && type < 5 ? ctype[type] : "");
   *n = I(P(p, k), 0), *size = I(P(p, k), 1);
 }
-static int maxcache(H h, int p) {
-  int m = 0, n, s;
-  for (int l = 1; l < 5; l++)
-    for (int t = 1; t < 5; t++) { cache(h, p, l, t, &n, &s); if (s) m = l; }
-  return m;
-}
 INT(cpuid, P, "id")
 FLT(vid, P, "vid")
 INT(stockclock, P, "stock_clock")
-INT(stockbus, P, "stock_bus")
 
 /* ---- memory ---- */
 INT0(memtype, M("type"))
@@ -188,25 +165,18 @@ static void slots(H h, int *n, int *used, int *map, int *max) {
   for (int i = 0; i < *used; i++) *map |= 1 << (D(i, "slot") ? I(D(i, "slot"), 0) : i);
 }
 
-/* ---- chipset, BIOS, mainboard, system ---- */
+/* ---- chipset, BIOS, mainboard ---- */
 TXT0(nbvendor, "chipset", "north_vendor")
 TXT0(nbmodel, "chipset", "north_model")
 TXT0(nbrev, "chipset", "north_revision")
 TXT0(sbvendor, "chipset", "south_vendor")
 TXT0(sbmodel, "chipset", "south_model")
 TXT0(sbrev, "chipset", "south_revision")
-TXT0(biosvendor, "bios", "vendor")
 TXT0(biosversion, "bios", "version")
 TXT0(biosdate, "bios", "date")
 TXT0(mbvendor, "mainboard", "vendor")
 TXT0(mbmodel, "mainboard", "model")
 TXT0(mbrev, "mainboard", "revision")
-TXT0(mbserial, "mainboard", "serial")
-TXT0(sysvendor, "system", "manufacturer")
-TXT0(sysproduct, "system", "product")
-TXT0(sysversion, "system", "version")
-TXT0(sysserial, "system", "serial")
-TXT0(sysuuid, "system", "uuid")
 
 /* ---- SPD modules ---- */
 static int dimms(H h) { return nsec("dimm"); }
@@ -223,7 +193,6 @@ FLT(dtras, D, "tras")
 FLT(dtrc, D, "trc")
 /* The wrapper reads the returned Integer as a pointer to text, so 0 (no text) is the only safe answer. */
 static int ddate(H h, int d, int *year, int *week) { *year = I(D(d, "date"), 0), *week = I(D(d, "date"), 1); return 0; }
-INT(dbanks, D, "banks")
 INT(dwidth, D, "data_width")
 static int nspd(H h, int d) { return nkey(S("dimm", d), "spd"); }
 static void spd(H h, int d, int p, float *f, float *cl, float *v) {
@@ -249,7 +218,6 @@ static void xmpcl(H h, int d, int p, int c, float *f, float *cl) {
 /* ---- display adapters ---- */
 static const char *dom[] = {"", "gpu", "shader", "memory"};
 static int gpus(H h) { return nsec("display"); }
-INT(gid, G, "id")
 TXT(gname, G, "name")
 TXT(gcode, G, "codename")
 static int glevels(H h, int a) { return nf(G(a, "levels")); }
@@ -262,22 +230,14 @@ static float gclk(int a, int l, int d, const char *pre) {
 }
 static float gclock(H h, int l, int a, int d) { return gclk(a, l, d, "clock"); }
 static float gstock(H h, int l, int a, int d) { return gclk(a, l, d, "stock"); }
-static int gsetclock(H h, int a, int l, int d, float x) {
-  char k[32];
-  snprintf(k, sizeof k, "clock_%s", d > 0 && d < 4 ? dom[d] : "");
-  return setf(S("display", a), k, l, x);
-}
 FLT(gproc, G, "process")
 static float gtemp(H h, int a, int d) { return d > 0 ? F(G(a, "temperature"), d - 1) : 0; }
 INT(gfan, G, "fan")
-INT(gpwm, G, "fan_pwm")
 static int gout(const char *v, int *o) { if (v) *o = I(v, 0); return v != NULL; }
 static int gmemtype(H h, int a, int *t) { return gout(G(a, "memory_type"), t); }
 static int gmemsize(H h, int a, int *s) { return gout(G(a, "memory_size"), s); }
 static int gmembus(H h, int a, int *w) { return gout(G(a, "memory_bus"), w); }
-static int gbusinfo(H h, int a, int *bus, int *multi) { *multi = I(G(a, "multi_vpu"), 0); return gout(G(a, "bus"), bus); }
 static void buslink(H h, int *bus, int *link) { *bus = I(G(0, "bus"), 0), *link = I(G(0, "link"), 0); }
-TXT0(driver, "graphics", "driver")
 TXT0(directx, "graphics", "directx")
 
 /* ---- hardware monitors: sensor keys are <class><n> = name, value, min, max[, sensor type] ---- */
@@ -305,41 +265,37 @@ static float typevalue(H h, int type, int *m, int *s) {
     }
   return 0;
 }
-static int setsensor(H h, int m, int s, int c, float x) { return setf(S("monitor", m), K(ckey(c), s), 1, x); }
 
 /* ---- the codes CPUIDSDK.vb asks for ---- */
 static const struct { int code; void *fn; } fns[] = {
   {1100241303, create}, {335700289, unload}, {1715953734, init}, {1988511781, unload},
   {-2094004685, refresh}, {1133549939, dllversion},
   {1947362951, cpus}, {1879212151, cores}, {907580488, threads}, {1669943385, corethreads},
-  {92297075, apicid}, {540083825, cpuname}, {1233289301, cpucode}, {1078344065, cpuspec},
+  {540083825, cpuname}, {1233289301, cpucode}, {1078344065, cpuspec},
   {20190228, cpupack}, {672471177, cpustep}, {597129509, cpuproc}, {-2125133519, iset},
   {54994264, coreclock}, {310387329, coremulti}, {542508580, coretemp}, {159716201, busfreq},
-  {859246720, ratedbus}, {286282793, maxcache}, {875829538, cache}, {285308528, cpuid},
-  {305665079, vid}, {156783461, stockclock}, {-2129460199, stockbus},
+  {859246720, ratedbus}, {875829538, cache}, {285308528, cpuid},
+  {305665079, vid}, {156783461, stockclock},
   {691283728, memtype}, {1645282181, memsize}, {-1878914924, memclock}, {-2059172462, memchannels},
   {-2080087722, memcl}, {2031683107, memrcd}, {961763409, memrp}, {1898518920, memras},
   {1426196611, memrc}, {2015986326, memcr}, {158632200, slots},
   {272713730, nbvendor}, {124938277, nbmodel}, {1360216407, nbrev},
   {286732917, sbvendor}, {-2046810327, sbmodel}, {890849625, sbrev},
-  {143066449, biosvendor}, {1963398533, biosversion}, {391410181, biosdate},
-  {1495749720, mbvendor}, {1385666368, mbmodel}, {-2006502604, mbrev}, {872583783, mbserial},
-  {1764267874, sysvendor}, {1764267875, sysproduct}, /* CPUIDSDK.vb asks for both with 1764267874 */
-  {-1875639408, sysversion}, {1368473968, sysserial}, {1502881025, sysuuid},
+  {1963398533, biosversion}, {391410181, biosdate},
+  {1495749720, mbvendor}, {1385666368, mbmodel}, {-2006502604, mbrev},
   {-1785182103, dimms}, {1935016247, dtype}, {395470194, dsize}, {537002514, dvendor},
   {1629751153, dmaxfreq}, {1720845362, dspec}, {1732347393, dpart}, {-2009050842, dserial},
   {54088579, dtrcd}, {1107822179, dtrp}, {671257091, dtras}, {-2046685038, dtrc},
-  {558311540, ddate}, {43193217, dbanks}, {1935831299, dwidth}, {1630036996, nspd},
+  {558311540, ddate}, {1935831299, dwidth}, {1630036996, nspd},
   {420517153, spd}, {1900359794, nepp}, {1232291687, epp}, {663168579, nxmp}, {427237465, xmp},
   {1081551113, nxmpcl}, {1081551114, xmpcl}, /* CPUIDSDK.vb asks for both with 1081551113 */
-  {556045461, gpus}, {268793432, gid}, {-1836035577, gname}, {912266373, gcode},
-  {1885422624, glevels}, {942691698, glevel}, {1954546742, glevelname}, {1477837652, gclock},
+  {556045461, gpus}, {-1836035577, gname}, {912266373, gcode},
+  {942691698, glevel}, {1954546742, glevelname}, {1477837652, gclock},
   {-1736206840, gstock}, {352724994, gproc}, {-1990651596, gtemp}, {1193894025, gfan},
-  {-1793646016, gpwm}, {1480814744, gmemtype}, {628508208, gmemsize}, {1646617732, gmembus},
-  {1077416834, driver}, {70477703, directx}, {689520768, gbusinfo}, {588334725, buslink},
-  {306718566, gsetclock},
+  {1480814744, gmemtype}, {628508208, gmemsize}, {1646617732, gmembus},
+  {70477703, directx}, {588334725, buslink},
   {621114419, monitors}, {914388262, mclass}, {961816339, mname}, {-1788701296, nsensors},
-  {879298889, sensor}, {302068752, typevalue}, {403849987, setsensor},
+  {879298889, sensor}, {302068752, typevalue},
 };
 
 void *QueryInterface(int code) {

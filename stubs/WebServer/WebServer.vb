@@ -74,9 +74,9 @@ Module WebServer
                 SyncLock Gate
                     answer = Dispatch(method, host.ToLowerInvariant(), where, body, status, type)
                 End SyncLock
-                Dim data As Byte() = Encoding.UTF8.GetBytes(answer)
+                Dim data As Byte() = If(type = "image/png", Icon(), Encoding.UTF8.GetBytes(answer))
                 Send(s, "HTTP/1.1 " & status & If(status = 200, " OK", " Not Found") & vbCrLf &
-                        "Content-Type: " & type & "; charset=utf-8" & vbCrLf &
+                        "Content-Type: " & type & If(type = "image/png", "", "; charset=utf-8") & vbCrLf &
                         "Content-Length: " & data.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
                 s.Write(data, 0, data.Length)
                 Console.WriteLine(method & " " & host & where & " (" & body.Length & " bytes) -> " & status & " " & Left(answer.Replace(vbLf, " "), 60))
@@ -93,6 +93,7 @@ Module WebServer
 
     Function Dispatch(method As String, host As String, where As String, body As String, ByRef status As Integer, ByRef type As String) As String
         If where = "/upnp/device.xml" Then type = "text/xml" : Return Device()
+        If where = "/icon.png" Then type = "image/png" : Return ""
         Select Case host & where
             Case "updates.example/startupData.xml" : type = "text/xml" : Return DataFile("startupData.xml", DefaultStartup())
             Case "login.example/api/login", "id.example/api/partnerLogin" : Return Login(method, body)
@@ -220,6 +221,17 @@ Module WebServer
                     </messages>
                 </infobar>
             </startupData>.ToString()
+    End Function
+
+    ' The info bar's icon given as a link: a 12 x 12 blue disc with a white dot.
+    Function Icon() As Byte()
+        Using bmp As New Drawing.Bitmap(12, 12), g As Drawing.Graphics = Drawing.Graphics.FromImage(bmp), ms As New MemoryStream()
+            g.SmoothingMode = Drawing.Drawing2D.SmoothingMode.AntiAlias
+            g.FillEllipse(Drawing.Brushes.RoyalBlue, 0, 0, 11, 11)
+            g.FillEllipse(Drawing.Brushes.White, 4, 4, 3, 3)
+            bmp.Save(ms, Drawing.Imaging.ImageFormat.Png)
+            Return ms.ToArray()
+        End Using
     End Function
 
     Function Device() As String

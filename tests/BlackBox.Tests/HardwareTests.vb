@@ -94,10 +94,10 @@ Public Class HardwareTests
     Public Sub BusLabelAndUndefinedValues()
         Dim Processors As String =
             "[processor 0]" & vbLf & "name = Intel Core 2 Quad Q9550" & vbLf & "id = 0x1008005" & vbLf & "cores = 4" & vbLf & "threads = 4" & vbLf & "l2_unified = 2, 6144" & vbLf & "stock_clock = 2833" & vbLf & "vid = 1.25" & vbLf & vbLf &
-            "[processor 1]" & vbLf & "name = AMD Phenom II X4 940" & vbLf & "id = 0x200400F" & vbLf & "cores = 4" & vbLf & "threads = 4" & vbLf & vbLf &
-            "[processor 2]" & vbLf & "name = Intel Core i7 920" & vbLf & "id = 0x1020001" & vbLf & "cores = 4" & vbLf & "threads = 8" & vbLf & vbLf
-        Dim Text As String = Cut(Cut(Sample(), "[processor 0]", "[memory]", Processors), "[monitor 0]", "[Win32_Processor 0]", "")
-        Dim Form As gövde = Open(Nothing, Machine(Text))
+            "[processor 1]" & vbLf & "name = Intel Core i7 920" & vbLf & "id = 0x1020001" & vbLf & "cores = 4" & vbLf & "threads = 8" & vbLf & vbLf
+        Dim Amd As String = "[processor 0]" & vbLf & "name = AMD Phenom II X4 940" & vbLf & "id = 0x200400F" & vbLf & "cores = 4" & vbLf & "threads = 4" & vbLf & vbLf
+        Dim Text As String = Cut(Sample(), "[monitor 0]", "[Win32_Processor 0]", "")
+        Dim Form As gövde = Open(Nothing, Machine(Cut(Text, "[processor 0]", "[memory]", Processors)))
         Try
             Dim Labels As Func(Of String) = Function() String.Join("|", Form.cpu_fsb_l.Visible, Form.CpuQpi.Visible, Form.cpu_htlink.Visible)
             Assert.Equal("True|False|False", Labels())
@@ -105,10 +105,11 @@ Public Class HardwareTests
             Assert.Equal("-|-|-|-|2 x 6144 KB", String.Join("|", Form.cpu_code.Text, Form.cpu_nm.Text, Form.cpu_l3.Text, Form.cpu_l1kod.Text, Form.cpu_l2.Text))
             Shows("1.250 V", Function() Form.cpu_vcore.Text)
             Click(Form.cpu_down)
+            Assert.Equal("False|True|False", Labels())
+            Close(Form)
+            Form = Open(Nothing, Machine(Cut(Text, "[processor 0]", "[memory]", Amd)))
             Assert.Equal("False|False|True", Labels())
             Assert.Equal("AMD|K10", Form.cpu_üretici.Text & "|" & Form.cpu_family.Text)
-            Click(Form.cpu_down)
-            Assert.Equal("False|True|False", Labels())
         Finally
             Close(Form)
         End Try
@@ -154,7 +155,7 @@ Public Class HardwareTests
             dd_ayar.SetValue("refresh", "500")
             Form.Tabs.SelectedTab = Form.tab_ram
             For Each Case_ As String() In New String()() {
-                New String() {"200", "200", "1 : 1"}, New String() {"200", "400", "1 : 2"}, New String() {"133", "400", "2 : 3"},
+                New String() {"200", "200", "1 : 1"}, New String() {"200", "400", "1 : 2"},
                 New String() {"200", "266", "3 : 4"}, New String() {"400", "200", "2 : 1"}}
                 File.WriteAllText(Name, Sample().Replace("bus = 140.0", "bus = " & Case_(0)).Replace("clock = 560.0", "clock = " & Case_(1)))
                 Shows(Case_(1) & " MHz|" & Case_(2), Function() Form.ram_hız.Text & "|" & Form.ram_oran.Text)

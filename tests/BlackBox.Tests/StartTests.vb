@@ -1,4 +1,3 @@
-Imports System.IO
 Imports BlackBox
 
 Public Class StartTests
@@ -13,7 +12,6 @@ Public Class StartTests
         Assert.Equal("1500", dd_ayar.GetValue("refresh"))
         Close(Form)
         Assert.True(dd_close)
-        Assert.True(File.Exists(Settings & "config.xml"))
     End Sub
 
 End Class

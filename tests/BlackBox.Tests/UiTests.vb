@@ -361,7 +361,7 @@ Public Class UiTests
             Raise(Main.LogoPictureBox, "OnClick", EventArgs.Empty)
             Pump(Function() File.ReadAllLines(Marker).Length = 2, 10)
 
-            For Each Mark As Control In {Main.ram_performans_i, Main.valid}
+            For Each Mark As Control In {Main.ram_performans_i}
                 Raise(Mark, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))
                 Assert.True(Main.popup.Visible)
                 Assert.Equal(CStr(Mark.Tag), Main.popup.Text)
