@@ -1841,7 +1841,7 @@ Public Class CPUIDSDK
 
         Try
 
-            Dim pointer As IntPtr = CPUIDSDK.QueryInterface(1764267874)
+            Dim pointer As IntPtr = CPUIDSDK.QueryInterface(1764267875)
 
             If pointer <> IntPtr.Zero Then
 
@@ -2227,9 +2227,7 @@ Public Class CPUIDSDK
 
                 Dim GetSPDModuleManufacturingDate As CPUIDSDK_fp_GetSPDModuleManufacturingDate = DirectCast(Marshal.GetDelegateForFunctionPointer(pointer, GetType(CPUIDSDK_fp_GetSPDModuleManufacturingDate)), CPUIDSDK_fp_GetSPDModuleManufacturingDate)
 
-                Dim SPDModuleManufacturingDatePointer As IntPtr = CType(GetSPDModuleManufacturingDate.Invoke(Me.MainPointer, ModuleIndex, Year, Week), IntPtr)
-
-                Return CInt(Marshal.PtrToStringAnsi(SPDModuleManufacturingDatePointer))
+                Return GetSPDModuleManufacturingDate.Invoke(Me.MainPointer, ModuleIndex, Year, Week)
 
             End If
 

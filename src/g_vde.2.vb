@@ -271,9 +271,11 @@ Partial Public Class gövde
       DataBind(win_yapı, GetWin32String("OSArchitecture"))
       ' When the architecture is known, it is prefixed to the service pack text as "architecture
       ' / service pack".
-      If win_yapı.Text <> "" Then
-        win_sp.Text = win_yapı.Text & " / " & win_sp.Text
-      End If
+      Invoke(New MethodInvoker(Sub()
+                                 If win_yapı.Text <> "" Then
+                                   win_sp.Text = win_yapı.Text & " / " & win_sp.Text
+                                 End If
+                               End Sub))
     Catch ex As Exception
       bw_yükleme_hata = ex.ToString
     End Try
@@ -287,8 +289,8 @@ Partial Public Class gövde
       Dim Groups As XmlNode = dd_network.CreateElement("device")
       dd_network.AppendChild(Groups)
 
+      Dim Bulunan As Socket = Nothing
       Try
-        Dim Bulunan As Socket
         Dim Gönderilen As String
         Dim Encode As Byte() 'Encode Data to Send
         Dim SendPoint As IPEndPoint
@@ -344,6 +346,8 @@ Partial Public Class gövde
         End If
       Catch ex As Exception
         Trace.WriteLine(ex.ToString)
+      Finally
+        If Bulunan IsNot Nothing Then Bulunan.Close()
       End Try
       Trace.WriteLine("Ağ işlemleri")
       Dim Ethernet As NetworkInterface
@@ -374,13 +378,15 @@ Partial Public Class gövde
       Next
       ' The tag holds the total entry count for paging. The index shown is 1-based, and stepping
       ' down is enabled only with more than one entry.
-      eth_index.Tag = Groups.ChildNodes.Count
-      If Groups.ChildNodes.Count > 0 Then
-        eth_index.Text = 1
-      End If
-      If Groups.ChildNodes.Count > 1 Then
-        eth_down.Enabled = True
-      End If
+      Invoke(New MethodInvoker(Sub()
+                                 eth_index.Tag = Groups.ChildNodes.Count
+                                 If Groups.ChildNodes.Count > 0 Then
+                                   eth_index.Text = 1
+                                 End If
+                                 If Groups.ChildNodes.Count > 1 Then
+                                   eth_down.Enabled = True
+                                 End If
+                               End Sub))
     Catch ex As Exception
       bw_yükleme_hata = ex.ToString
     End Try

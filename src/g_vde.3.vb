@@ -48,7 +48,7 @@ Partial Public Class gövde
             End If
 
             dd_infobar = dd_dataxml.DocumentElement.SelectSingleNode("infobar/messages").ChildNodes
-            bw_info.RunWorkerAsync()
+            If dd_infobar.Count > 0 Then bw_info.RunWorkerAsync()
 
             Invoke(New MethodInvoker(Sub() bar_loading.Visible = False))
         Catch ex As Exception
@@ -353,7 +353,7 @@ Partial Public Class gövde
             End Try
 
             If hwmdll IsNot Nothing Then
-                Dim hwmdll_data(CInt(hwmdll.Length)) As Byte
+                Dim hwmdll_data(CInt(hwmdll.Length) - 1) As Byte
                 hwmdll.Read(hwmdll_data, 0, hwmdll_data.Length)
                 Try 'Dll Write
                     File.WriteAllBytes(sdk_path, hwmdll_data)

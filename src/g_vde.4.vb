@@ -163,7 +163,8 @@ Partial Public Class gövde
                 Trace.WriteLine("XMPProfiles " & CStr(j))
                 modul.dd_sdk.SPDModuleXMPProfileInfo(mod_sayac, j, timingcl, timingras, timingtr, voltaj, 0, 0)
                 ' Each pass overwrites freq and expo, so the XMP row shows the last CL entry of
-                ' the profile.
+                ' the profile; a profile without CL entries adds no row.
+                freq = 0
                 For clN As Integer = 0 To modul.dd_sdk.SPDModuleXMPProfileCLCount(mod_sayac, j) - 1
                     modul.dd_sdk.SPDModuleXMPProfileCLInfos(mod_sayac, j, clN, freq, expo)
                 Next

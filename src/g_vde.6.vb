@@ -258,7 +258,9 @@ Partial Public Class gövde
             ' Tüm işler öldükten sonra hataları ver
             If bw_performans_hata IsNot Nothing Then
                 Trace.WriteLine(dd_dynamic.ToString)
-                ErrorDialog(Me, New Threading.ThreadExceptionEventArgs(New Exception(bw_performans_hata))) : Exit Sub
+                Dim dd_hata As New Exception(bw_performans_hata)
+                bw_performans_hata = Nothing
+                ErrorDialog(Me, New Threading.ThreadExceptionEventArgs(dd_hata)) : Exit Sub
             End If
             If dd_ayar.GetValue("refresh") > -1 Then
                 bw_performans.RunWorkerAsync()

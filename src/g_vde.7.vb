@@ -254,10 +254,11 @@ Partial Public Class gövde
     ''' shows the full dark-to-light blend whatever its length.
     ''' </summary>
     Private Sub winsat_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles winsat_pc_c.Paint, winsat_cpu_c.Paint, winsat_ram_c.Paint, winsat_vga_c.Paint, winsat_3d_c.Paint, winsat_hdd_c.Paint, winsat_video_c.Paint
-        Dim linear As New Drawing2D.LinearGradientBrush( _
+        Using linear As New Drawing2D.LinearGradientBrush( _
         New RectangleF(0, 0, sender.Width, sender.Height), _
         Color.FromArgb(0, 47, 85), Color.FromArgb(0, 149, 215), Drawing2D.LinearGradientMode.Horizontal)
-        e.Graphics.FillRectangle(linear, New RectangleF(0, 0, sender.Width, sender.Height))
+            e.Graphics.FillRectangle(linear, New RectangleF(0, 0, sender.Width, sender.Height))
+        End Using
     End Sub
 
     ''' <summary>
@@ -305,11 +306,13 @@ Partial Public Class gövde
     End Sub
 
     Private Sub bw_winsat_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bw_winsat.RunWorkerCompleted
-        ' The worker cannot throw across threads, so its failure text is rethrown here on the UI
-        ' thread. This happens before the resets below, so on that path the animation and button
-        ' text are left as they were.
+        ' The worker cannot throw across threads, so its failure text is shown here on the UI
+        ' thread and cleared for the next run. This happens before the resets below, so on that
+        ' path the animation and button text are left as they were.
         If bw_winsat_hata IsNot Nothing Then
-            ErrorDialog(Me, New Threading.ThreadExceptionEventArgs(New Exception(bw_winsat_hata))) : Exit Sub
+            Dim dd_hata As New Exception(bw_winsat_hata)
+            bw_winsat_hata = Nothing
+            ErrorDialog(Me, New Threading.ThreadExceptionEventArgs(dd_hata)) : Exit Sub
         End If
         animasyon.Enabled = False
         winsat_run_l.Visible = False
@@ -371,11 +374,11 @@ Partial Public Class gövde
 
             ' The page and manifest are both written as ISO-8859-9, whatever encode value
             ' gadget_realtime stores for the interface language.
-            fs_writer = New StreamWriter(File.Open(gadget_path & "BlackBox.htm", FileMode.OpenOrCreate), System.Text.Encoding.GetEncoding("ISO-8859-9"))
+            fs_writer = New StreamWriter(File.Open(gadget_path & "BlackBox.htm", FileMode.Create), System.Text.Encoding.GetEncoding("ISO-8859-9"))
             fs_writer.Write(My.Resources.gadget_html)
             fs_writer.Close()
 
-            fs_writer = New StreamWriter(File.Open(gadget_path & "gadget.xml", FileMode.OpenOrCreate), System.Text.Encoding.GetEncoding("ISO-8859-9"))
+            fs_writer = New StreamWriter(File.Open(gadget_path & "gadget.xml", FileMode.Create), System.Text.Encoding.GetEncoding("ISO-8859-9"))
             fs_writer.Write(My.Resources.gadget_xml)
             fs_writer.Close()
         End If

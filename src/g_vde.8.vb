@@ -94,6 +94,7 @@ Partial Public Class gövde
             TextCollect(ram_üretim_l.Text, ram_üretim.Text)
             TextCollect(ram_parti_l.Text, ram_parti.Text)
             TextCollect(ram_seri_l.Text, ram_seri.Text)
+            count = 0
             For Each item_list In ram_spd.Items
                 count = count + 1
                 TextCollect("SPD # " & count, item_list.Text & " - " & item_list.SubItems(1).Text & " - " & item_list.SubItems(2).Text & " - " & item_list.SubItems(3).Text & " - " & item_list.SubItems(4).Text & " - " & item_list.SubItems(5).Text & " - " & item_list.SubItems(6).Text)
@@ -276,8 +277,8 @@ Partial Public Class gövde
         dd_dataxml.AppendChild(dd_dataxml.CreateXmlDeclaration("1.0", "utf-8", Nothing))
         Dim xml_soft As XmlNode = dd_dataxml.AppendChild(dd_dataxml.CreateElement("data")).AppendChild(dd_dataxml.CreateElement(dd_soft))
         Dim xml_client As XmlNode = xml_soft.AppendChild(dd_dataxml.CreateElement("client"))
-        func_xmlitem(xml_client, "id", dd_ayar.GetValue("id"))
-        func_xmlitem(xml_client, "hwmid", dd_ayar.GetValue("hwmid"))
+        func_xmlitem(xml_client, "id", dd_ayar.GetValue(If(dd_soft = "blackbox", "", dd_soft & "-") & "id"))
+        func_xmlitem(xml_client, "hwmid", dd_ayar.GetValue(If(dd_soft = "blackbox", "", dd_soft & "-") & "hwmid"))
 
         Dim xml_data As XmlNode = xml_soft.AppendChild(dd_dataxml.CreateElement("hardware"))
         Dim xml_group As XmlNode = xml_data
@@ -398,7 +399,7 @@ Partial Public Class gövde
 
                 Dim login As New System.Text.StringBuilder
                 login.Append("data[format]=xml")
-                login.Append("&" & "data[username]=" & up_nick.Text)
+                login.Append("&" & "data[username]=" & HttpUtility.UrlEncode(up_nick.Text))
                 login.Append("&" & "data[password]=" & up_pass.Tag)
 
 
@@ -524,7 +525,7 @@ Partial Public Class gövde
                     dd_element.SetAttribute("type", "str")
 
                 End If
-                dd_element.SetAttribute("value", dd_ayar.GetValue("id"))
+                dd_element.SetAttribute("value", dd_ayar.GetValue(If(dd_soft = "blackbox", "", dd_soft & "-") & "id"))
 
                 dd_element = dd_clientnode.SelectSingleNode("item[@key='hwmid']")
                 If dd_element Is Nothing Then
@@ -534,7 +535,7 @@ Partial Public Class gövde
                     dd_element.SetAttribute("type", "str")
 
                 End If
-                dd_element.SetAttribute("value", dd_ayar.GetValue("hwmid"))
+                dd_element.SetAttribute("value", dd_ayar.GetValue(If(dd_soft = "blackbox", "", dd_soft & "-") & "hwmid"))
 
             Else
 

@@ -335,6 +335,8 @@ Partial Public Class gövde
         If bw_web.IsBusy Then e.Cancel = True
         If bw_winsat.IsBusy Then e.Cancel = True
         If bw_yükleme.IsBusy Then e.Cancel = True
+        ' A cancelled close keeps the counters, the library and the trace log for the running workers.
+        If e.Cancel Then Exit Sub
 
         For i As Integer = 0 To dd_counter.Length - 1
             If dd_counter(i) Is Nothing = False Then dd_counter(i).Close()

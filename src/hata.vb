@@ -21,6 +21,7 @@ Public Class hata
 
         rapor.Enabled = False
         rapor.Text = "Sending..."
+        rapor.Refresh()
 
         Dim data As New System.Text.StringBuilder
         data.Append("data[app]=" & My.Application.Info.Version.ToString)

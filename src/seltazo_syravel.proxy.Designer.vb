@@ -38,7 +38,7 @@ Partial Class proxy
         'ServerPortInput
         '
         Me.ServerPortInput.Location = New System.Drawing.Point(101, 41)
-        Me.ServerPortInput.Maximum = New Decimal(New Integer() {10000, 0, 0, 0})
+        Me.ServerPortInput.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.ServerPortInput.Name = "ServerPortInput"
         Me.ServerPortInput.Size = New System.Drawing.Size(52, 23)
         Me.ServerPortInput.TabIndex = 19

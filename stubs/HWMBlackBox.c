@@ -288,7 +288,7 @@ static const struct { int code; void *fn; } fns[] = {
   {54088579, dtrcd}, {1107822179, dtrp}, {671257091, dtras}, {-2046685038, dtrc},
   {558311540, ddate}, {1935831299, dwidth}, {1630036996, nspd},
   {420517153, spd}, {1900359794, nepp}, {1232291687, epp}, {663168579, nxmp}, {427237465, xmp},
-  {1081551113, nxmpcl}, {1081551114, xmpcl}, /* CPUIDSDK.vb asks for both with 1081551113 */
+  {1081551113, nxmpcl}, {1081551114, xmpcl},
   {556045461, gpus}, {-1836035577, gname}, {912266373, gcode},
   {942691698, glevel}, {1954546742, glevelname}, {1477837652, gclock},
   {-1736206840, gstock}, {352724994, gproc}, {-1990651596, gtemp}, {1193894025, gfan},

@@ -22,7 +22,7 @@ Public Module Harness
     ''' </summary>
     Public Sub StartServer()
         If Server IsNot Nothing Then Exit Sub
-        ' A free port that the proxy dialog takes (up to 10000).
+        ' A free port for the web stand-in.
         For Port = 9000 + Process.GetCurrentProcess().Id Mod 900 To 9999
             Try
                 Dim Probe As New TcpListener(IPAddress.Loopback, Port)

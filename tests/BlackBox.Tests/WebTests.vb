@@ -291,7 +291,22 @@ Public Class WebTests
             Assert.Contains("<group name=""" & Form.tab_cpu.Text & " # 1"">", Stored)
             ' The file dialog offers the kind of file the program saves.
             Assert.Contains("*" & Path.GetExtension(Saved), Form.open_file.Filter)
+            ' Another edition keeps the member's ids under its own prefix, and the upload sends those.
+            dd_soft = "cizgirma"
+            File.Delete(Saved)
+            Using FileAnswer(Form.save_file, Saved)
+                Form.menü_dosya.PerformClick()
+            End Using
+            Form.UploadHardwareRadioButton.Checked = True
+            Form.up_nick.Text = "demo"
+            Form.up_pass.Text = "demo"
+            Using Boxes()
+                Assert.Equal(CStr(dd_lang("upload_success")), Upload(Form))
+            End Using
+            Stored = File.ReadAllText(Path.Combine(ServerFolder, "upload-" & dd_ayar.GetValue("id") & ".xml"))
+            Assert.Contains("<cizgirma><client><item key=""id"" type=""str"" value=""1001"" /><item key=""hwmid"" type=""str"" value=""1"" />", Stored)
         Finally
+            dd_soft = "blackbox"
             File.Delete(Saved)
             Close(Form)
         End Try
