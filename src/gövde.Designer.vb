@@ -1,5 +1,13 @@
-Partial Class gövde
+''' <summary>
+''' Uygulamanın Ana Formu
+''' </summary>
+''' <remarks></remarks>
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class gövde
     Inherits System.Windows.Forms.Form
+
+    'Windows Form Designer tarafından gerekli.
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1645,5 +1653,606 @@ Partial Class gövde
         InitializeComponentPart5()
         InitializeComponentPart6()
     End Sub
+
+
+    ''' <summary>
+    ''' Friend makes these fields visible anywhere in the assembly. WithEvents lets a Handles clause
+    ''' name them. Assigning a new control to the field moves those handlers from the old control to
+    ''' the new one, and assigning Nothing detaches them. Renaming a field breaks every Handles
+    ''' clause that names it.
+    ''' </summary>
+    Friend WithEvents Tabs As System.Windows.Forms.TabControl
+    Friend WithEvents tab_cpu As System.Windows.Forms.TabPage
+    Friend WithEvents tab_ram As System.Windows.Forms.TabPage
+    ''' <summary>
+    ''' Tab pages refer to images in this list by ImageIndex or ImageKey. Removing or reordering
+    ''' images silently shifts index-based references onto other pictures, while key-based
+    ''' references follow the image.
+    ''' </summary>
+    Friend WithEvents image_tabs As System.Windows.Forms.ImageList
+    Friend WithEvents tab_system As System.Windows.Forms.TabPage
+    Friend WithEvents tab_winsat As System.Windows.Forms.TabPage
+    Friend WithEvents tab_son As System.Windows.Forms.TabPage
+    ''' <summary>
+    ''' A Panel shown on top of other controls also takes their mouse input for as long as it stays
+    ''' visible and in front.
+    ''' </summary>
+    Friend WithEvents loading As System.Windows.Forms.Panel
+    ''' <summary>
+    ''' DoWork on a BackgroundWorker runs on a thread-pool thread, so it must not touch any control
+    ''' on this form. ProgressChanged and RunWorkerCompleted come back on the thread that started
+    ''' the worker, which is the UI thread when it is started from a form event. RunWorkerAsync
+    ''' throws InvalidOperationException while IsBusy is True, so a second start before the first
+    ''' run ends fails rather than queueing.
+    ''' </summary>
+    Friend WithEvents bw_yükleme As System.ComponentModel.BackgroundWorker
+    ''' <summary>
+    ''' An ImageList scales every image it holds to its single ImageSize. Images of other sizes in
+    ''' image_mini, image_midi, image_bos or image_tabs are resized when added, not kept at their
+    ''' own size.
+    ''' </summary>
+    Friend WithEvents image_mini As System.Windows.Forms.ImageList
+    Friend WithEvents cpu_kullanım_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_19 As System.Windows.Forms.Label
+    Friend WithEvents cpu_oc_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_hız_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_çarpan_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_l3_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_l2_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_saat_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_max_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_l1veri_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_l1kod_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_fan_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_vcore_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_komut_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_sürüm_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_nm_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_yapı_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_code_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_model_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_18 As System.Windows.Forms.Label
+    Friend WithEvents cpu_17 As System.Windows.Forms.Label
+    Friend WithEvents cpu_20 As System.Windows.Forms.Label
+    Friend WithEvents cpu_21 As System.Windows.Forms.Label
+    Friend WithEvents cpu_16 As System.Windows.Forms.Label
+    Friend WithEvents cpu_22 As System.Windows.Forms.Label
+    Friend WithEvents cpu_24 As System.Windows.Forms.Label
+    Friend WithEvents cpu_23 As System.Windows.Forms.Label
+    Friend WithEvents cpu_çekirdek_c As System.Windows.Forms.ColumnHeader
+    Friend WithEvents cpu_hız_c As System.Windows.Forms.ColumnHeader
+    Friend WithEvents cpu_kullanım_c As System.Windows.Forms.ColumnHeader
+    Friend WithEvents cpu_ısı_c As System.Windows.Forms.ColumnHeader
+    Friend WithEvents cpu_thread_c As System.Windows.Forms.ColumnHeader
+    ''' <summary>
+    ''' The SubItems in ram_spd rows follow the order of ram_hız_c through ram_voltaj_c in the
+    ''' Columns collection, position for position.
+    ''' </summary>
+    Friend WithEvents ram_spd As System.Windows.Forms.ListView
+    Friend WithEvents ram_hız_c As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ram_cl_c As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ram_rcd_c As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ram_rp_c As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ram_ras_c As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ram_rc_c As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ram_voltaj_c As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ram_cl_l As System.Windows.Forms.Label
+    Friend WithEvents ram_cr_l As System.Windows.Forms.Label
+    Friend WithEvents ram_rcd_l As System.Windows.Forms.Label
+    Friend WithEvents ram_15 As System.Windows.Forms.Label
+    Friend WithEvents ram_10 As System.Windows.Forms.Label
+    Friend WithEvents ram_12 As System.Windows.Forms.Label
+    Friend WithEvents ram_ras_l As System.Windows.Forms.Label
+    Friend WithEvents ram_14 As System.Windows.Forms.Label
+    Friend WithEvents ram_rc_l As System.Windows.Forms.Label
+    Friend WithEvents ram_13 As System.Windows.Forms.Label
+    Friend WithEvents ram_11 As System.Windows.Forms.Label
+    Friend WithEvents ram_rp_l As System.Windows.Forms.Label
+    Friend WithEvents ram_g As System.Windows.Forms.GroupBox
+    Friend WithEvents ram_kullanım_l As System.Windows.Forms.Label
+    Friend WithEvents ram_09 As System.Windows.Forms.Label
+    Friend WithEvents ram_oc_l As System.Windows.Forms.Label
+    Friend WithEvents ram_08 As System.Windows.Forms.Label
+    Friend WithEvents ram_oran_l As System.Windows.Forms.Label
+    Friend WithEvents ram_07 As System.Windows.Forms.Label
+    Friend WithEvents ram_slot_l As System.Windows.Forms.Label
+    Friend WithEvents ram_02 As System.Windows.Forms.Label
+    Friend WithEvents ram_boyut_l As System.Windows.Forms.Label
+    Friend WithEvents ram_hız_l As System.Windows.Forms.Label
+    Friend WithEvents ram_tür_l As System.Windows.Forms.Label
+    Friend WithEvents ram_kanal_l As System.Windows.Forms.Label
+    Friend WithEvents ram_01 As System.Windows.Forms.Label
+    Friend WithEvents ram_06 As System.Windows.Forms.Label
+    Friend WithEvents ram_04 As System.Windows.Forms.Label
+    Friend WithEvents ram_05 As System.Windows.Forms.Label
+    Friend WithEvents ram_03 As System.Windows.Forms.Label
+    Friend WithEvents ram_spd_g As System.Windows.Forms.GroupBox
+    Friend WithEvents ram_seri_l As System.Windows.Forms.Label
+    Friend WithEvents ram_max_l As System.Windows.Forms.Label
+    Friend WithEvents ram_parti_l As System.Windows.Forms.Label
+    Friend WithEvents ram_spdtür_l As System.Windows.Forms.Label
+    Friend WithEvents ram_kapasite_l As System.Windows.Forms.Label
+    Friend WithEvents ram_bant_l As System.Windows.Forms.Label
+    Friend WithEvents ram_üretici_l As System.Windows.Forms.Label
+    Friend WithEvents ram_yuva_l As System.Windows.Forms.Label
+    Friend WithEvents ram_üretim_l As System.Windows.Forms.Label
+    Friend WithEvents ram_26 As System.Windows.Forms.Label
+    Friend WithEvents ram_25 As System.Windows.Forms.Label
+    Friend WithEvents ram_20 As System.Windows.Forms.Label
+    Friend WithEvents ram_23 As System.Windows.Forms.Label
+    Friend WithEvents ram_22 As System.Windows.Forms.Label
+    Friend WithEvents ram_24 As System.Windows.Forms.Label
+    Friend WithEvents ram_18 As System.Windows.Forms.Label
+    Friend WithEvents ram_17 As System.Windows.Forms.Label
+    Friend WithEvents ram_19 As System.Windows.Forms.Label
+    Friend WithEvents HddGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents HddLabel07 As System.Windows.Forms.Label
+    Friend WithEvents CpuLabel08 As System.Windows.Forms.Label
+    Friend WithEvents cpu_rev_l As System.Windows.Forms.Label
+    Friend WithEvents menü_xml As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_it As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MellatixLabel As System.Windows.Forms.Label
+    Friend WithEvents menü_kapat As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ram_voltaj As System.Windows.Forms.TextBox
+    Friend WithEvents ram_voltaj_l As System.Windows.Forms.Label
+    Friend WithEvents Ram27Label As System.Windows.Forms.Label
+    Friend WithEvents cpu_ısı_l As System.Windows.Forms.Label
+    Friend WithEvents CpuLabel25 As System.Windows.Forms.Label
+    Friend WithEvents ram_dw As System.Windows.Forms.TextBox
+    Friend WithEvents Ram21Label As System.Windows.Forms.Label
+    Friend WithEvents ram_dw_l As System.Windows.Forms.Label
+    Friend WithEvents tab_vga As System.Windows.Forms.TabPage
+    Friend WithEvents vga_logo As System.Windows.Forms.PictureBox
+    Friend WithEvents vga_index As System.Windows.Forms.Label
+    Friend WithEvents Vga01Label As System.Windows.Forms.Label
+    Friend WithEvents vga_down As System.Windows.Forms.PictureBox
+    Friend WithEvents VgaUpButton As System.Windows.Forms.PictureBox
+    Friend WithEvents mbo_logo As System.Windows.Forms.PictureBox
+    Friend WithEvents MotherboardVoltage12V As System.Windows.Forms.TextBox
+    Friend WithEvents MotherboardVoltage12VLabel As System.Windows.Forms.Label
+    Friend WithEvents MotherboardLabel07 As System.Windows.Forms.Label
+    Friend WithEvents MotherboardFan As System.Windows.Forms.TextBox
+    Friend WithEvents MotherboardFanLabel As System.Windows.Forms.Label
+    Friend WithEvents MotherboardLabel12 As System.Windows.Forms.Label
+    Friend WithEvents mbo_ısı As System.Windows.Forms.TextBox
+    Friend WithEvents mbo_ısı_l As System.Windows.Forms.Label
+    Friend WithEvents MotherboardLabel11 As System.Windows.Forms.Label
+    Friend WithEvents MotherboardStandby5V As System.Windows.Forms.TextBox
+    Friend WithEvents MotherboardStandby5VLabel As System.Windows.Forms.Label
+    Friend WithEvents MotherboardLabel10 As System.Windows.Forms.Label
+    Friend WithEvents MotherboardVoltage5V As System.Windows.Forms.TextBox
+    Friend WithEvents MotherboardVoltage5VLabel As System.Windows.Forms.Label
+    Friend WithEvents MotherboardLabel09 As System.Windows.Forms.Label
+    Friend WithEvents MotherboardVoltage3V As System.Windows.Forms.TextBox
+    Friend WithEvents MotherboardVoltage3VLabel As System.Windows.Forms.Label
+    Friend WithEvents MotherboardLabel08 As System.Windows.Forms.Label
+    Friend WithEvents win_sp As System.Windows.Forms.TextBox
+    Friend WithEvents win_sürüm As System.Windows.Forms.TextBox
+    Friend WithEvents win_ad As System.Windows.Forms.TextBox
+    Friend WithEvents hdd_ısı As System.Windows.Forms.TextBox
+    Friend WithEvents hdd_ısı_l As System.Windows.Forms.Label
+    Friend WithEvents HddLabel08 As System.Windows.Forms.Label
+    ''' <summary>
+    ''' A Label shows only the text it is given. A value longer than its AutoSize or fixed width
+    ''' allows is cut off, not wrapped, unless the Label's size permits wrapping.
+    ''' </summary>
+    Friend WithEvents sdksürüm As System.Windows.Forms.Label
+    Friend WithEvents sürüm As System.Windows.Forms.Label
+    Friend WithEvents ram_gl As System.Windows.Forms.GroupBox
+    Friend WithEvents winsat_hdd_c As System.Windows.Forms.PictureBox
+    Friend WithEvents winsat_3d_c As System.Windows.Forms.PictureBox
+    Friend WithEvents winsat_video_c As System.Windows.Forms.PictureBox
+    Friend WithEvents winsat_vga_c As System.Windows.Forms.PictureBox
+    Friend WithEvents winsat_ram_c As System.Windows.Forms.PictureBox
+    Friend WithEvents winsat_cpu_c As System.Windows.Forms.PictureBox
+    Friend WithEvents ram_performans As System.Windows.Forms.TextBox
+    Friend WithEvents ram_performans_l As System.Windows.Forms.Label
+    Friend WithEvents ram_slot_s As System.Windows.Forms.Label
+    Friend WithEvents ram_performans_i As System.Windows.Forms.PictureBox
+    ''' <summary>
+    ''' A Label is drawn at its own bounds over its siblings only when it is in front of them in its
+    ''' parent's z-order.
+    ''' </summary>
+    Friend WithEvents popup As System.Windows.Forms.Label
+    ''' <summary>
+    ''' up_register and up_forget raise only LinkClicked. Any navigation happens in the handler.
+    ''' </summary>
+    Friend WithEvents up_register As System.Windows.Forms.LinkLabel
+    Friend WithEvents up_forget As System.Windows.Forms.LinkLabel
+    Friend WithEvents valid As System.Windows.Forms.PictureBox
+    Friend WithEvents menü_proxy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents winsat_pc_r As System.Windows.Forms.PictureBox
+    Friend WithEvents winsat_pc_l As System.Windows.Forms.Label
+    Friend WithEvents winsat_pc As System.Windows.Forms.Label
+    Friend WithEvents winsat_pc_c As System.Windows.Forms.PictureBox
+    Friend WithEvents hdd_üretici As System.Windows.Forms.TextBox
+    Friend WithEvents HddLabel02 As System.Windows.Forms.Label
+    Friend WithEvents hdd_üretici_l As System.Windows.Forms.Label
+    Friend WithEvents hdd_yapı As System.Windows.Forms.TextBox
+    Friend WithEvents hdd_performans As System.Windows.Forms.TextBox
+    Friend WithEvents hdd_yapı_l As System.Windows.Forms.Label
+    Friend WithEvents HddLabel10 As System.Windows.Forms.Label
+    Friend WithEvents HddLabel09 As System.Windows.Forms.Label
+    Friend WithEvents hdd_performans_l As System.Windows.Forms.Label
+    Friend WithEvents OddGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents OddLabel01 As System.Windows.Forms.Label
+
+    Friend WithEvents HddValue6Label As System.Windows.Forms.Label
+    Friend WithEvents HddValue5Label As System.Windows.Forms.Label
+    Friend WithEvents hdd_boyut_l As System.Windows.Forms.Label
+    Friend WithEvents HddFirmwareLabel As System.Windows.Forms.Label
+    Friend WithEvents hdd_tür_l As System.Windows.Forms.Label
+    Friend WithEvents mbo_slot_l As System.Windows.Forms.Label
+    Friend WithEvents mbo_güney_l As System.Windows.Forms.Label
+    Friend WithEvents mbo_kuzey_l As System.Windows.Forms.Label
+    Friend WithEvents mbo_üretici_l As System.Windows.Forms.Label
+    Friend WithEvents MotherboardValue6Label As System.Windows.Forms.Label
+    Friend WithEvents MotherboardValue5Label As System.Windows.Forms.Label
+    Friend WithEvents MotherboardValue4Label As System.Windows.Forms.Label
+    Friend WithEvents MotherboardValue2Label As System.Windows.Forms.Label
+    Friend WithEvents winsat_test As System.Windows.Forms.ListView
+    Friend WithEvents winsat_hw_c As System.Windows.Forms.ColumnHeader
+    Friend WithEvents winsat_test_c As System.Windows.Forms.ColumnHeader
+    Friend WithEvents winsat_veri_c As System.Windows.Forms.ColumnHeader
+    Friend WithEvents winsat_g As System.Windows.Forms.GroupBox
+    Friend WithEvents winsat_hdd_l As System.Windows.Forms.Label
+    Friend WithEvents winsat_video_l As System.Windows.Forms.Label
+    Friend WithEvents winsat_3d_l As System.Windows.Forms.Label
+    Friend WithEvents winsat_vga_l As System.Windows.Forms.Label
+    Friend WithEvents winsat_ram_l As System.Windows.Forms.Label
+    Friend WithEvents winsat_cpu_l As System.Windows.Forms.Label
+    Friend WithEvents winsat_video As System.Windows.Forms.Label
+    Friend WithEvents winsat_hdd As System.Windows.Forms.Label
+    Friend WithEvents winsat_vga As System.Windows.Forms.Label
+    Friend WithEvents winsat_3d As System.Windows.Forms.Label
+    Friend WithEvents winsat_cpu As System.Windows.Forms.Label
+    Friend WithEvents winsat_ram As System.Windows.Forms.Label
+    Friend WithEvents winsat_spot As System.Windows.Forms.Label
+    Friend WithEvents winsat_ad As System.Windows.Forms.Label
+    Friend WithEvents winsat_run As System.Windows.Forms.Button
+    Friend WithEvents UploadGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents up_fake As System.Windows.Forms.TextBox
+    Friend WithEvents up_pass_l As System.Windows.Forms.Label
+    Friend WithEvents up_pass As System.Windows.Forms.TextBox
+    Friend WithEvents up_nick_l As System.Windows.Forms.Label
+    Friend WithEvents up_nick As System.Windows.Forms.TextBox
+    Friend WithEvents UploadHardwareRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents up_anonim As System.Windows.Forms.RadioButton
+    Friend WithEvents up_run As System.Windows.Forms.Button
+    Friend WithEvents up_run_l As System.Windows.Forms.Label
+    Friend WithEvents bw_upload As System.ComponentModel.BackgroundWorker
+    Friend WithEvents hakkında As System.Windows.Forms.TextBox
+    Friend WithEvents MellatixLinkLabel As System.Windows.Forms.LinkLabel
+    Friend WithEvents up_panel As System.Windows.Forms.Panel
+    Friend WithEvents up_dosya As System.Windows.Forms.RadioButton
+    Friend WithEvents up_güncel As System.Windows.Forms.RadioButton
+    Friend WithEvents up_adres As System.Windows.Forms.TextBox
+    Friend WithEvents bw_winsat As System.ComponentModel.BackgroundWorker
+    Friend WithEvents save_file As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents bw_performans As System.ComponentModel.BackgroundWorker
+    Friend WithEvents context As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents menü_arayüz As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_separator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents menü_shot As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bw_web As System.ComponentModel.BackgroundWorker
+    Friend WithEvents notify As System.Windows.Forms.NotifyIcon
+    Friend WithEvents open_file As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents up_seç As System.Windows.Forms.LinkLabel
+    Friend WithEvents menü As System.Windows.Forms.PictureBox
+    Friend WithEvents menü_dosya As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_metin As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents winsat_logo As System.Windows.Forms.PictureBox
+    Friend WithEvents menü_tr As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_en As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_de As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_fr As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_cn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LogoPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents animasyon As System.Windows.Forms.Timer
+    Friend WithEvents winsat_run_l As System.Windows.Forms.Label
+    Friend WithEvents winsat_cpu_r As System.Windows.Forms.PictureBox
+    Friend WithEvents winsat_vga_r As System.Windows.Forms.PictureBox
+    Friend WithEvents winsat_ram_r As System.Windows.Forms.PictureBox
+    Friend WithEvents winsat_hdd_r As System.Windows.Forms.PictureBox
+    Friend WithEvents winsat_video_r As System.Windows.Forms.PictureBox
+    Friend WithEvents winsat_3d_r As System.Windows.Forms.PictureBox
+    Friend WithEvents menü_ocp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cpu_thread_l As System.Windows.Forms.Label
+    Friend WithEvents cpu_çekirdek_l As System.Windows.Forms.Label
+    Friend WithEvents CpuValue7Label As System.Windows.Forms.Label
+    Friend WithEvents CpuValue6Label As System.Windows.Forms.Label
+    Friend WithEvents CpuValue4Label As System.Windows.Forms.Label
+
+    Friend WithEvents CpuLabel03 As System.Windows.Forms.Label
+    Friend WithEvents CpuLabel05 As System.Windows.Forms.Label
+    Friend WithEvents CpuLabel11 As System.Windows.Forms.Label
+    Friend WithEvents CpuLabel10 As System.Windows.Forms.Label
+    Friend WithEvents CpuLabel15 As System.Windows.Forms.Label
+    Friend WithEvents CpuLabel14 As System.Windows.Forms.Label
+    Friend WithEvents CpuLabel13 As System.Windows.Forms.Label
+    Friend WithEvents CpuLabel12 As System.Windows.Forms.Label
+    Friend WithEvents CpuLabel09 As System.Windows.Forms.Label
+    Friend WithEvents EthernetGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents EthernetLabel05 As System.Windows.Forms.Label
+    Friend WithEvents EthernetLabel03 As System.Windows.Forms.Label
+    Friend WithEvents eth_mac_l As System.Windows.Forms.Label
+    Friend WithEvents eth_tür_l As System.Windows.Forms.Label
+    Friend WithEvents EthernetLabel04 As System.Windows.Forms.Label
+    Friend WithEvents eth_hız_l As System.Windows.Forms.Label
+    Friend WithEvents EthernetLabel02 As System.Windows.Forms.Label
+    Friend WithEvents eth_model_l As System.Windows.Forms.Label
+    Friend WithEvents HddLabel04 As System.Windows.Forms.Label
+    Friend WithEvents hdd_model_l As System.Windows.Forms.Label
+    Friend WithEvents mbo_bios_l As System.Windows.Forms.Label
+    Friend WithEvents MotherboardLabel13 As System.Windows.Forms.Label
+    Friend WithEvents MotherboardLabel01 As System.Windows.Forms.Label
+    Friend WithEvents mbo_model_l As System.Windows.Forms.Label
+    Friend WithEvents image_bos As System.Windows.Forms.ImageList
+    Friend WithEvents eth_model As System.Windows.Forms.TextBox
+    Friend WithEvents eth_ortak As System.Windows.Forms.TextBox
+    Friend WithEvents eth_mac As System.Windows.Forms.TextBox
+    Friend WithEvents eth_tür As System.Windows.Forms.TextBox
+    Friend WithEvents EthUpButton As System.Windows.Forms.PictureBox
+    Friend WithEvents eth_down As System.Windows.Forms.PictureBox
+    Friend WithEvents eth_index As System.Windows.Forms.Label
+    Friend WithEvents EthernetLabel01 As System.Windows.Forms.Label
+    Friend WithEvents HddLabel01 As System.Windows.Forms.Label
+    Friend WithEvents hdd_index As System.Windows.Forms.Label
+    Friend WithEvents hdd_down As System.Windows.Forms.PictureBox
+    Friend WithEvents HddUpButton As System.Windows.Forms.PictureBox
+    Friend WithEvents ram_index As System.Windows.Forms.Label
+    Friend WithEvents ram_down As System.Windows.Forms.PictureBox
+    Friend WithEvents ram_up As System.Windows.Forms.PictureBox
+    Friend WithEvents RamLabel16 As System.Windows.Forms.Label
+    Friend WithEvents cpu_index As System.Windows.Forms.Label
+    Friend WithEvents CpuLabel01 As System.Windows.Forms.Label
+    Friend WithEvents cpu_down As System.Windows.Forms.PictureBox
+    Friend WithEvents cpu_up As System.Windows.Forms.PictureBox
+    Friend WithEvents hdd_boyut As System.Windows.Forms.TextBox
+    Friend WithEvents HddFirmware As System.Windows.Forms.TextBox
+    Friend WithEvents hdd_tür As System.Windows.Forms.TextBox
+    Friend WithEvents hdd_model As System.Windows.Forms.TextBox
+    Friend WithEvents mbo_bios As System.Windows.Forms.TextBox
+    Friend WithEvents mbo_slot As System.Windows.Forms.TextBox
+    Friend WithEvents mbo_güney As System.Windows.Forms.TextBox
+    Friend WithEvents mbo_kuzey As System.Windows.Forms.TextBox
+    Friend WithEvents mbo_model As System.Windows.Forms.TextBox
+    Friend WithEvents mbo_üretici As System.Windows.Forms.TextBox
+    Friend WithEvents ram_üretim As System.Windows.Forms.TextBox
+    Friend WithEvents ram_üretici As System.Windows.Forms.TextBox
+    Friend WithEvents ram_yuva As System.Windows.Forms.TextBox
+    Friend WithEvents ram_seri As System.Windows.Forms.TextBox
+    Friend WithEvents ram_parti As System.Windows.Forms.TextBox
+    Friend WithEvents ram_max As System.Windows.Forms.TextBox
+    Friend WithEvents ram_bant As System.Windows.Forms.TextBox
+    Friend WithEvents ram_spdtür As System.Windows.Forms.TextBox
+    Friend WithEvents ram_kapasite As System.Windows.Forms.TextBox
+    Friend WithEvents ram_cr As System.Windows.Forms.TextBox
+    Friend WithEvents ram_rc As System.Windows.Forms.TextBox
+    Friend WithEvents ram_ras As System.Windows.Forms.TextBox
+    Friend WithEvents ram_rp As System.Windows.Forms.TextBox
+    Friend WithEvents ram_rcd As System.Windows.Forms.TextBox
+    Friend WithEvents ram_cl As System.Windows.Forms.TextBox
+    Friend WithEvents ram_slot As System.Windows.Forms.TextBox
+    Friend WithEvents ram_kullanım As System.Windows.Forms.TextBox
+    Friend WithEvents ram_oc As System.Windows.Forms.TextBox
+    Friend WithEvents ram_oran As System.Windows.Forms.TextBox
+    Friend WithEvents ram_hız As System.Windows.Forms.TextBox
+    Friend WithEvents ram_tür As System.Windows.Forms.TextBox
+    Friend WithEvents ram_kanal As System.Windows.Forms.TextBox
+    Friend WithEvents ram_boyut As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_l3 As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_l2 As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_l1veri As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_l1kod As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_thread As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_çekirdek As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_komut As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_sürüm As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_yapı As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_nm As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_code As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_model As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_fan As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_vcore As System.Windows.Forms.TextBox
+    Friend WithEvents CpuFsbBox As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_saat As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_çarpan As System.Windows.Forms.TextBox
+
+    Friend WithEvents odd_index As System.Windows.Forms.Label
+    Friend WithEvents odd_down As System.Windows.Forms.PictureBox
+    Friend WithEvents OddUpButton As System.Windows.Forms.PictureBox
+    Friend WithEvents odd_tür As System.Windows.Forms.TextBox
+    Friend WithEvents odd_model As System.Windows.Forms.TextBox
+    Friend WithEvents OpticalDriveCaptionThree As System.Windows.Forms.Label
+    Friend WithEvents OpticalDriveCaptionTwo As System.Windows.Forms.Label
+    Friend WithEvents odd_model_l As System.Windows.Forms.Label
+    Friend WithEvents odd_tür_l As System.Windows.Forms.Label
+    Friend WithEvents hdd_seri As System.Windows.Forms.TextBox
+    Friend WithEvents HardDiskCaption As System.Windows.Forms.Label
+    Friend WithEvents hdd_seri_l As System.Windows.Forms.Label
+    Friend WithEvents winsat_win7 As System.Windows.Forms.ListView
+    Friend WithEvents winsat_hw_c7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents winsat_test_c7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents winsat_veri_c7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents vga_gpu_g As System.Windows.Forms.GroupBox
+    Friend WithEvents vga_gpuhız As System.Windows.Forms.TextBox
+    Friend WithEvents VideoGpuSpeedCaption As System.Windows.Forms.Label
+    Friend WithEvents vga_gpuhız_l As System.Windows.Forms.Label
+    Friend WithEvents VideoGpuMax As System.Windows.Forms.TextBox
+    Friend WithEvents VideoGpuMaxCaption As System.Windows.Forms.Label
+    Friend WithEvents VideoGpuMaxLabel As System.Windows.Forms.Label
+    Friend WithEvents VideoGpuOverclock As System.Windows.Forms.TextBox
+    Friend WithEvents VideoGpuOverclockCaption As System.Windows.Forms.Label
+    Friend WithEvents VideoGpuOverclockLabel As System.Windows.Forms.Label
+    Friend WithEvents vga_ram_g As System.Windows.Forms.GroupBox
+    Friend WithEvents vga_ramhız As System.Windows.Forms.TextBox
+    Friend WithEvents VideoRamSpeedCaption As System.Windows.Forms.Label
+    Friend WithEvents vga_ramhız_l As System.Windows.Forms.Label
+    Friend WithEvents vga_rammax As System.Windows.Forms.TextBox
+    Friend WithEvents VideoRamMaxCaption As System.Windows.Forms.Label
+    Friend WithEvents vga_rammax_l As System.Windows.Forms.Label
+    Friend WithEvents vga_ramoc As System.Windows.Forms.TextBox
+    Friend WithEvents VideoRamOverclockCaption As System.Windows.Forms.Label
+    Friend WithEvents vga_ramoc_l As System.Windows.Forms.Label
+    Friend WithEvents vga_shader_g As System.Windows.Forms.GroupBox
+    Friend WithEvents vga_shaderhız As System.Windows.Forms.TextBox
+    Friend WithEvents VideoShaderSpeedCaption As System.Windows.Forms.Label
+    Friend WithEvents vga_shaderhız_l As System.Windows.Forms.Label
+    Friend WithEvents vga_shadermax As System.Windows.Forms.TextBox
+    Friend WithEvents VideoShaderMaxCaption As System.Windows.Forms.Label
+    Friend WithEvents vga_shadermax_l As System.Windows.Forms.Label
+    Friend WithEvents vga_shaderoc As System.Windows.Forms.TextBox
+    Friend WithEvents VideoShaderOverclockCaption As System.Windows.Forms.Label
+    Friend WithEvents vga_shaderoc_l As System.Windows.Forms.Label
+    Friend WithEvents vga_profil As System.Windows.Forms.TextBox
+    Friend WithEvents VideoProfileCaption As System.Windows.Forms.Label
+    Friend WithEvents vga_profil_l As System.Windows.Forms.Label
+    Friend WithEvents vga_arabirim As System.Windows.Forms.TextBox
+    Friend WithEvents VideoGpu As System.Windows.Forms.TextBox
+    Friend WithEvents vga_model As System.Windows.Forms.TextBox
+    Friend WithEvents vga_seri As System.Windows.Forms.TextBox
+    Friend WithEvents vga_üretici As System.Windows.Forms.TextBox
+    Friend WithEvents VideoFan As System.Windows.Forms.TextBox
+    Friend WithEvents vga_ısı As System.Windows.Forms.TextBox
+    Friend WithEvents vga_bus As System.Windows.Forms.TextBox
+    Friend WithEvents vga_ramsize As System.Windows.Forms.TextBox
+    Friend WithEvents vga_transistor As System.Windows.Forms.TextBox
+    Friend WithEvents VideoProcessNode As System.Windows.Forms.TextBox
+    Friend WithEvents vga_transistor_l As System.Windows.Forms.Label
+    Friend WithEvents VideoProcessNodeLabel As System.Windows.Forms.Label
+    Friend WithEvents VideoCaptionNine As System.Windows.Forms.Label
+    Friend WithEvents VideoCaptionEight As System.Windows.Forms.Label
+    Friend WithEvents VideoCaptionSix As System.Windows.Forms.Label
+    Friend WithEvents VideoCaptionFive As System.Windows.Forms.Label
+    Friend WithEvents VideoCaptionThree As System.Windows.Forms.Label
+    Friend WithEvents VideoCaptionTwo As System.Windows.Forms.Label
+    Friend WithEvents VideoFanLabel As System.Windows.Forms.Label
+    Friend WithEvents vga_ısı_l As System.Windows.Forms.Label
+    Friend WithEvents vga_bus_l As System.Windows.Forms.Label
+    Friend WithEvents vga_ram_l As System.Windows.Forms.Label
+    Friend WithEvents vga_arabirim_l As System.Windows.Forms.Label
+    Friend WithEvents vga_model_l As System.Windows.Forms.Label
+    Friend WithEvents vga_gpu_l As System.Windows.Forms.Label
+    Friend WithEvents vga_seri_l As System.Windows.Forms.Label
+    Friend WithEvents vga_üretici_l As System.Windows.Forms.Label
+    Friend WithEvents VideoCaptionThirteen As System.Windows.Forms.Label
+    Friend WithEvents VideoCaptionTwelve As System.Windows.Forms.Label
+    Friend WithEvents VideoCaptionEleven As System.Windows.Forms.Label
+    Friend WithEvents VideoCaptionTen As System.Windows.Forms.Label
+    Friend WithEvents VideoCaptionFour As System.Windows.Forms.Label
+    Friend WithEvents vga_directx As System.Windows.Forms.TextBox
+    Friend WithEvents VideoDirectXCaption As System.Windows.Forms.Label
+    Friend WithEvents vga_directx_l As System.Windows.Forms.Label
+    Friend WithEvents vga_watt As System.Windows.Forms.TextBox
+    Friend WithEvents VideoPowerCaption As System.Windows.Forms.Label
+    Friend WithEvents vga_watt_l As System.Windows.Forms.Label
+    Friend WithEvents vga_shader As System.Windows.Forms.TextBox
+    Friend WithEvents vga_bandw As System.Windows.Forms.TextBox
+    Friend WithEvents VideoDdrStandard As System.Windows.Forms.TextBox
+    Friend WithEvents vga_opengl As System.Windows.Forms.TextBox
+    Friend WithEvents VideoCaptionTwentyEight As System.Windows.Forms.Label
+    Friend WithEvents VideoCaptionTwentySeven As System.Windows.Forms.Label
+    Friend WithEvents VideoCaptionTwentySix As System.Windows.Forms.Label
+    Friend WithEvents VideoCaptionTwentyFive As System.Windows.Forms.Label
+    Friend WithEvents vga_shader_l As System.Windows.Forms.Label
+    Friend WithEvents vga_bandw_l As System.Windows.Forms.Label
+    Friend WithEvents vga_opengl_l As System.Windows.Forms.Label
+    Friend WithEvents VideoDdrStandardLabel As System.Windows.Forms.Label
+    Friend WithEvents VideoPixelFillRate As System.Windows.Forms.TextBox
+    Friend WithEvents VideoCaptionThirty As System.Windows.Forms.Label
+    Friend WithEvents VideoPixelFillRateLabel As System.Windows.Forms.Label
+    Friend WithEvents vga_flops As System.Windows.Forms.TextBox
+    Friend WithEvents VideoCaptionTwentyNine As System.Windows.Forms.Label
+
+    Friend WithEvents vga_flops_l As Label
+    Friend WithEvents vga_vshader As TextBox
+    Friend WithEvents vga_pixel As TextBox
+    Friend WithEvents vga_vertex As TextBox
+    Friend WithEvents VgaTfrBox As TextBox
+    Friend WithEvents VgaCaption34 As Label
+    Friend WithEvents VgaCaption33 As Label
+    Friend WithEvents VgaCaption32 As Label
+    Friend WithEvents VgaCaption31 As Label
+    Friend WithEvents vga_vshader_l As Label
+    Friend WithEvents vga_pixel_l As Label
+    Friend WithEvents VgaTfrLabel As Label
+    Friend WithEvents vga_vertex_l As Label
+    Friend WithEvents vga_ffpipe As TextBox
+    Friend WithEvents VgaCaption36 As Label
+    Friend WithEvents vga_ffpipe_l As Label
+    Friend WithEvents VgaScpuBox As TextBox
+    Friend WithEvents VgaCaption35 As Label
+    Friend WithEvents VgaScpuLabel As Label
+    Friend WithEvents vga_pipeline As TextBox
+    Friend WithEvents vga_vpipe As TextBox
+    Friend WithEvents vga_raster As TextBox
+    Friend WithEvents vga_texture As TextBox
+    Friend WithEvents VgaCaption40 As Label
+    Friend WithEvents VgaCaption39 As Label
+    Friend WithEvents VgaCaption38 As Label
+    Friend WithEvents VgaCaption37 As Label
+    Friend WithEvents vga_pipeline_l As Label
+    Friend WithEvents vga_vpipe_l As Label
+    Friend WithEvents vga_texture_l As Label
+    Friend WithEvents vga_raster_l As Label
+    Friend WithEvents vga_other As GroupBox
+    Friend WithEvents bar_infopanel As System.Windows.Forms.Panel
+    Friend WithEvents bar_validpanel As System.Windows.Forms.Panel
+    Friend WithEvents bar_validicon As System.Windows.Forms.PictureBox
+    Friend WithEvents bar_novalid As System.Windows.Forms.Label
+    Friend WithEvents bar_loading As System.Windows.Forms.Label
+    Friend WithEvents bar_icon As System.Windows.Forms.PictureBox
+    Friend WithEvents bar_valid As System.Windows.Forms.Label
+    Friend WithEvents bar_info As System.Windows.Forms.Label
+    Friend WithEvents bw_info As System.ComponentModel.BackgroundWorker
+    Friend WithEvents top10logo As System.Windows.Forms.PictureBox
+    Friend WithEvents CpuTdpBox As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_tdp_l As System.Windows.Forms.Label
+    Friend WithEvents CpuCaption26 As System.Windows.Forms.Label
+    Friend WithEvents image_midi As System.Windows.Forms.ImageList
+    Friend WithEvents cpu_üretici As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_family As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_fullname As System.Windows.Forms.TextBox
+    Friend WithEvents vga_ramtype As System.Windows.Forms.TextBox
+    Friend WithEvents HddCapacity As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_l3x As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_l2x As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_l1verix As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_l1kodx As System.Windows.Forms.TextBox
+    Friend WithEvents mbo_revision As System.Windows.Forms.TextBox
+    Friend WithEvents mbo_güney_revision As System.Windows.Forms.TextBox
+    Friend WithEvents mbo_kuzey_revision As System.Windows.Forms.TextBox
+    Friend WithEvents mbo_bios_tarih As System.Windows.Forms.TextBox
+    Friend WithEvents win_yapı As System.Windows.Forms.TextBox
+    Friend WithEvents hdd_seek As System.Windows.Forms.TextBox
+    Friend WithEvents hdd_bellek As System.Windows.Forms.TextBox
+    Friend WithEvents hdd_arabirim As System.Windows.Forms.TextBox
+    Friend WithEvents odd_revision As System.Windows.Forms.TextBox
+    Friend WithEvents menü_refresh As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_refresh_kapalı As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_refresh_yavaş As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_refresh_normal As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_refresh_hızlı As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_refresh_gerçek As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_gadget As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_gadget_kapalı As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_gadget_açık As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_sayaç As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_sayaç_kapalı As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menü_sayaç_açık As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpnpWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents WmiWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents eth_seri_l As Label
+
+    ''' <summary>
+    ''' These two are Private, while the other fields are Friend. Only code inside gövde can reach
+    ''' the logo and the progress bar; the Friend fields are reachable from anywhere in the
+    ''' assembly.
+    ''' </summary>
+    Private WithEvents load_logo As System.Windows.Forms.PictureBox
+    Private WithEvents load_bar As System.Windows.Forms.ProgressBar
+    Friend WithEvents hdd_g As System.Windows.Forms.GroupBox
+    Friend WithEvents hdd_07 As System.Windows.Forms.Label
 
 End Class

@@ -10,6 +10,20 @@ Imports System.Net.NetworkInformation
 Partial Public Class gövde
   Inherits System.Windows.Forms.Form
 
+  ''' <summary>
+  ''' These four Private String fields start as Nothing, so any code that reads them must treat
+  ''' Nothing, an empty string and a message alike. Each pairs by name with one worker:
+  ''' bw_yükleme, bw_performans, bw_winsat and bw_upload. bw_web, bw_info, UpnpWorker and
+  ''' WmiWorker have no such field. A worker can write one of these in DoWork and the form can
+  ''' read it in RunWorkerCompleted without a lock, because RunWorkerCompleted is raised only
+  ''' after DoWork has returned. A read made anywhere else while the worker is still running has
+  ''' no such ordering.
+  ''' </summary>
+  Private bw_yükleme_hata As String
+  Private bw_performans_hata As String
+  Private bw_winsat_hata As String
+  Private bw_upload_hata As String
+
   Public Sub New()
     Trace.WriteLine("InitializeComponent")
     InitializeComponent()
