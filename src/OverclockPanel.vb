@@ -46,7 +46,7 @@ Public Class OverclockPanel
         Me.cpu_kullanım.Text = dd_gövde.cpu_kullanım.Text
         Me.cpu_çarpan.Text = dd_gövde.cpu_çarpan.Text
         Me.cpu_saat.Text = dd_gövde.cpu_saat.Text
-        Me.cpu_fsb.Text = dd_gövde.CpuFsbBox.Text
+        Me.cpu_fsb.Text = dd_gövde.cpu_fsb.Text
         Me.cpu_vcore.Text = dd_gövde.cpu_vcore.Text
         Me.cpu_ısı.Text = dd_gövde.cpu_ısı.Text
         ' Reads the fourth column of the first row in cpu_core. If that list is empty or the row
@@ -68,7 +68,7 @@ Public Class OverclockPanel
         ' cpu_fsb_l, cpu_qpi and cpu_htlink all sit at the same spot. Which one shows is decided
         ' only by these flags.
         Me.cpu_fsb_l.Visible = dd_gövde.cpu_fsb_l.Enabled
-        Me.cpu_qpi.Visible = dd_gövde.CpuQpi.Enabled
+        Me.cpu_qpi.Visible = dd_gövde.cpu_qpi.Enabled
         Me.cpu_htlink.Visible = dd_gövde.cpu_htlink.Enabled
 
         'RAM
@@ -94,7 +94,7 @@ Public Class OverclockPanel
 
         'VGA
         Me.vga.Text = dd_gövde.vga_üretici.Text & " " & dd_gövde.vga_model.Text & " " & dd_gövde.vga_ramsize.Text
-        Me.vga_detay.Text = dd_gövde.vga_gpu_l.Text & ": " & dd_gövde.VideoGpu.Text & " - " & dd_gövde.vga_arabirim_l.Text & ": " & dd_gövde.vga_arabirim.Text
+        Me.vga_detay.Text = dd_gövde.vga_gpu_l.Text & ": " & dd_gövde.vga_gpu.Text & " - " & dd_gövde.vga_arabirim_l.Text & ": " & dd_gövde.vga_arabirim.Text
 
         Me.vga_ısı.Text = dd_gövde.vga_ısı.Text
         Me.vga_gpu.Text = dd_gövde.vga_gpuhız.Text
@@ -102,7 +102,7 @@ Public Class OverclockPanel
         Me.vga_ram.Text = dd_gövde.vga_ramhız.Text
 
         Me.vga_ısı_l.Text = dd_gövde.vga_ısı_l.Text
-        Me.vga_gpu_l.Text = dd_gövde.vga_gpu_g.Text & " " & dd_gövde.VideoGpuMaxLabel.Text
+        Me.vga_gpu_l.Text = dd_gövde.vga_gpu_g.Text & " " & dd_gövde.vga_gpumax_l.Text
         Me.vga_shader_l.Text = dd_gövde.vga_shader_g.Text & " " & dd_gövde.vga_shadermax_l.Text
         Me.vga_ram_l.Text = dd_gövde.vga_ram_g.Text & " " & dd_gövde.vga_rammax_l.Text
 
@@ -110,18 +110,18 @@ Public Class OverclockPanel
         Me.mbo.Text = dd_gövde.mbo_üretici.Text & " " & dd_gövde.mbo_model.Text
         Me.mbo_detay.Text = dd_gövde.mbo_kuzey.Text & " - " & dd_gövde.mbo_güney.Text & " - " & dd_gövde.mbo_bios_l.Text & ": " & dd_gövde.mbo_bios.Text
 
-        Me.mbo_12v.Text = dd_gövde.MotherboardVoltage12V.Text
-        Me.mbo_3v.Text = dd_gövde.MotherboardVoltage3V.Text
-        Me.mbo_5v.Text = dd_gövde.MotherboardVoltage5V.Text
-        Me.mbo_5vsb.Text = dd_gövde.MotherboardStandby5V.Text
-        Me.mbo_fan.Text = dd_gövde.MotherboardFan.Text
+        Me.mbo_12v.Text = dd_gövde.mbo_12v.Text
+        Me.mbo_3v.Text = dd_gövde.mbo_3v.Text
+        Me.mbo_5v.Text = dd_gövde.mbo_5v.Text
+        Me.mbo_5vsb.Text = dd_gövde.mbo_5vsb.Text
+        Me.mbo_fan.Text = dd_gövde.mbo_fan.Text
         Me.mbo_ısı.Text = dd_gövde.mbo_ısı.Text
 
-        Me.mbo_12v_l.Text = dd_gövde.MotherboardVoltage12VLabel.Text
-        Me.mbo_3v_l.Text = dd_gövde.MotherboardVoltage3VLabel.Text
-        Me.mbo_5v_l.Text = dd_gövde.MotherboardVoltage5VLabel.Text
-        Me.mbo_5vsb_l.Text = dd_gövde.MotherboardStandby5VLabel.Text
-        Me.mbo_fan_l.Text = dd_gövde.MotherboardFanLabel.Text
+        Me.mbo_12v_l.Text = dd_gövde.mbo_12v_l.Text
+        Me.mbo_3v_l.Text = dd_gövde.mbo_3v_l.Text
+        Me.mbo_5v_l.Text = dd_gövde.mbo_5v_l.Text
+        Me.mbo_5vsb_l.Text = dd_gövde.mbo_5vsb_l.Text
+        Me.mbo_fan_l.Text = dd_gövde.mbo_fan_l.Text
         Me.mbo_ısı_l.Text = dd_gövde.mbo_ısı_l.Text
 
         'Disk

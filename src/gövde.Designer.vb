@@ -32,18 +32,18 @@ Partial Public Class gövde
         Me.cpu_fullname = New System.Windows.Forms.TextBox
         Me.cpu_family = New System.Windows.Forms.TextBox
         Me.cpu_üretici = New System.Windows.Forms.TextBox
-        Me.CpuTdpBox = New System.Windows.Forms.TextBox
+        Me.cpu_tdp = New System.Windows.Forms.TextBox
         Me.cpu_tdp_l = New System.Windows.Forms.Label
-        Me.CpuCaption26 = New System.Windows.Forms.Label
+        Me.cpu_26 = New System.Windows.Forms.Label
         Me.cpu_ısı = New System.Windows.Forms.TextBox
         Me.cpu_ısı_l = New System.Windows.Forms.Label
-        Me.CpuLabel25 = New System.Windows.Forms.Label
+        Me.cpu_25 = New System.Windows.Forms.Label
         Me.cpu_rev = New System.Windows.Forms.TextBox
-        Me.CpuLabel08 = New System.Windows.Forms.Label
+        Me.cpu_08 = New System.Windows.Forms.Label
         Me.cpu_rev_l = New System.Windows.Forms.Label
         Me.cpu_fan = New System.Windows.Forms.TextBox
         Me.cpu_vcore = New System.Windows.Forms.TextBox
-        Me.CpuFsbBox = New System.Windows.Forms.TextBox
+        Me.cpu_fsb = New System.Windows.Forms.TextBox
         Me.cpu_saat = New System.Windows.Forms.TextBox
         Me.cpu_çarpan = New System.Windows.Forms.TextBox
         Me.cpu_kullanım = New System.Windows.Forms.TextBox
@@ -62,20 +62,20 @@ Partial Public Class gövde
         Me.cpu_thread = New System.Windows.Forms.TextBox
         Me.cpu_çekirdek = New System.Windows.Forms.TextBox
         Me.cpu_index = New System.Windows.Forms.Label
-        Me.CpuLabel01 = New System.Windows.Forms.Label
+        Me.cpu_01 = New System.Windows.Forms.Label
         Me.cpu_down = New System.Windows.Forms.PictureBox
         Me.cpu_up = New System.Windows.Forms.PictureBox
-        Me.CpuLabel09 = New System.Windows.Forms.Label
+        Me.cpu_09 = New System.Windows.Forms.Label
         Me.cpu_thread_l = New System.Windows.Forms.Label
         Me.cpu_çekirdek_l = New System.Windows.Forms.Label
-        Me.CpuLabel11 = New System.Windows.Forms.Label
-        Me.CpuLabel10 = New System.Windows.Forms.Label
+        Me.cpu_11 = New System.Windows.Forms.Label
+        Me.cpu_10 = New System.Windows.Forms.Label
         Me.cpu_kullanım_l = New System.Windows.Forms.Label
         Me.cpu_19 = New System.Windows.Forms.Label
-        Me.CpuValue7Label = New System.Windows.Forms.Label
-        Me.CpuValue6Label = New System.Windows.Forms.Label
-        Me.CpuValue4Label = New System.Windows.Forms.Label
-        Me.CpuLabel03 = New System.Windows.Forms.Label
+        Me.cpu_07 = New System.Windows.Forms.Label
+        Me.cpu_06 = New System.Windows.Forms.Label
+        Me.cpu_04 = New System.Windows.Forms.Label
+        Me.cpu_03 = New System.Windows.Forms.Label
         Me.cpu_oc_l = New System.Windows.Forms.Label
         Me.cpu_hız_l = New System.Windows.Forms.Label
         Me.cpu_çarpan_l = New System.Windows.Forms.Label
@@ -96,16 +96,16 @@ Partial Public Class gövde
         Me.cpu_18 = New System.Windows.Forms.Label
         Me.cpu_17 = New System.Windows.Forms.Label
         Me.cpu_20 = New System.Windows.Forms.Label
-        Me.CpuLabel15 = New System.Windows.Forms.Label
-        Me.CpuLabel14 = New System.Windows.Forms.Label
+        Me.cpu_15 = New System.Windows.Forms.Label
+        Me.cpu_14 = New System.Windows.Forms.Label
         Me.cpu_21 = New System.Windows.Forms.Label
         Me.cpu_16 = New System.Windows.Forms.Label
-        Me.CpuLabel13 = New System.Windows.Forms.Label
-        Me.CpuLabel12 = New System.Windows.Forms.Label
+        Me.cpu_13 = New System.Windows.Forms.Label
+        Me.cpu_12 = New System.Windows.Forms.Label
         Me.cpu_22 = New System.Windows.Forms.Label
         Me.cpu_24 = New System.Windows.Forms.Label
         Me.cpu_23 = New System.Windows.Forms.Label
-        Me.CpuLabel05 = New System.Windows.Forms.Label
+        Me.cpu_05 = New System.Windows.Forms.Label
         Me.cpu_logo = New System.Windows.Forms.PictureBox
         Me.cpu_core = New System.Windows.Forms.ListView
         Me.cpu_çekirdek_c = New System.Windows.Forms.ColumnHeader
@@ -117,7 +117,7 @@ Partial Public Class gövde
         Me.cpu_komut = New System.Windows.Forms.TextBox
         Me.cpu_fsb_l = New System.Windows.Forms.Label
         Me.cpu_htlink = New System.Windows.Forms.Label
-        Me.CpuQpi = New System.Windows.Forms.Label
+        Me.cpu_qpi = New System.Windows.Forms.Label
         Me.tab_ram = New System.Windows.Forms.TabPage
         Me.ram_gl = New System.Windows.Forms.GroupBox
         Me.ram_cr = New System.Windows.Forms.TextBox
@@ -147,7 +147,7 @@ Partial Public Class gövde
         Me.ram_slot = New System.Windows.Forms.TextBox
         Me.ram_voltaj = New System.Windows.Forms.TextBox
         Me.ram_voltaj_l = New System.Windows.Forms.Label
-        Me.Ram27Label = New System.Windows.Forms.Label
+        Me.ram_27 = New System.Windows.Forms.Label
         Me.ram_kullanım = New System.Windows.Forms.TextBox
         Me.ram_oc = New System.Windows.Forms.TextBox
         Me.ram_oran = New System.Windows.Forms.TextBox
@@ -174,7 +174,7 @@ Partial Public Class gövde
         Me.ram_03 = New System.Windows.Forms.Label
         Me.ram_spd_g = New System.Windows.Forms.GroupBox
         Me.ram_dw = New System.Windows.Forms.TextBox
-        Me.Ram21Label = New System.Windows.Forms.Label
+        Me.ram_21 = New System.Windows.Forms.Label
         Me.ram_dw_l = New System.Windows.Forms.Label
         Me.ram_max = New System.Windows.Forms.TextBox
         Me.ram_bant = New System.Windows.Forms.TextBox
@@ -215,38 +215,38 @@ Partial Public Class gövde
         Me.ram_kapasite_l = New System.Windows.Forms.Label
         Me.ram_yuva_l = New System.Windows.Forms.Label
         Me.ram_19 = New System.Windows.Forms.Label
-        Me.RamLabel16 = New System.Windows.Forms.Label
+        Me.ram_16 = New System.Windows.Forms.Label
         Me.tab_vga = New System.Windows.Forms.TabPage
         Me.vga_ramtype = New System.Windows.Forms.TextBox
         Me.vga_other = New System.Windows.Forms.GroupBox
         Me.vga_watt_l = New System.Windows.Forms.Label
         Me.vga_profil = New System.Windows.Forms.TextBox
         Me.vga_ffpipe = New System.Windows.Forms.TextBox
-        Me.VgaCaption36 = New System.Windows.Forms.Label
+        Me.vga_36 = New System.Windows.Forms.Label
         Me.vga_opengl_l = New System.Windows.Forms.Label
         Me.vga_profil_l = New System.Windows.Forms.Label
         Me.vga_ffpipe_l = New System.Windows.Forms.Label
-        Me.VgaScpuBox = New System.Windows.Forms.TextBox
+        Me.vga_scpu = New System.Windows.Forms.TextBox
         Me.vga_shader_l = New System.Windows.Forms.Label
-        Me.VideoFan = New System.Windows.Forms.TextBox
-        Me.VgaCaption35 = New System.Windows.Forms.Label
-        Me.VideoCaptionTwentyFive = New System.Windows.Forms.Label
-        Me.VgaScpuLabel = New System.Windows.Forms.Label
-        Me.VideoCaptionTwentySix = New System.Windows.Forms.Label
+        Me.vga_fan = New System.Windows.Forms.TextBox
+        Me.vga_35 = New System.Windows.Forms.Label
+        Me.vga_25 = New System.Windows.Forms.Label
+        Me.vga_scpu_l = New System.Windows.Forms.Label
+        Me.vga_26 = New System.Windows.Forms.Label
         Me.vga_pipeline = New System.Windows.Forms.TextBox
-        Me.VideoCaptionTwentySeven = New System.Windows.Forms.Label
+        Me.vga_27 = New System.Windows.Forms.Label
         Me.vga_vpipe = New System.Windows.Forms.TextBox
-        Me.VideoCaptionTwentyEight = New System.Windows.Forms.Label
+        Me.vga_28 = New System.Windows.Forms.Label
         Me.vga_raster = New System.Windows.Forms.TextBox
         Me.vga_opengl = New System.Windows.Forms.TextBox
         Me.vga_texture = New System.Windows.Forms.TextBox
-        Me.VgaCaption40 = New System.Windows.Forms.Label
-        Me.VgaCaption39 = New System.Windows.Forms.Label
+        Me.vga_40 = New System.Windows.Forms.Label
+        Me.vga_39 = New System.Windows.Forms.Label
         Me.vga_shader = New System.Windows.Forms.TextBox
-        Me.VgaCaption38 = New System.Windows.Forms.Label
+        Me.vga_38 = New System.Windows.Forms.Label
         Me.VideoPowerCaption = New System.Windows.Forms.Label
-        Me.VideoFanLabel = New System.Windows.Forms.Label
-        Me.VgaCaption37 = New System.Windows.Forms.Label
+        Me.vga_fan_l = New System.Windows.Forms.Label
+        Me.vga_37 = New System.Windows.Forms.Label
         Me.vga_watt = New System.Windows.Forms.TextBox
         Me.vga_pipeline_l = New System.Windows.Forms.Label
         Me.vga_directx_l = New System.Windows.Forms.Label
@@ -257,27 +257,27 @@ Partial Public Class gövde
         Me.vga_raster_l = New System.Windows.Forms.Label
         Me.vga_vertex_l = New System.Windows.Forms.Label
         Me.VideoPixelFillRate = New System.Windows.Forms.TextBox
-        Me.VgaTfrLabel = New System.Windows.Forms.Label
-        Me.VideoCaptionThirty = New System.Windows.Forms.Label
+        Me.vga_tfr_l = New System.Windows.Forms.Label
+        Me.vga_30 = New System.Windows.Forms.Label
         Me.vga_pixel_l = New System.Windows.Forms.Label
         Me.VideoPixelFillRateLabel = New System.Windows.Forms.Label
         Me.vga_vshader_l = New System.Windows.Forms.Label
         Me.vga_flops = New System.Windows.Forms.TextBox
-        Me.VgaCaption31 = New System.Windows.Forms.Label
-        Me.VideoCaptionTwentyNine = New System.Windows.Forms.Label
-        Me.VgaCaption32 = New System.Windows.Forms.Label
+        Me.vga_31 = New System.Windows.Forms.Label
+        Me.vga_29 = New System.Windows.Forms.Label
+        Me.vga_32 = New System.Windows.Forms.Label
         Me.vga_flops_l = New System.Windows.Forms.Label
-        Me.VgaCaption33 = New System.Windows.Forms.Label
+        Me.vga_33 = New System.Windows.Forms.Label
         Me.vga_vshader = New System.Windows.Forms.TextBox
-        Me.VgaCaption34 = New System.Windows.Forms.Label
+        Me.vga_34 = New System.Windows.Forms.Label
         Me.vga_pixel = New System.Windows.Forms.TextBox
-        Me.VgaTfrBox = New System.Windows.Forms.TextBox
+        Me.vga_tfr = New System.Windows.Forms.TextBox
         Me.vga_vertex = New System.Windows.Forms.TextBox
         Me.VideoDdrStandardLabel = New System.Windows.Forms.Label
         Me.VideoProfileCaption = New System.Windows.Forms.Label
         Me.vga_arabirim = New System.Windows.Forms.TextBox
         Me.vga_bandw_l = New System.Windows.Forms.Label
-        Me.VideoGpu = New System.Windows.Forms.TextBox
+        Me.vga_gpu = New System.Windows.Forms.TextBox
         Me.vga_model = New System.Windows.Forms.TextBox
         Me.vga_seri = New System.Windows.Forms.TextBox
         Me.vga_üretici = New System.Windows.Forms.TextBox
@@ -288,14 +288,14 @@ Partial Public Class gövde
         Me.VideoProcessNode = New System.Windows.Forms.TextBox
         Me.vga_transistor_l = New System.Windows.Forms.Label
         Me.VideoProcessNodeLabel = New System.Windows.Forms.Label
-        Me.VideoCaptionNine = New System.Windows.Forms.Label
-        Me.VideoCaptionEight = New System.Windows.Forms.Label
+        Me.vga_09 = New System.Windows.Forms.Label
+        Me.vga_08 = New System.Windows.Forms.Label
         Me.VideoDdrStandard = New System.Windows.Forms.TextBox
-        Me.VideoCaptionSix = New System.Windows.Forms.Label
-        Me.VideoCaptionFive = New System.Windows.Forms.Label
+        Me.vga_06 = New System.Windows.Forms.Label
+        Me.vga_05 = New System.Windows.Forms.Label
         Me.vga_bandw = New System.Windows.Forms.TextBox
-        Me.VideoCaptionThree = New System.Windows.Forms.Label
-        Me.VideoCaptionTwo = New System.Windows.Forms.Label
+        Me.vga_03 = New System.Windows.Forms.Label
+        Me.vga_02 = New System.Windows.Forms.Label
         Me.vga_ısı_l = New System.Windows.Forms.Label
         Me.vga_bus_l = New System.Windows.Forms.Label
         Me.vga_ram_l = New System.Windows.Forms.Label
@@ -304,11 +304,11 @@ Partial Public Class gövde
         Me.vga_gpu_l = New System.Windows.Forms.Label
         Me.vga_seri_l = New System.Windows.Forms.Label
         Me.vga_üretici_l = New System.Windows.Forms.Label
-        Me.VideoCaptionThirteen = New System.Windows.Forms.Label
-        Me.VideoCaptionTwelve = New System.Windows.Forms.Label
-        Me.VideoCaptionEleven = New System.Windows.Forms.Label
-        Me.VideoCaptionTen = New System.Windows.Forms.Label
-        Me.VideoCaptionFour = New System.Windows.Forms.Label
+        Me.vga_13 = New System.Windows.Forms.Label
+        Me.vga_12 = New System.Windows.Forms.Label
+        Me.vga_11 = New System.Windows.Forms.Label
+        Me.vga_10 = New System.Windows.Forms.Label
+        Me.vga_04 = New System.Windows.Forms.Label
         Me.vga_ram_g = New System.Windows.Forms.GroupBox
         Me.vga_ramhız = New System.Windows.Forms.TextBox
         Me.VideoRamSpeedCaption = New System.Windows.Forms.Label
@@ -333,16 +333,16 @@ Partial Public Class gövde
         Me.vga_gpuhız = New System.Windows.Forms.TextBox
         Me.VideoGpuSpeedCaption = New System.Windows.Forms.Label
         Me.vga_gpuhız_l = New System.Windows.Forms.Label
-        Me.VideoGpuMax = New System.Windows.Forms.TextBox
+        Me.vga_gpumax = New System.Windows.Forms.TextBox
         Me.VideoGpuMaxCaption = New System.Windows.Forms.Label
-        Me.VideoGpuMaxLabel = New System.Windows.Forms.Label
-        Me.VideoGpuOverclock = New System.Windows.Forms.TextBox
+        Me.vga_gpumax_l = New System.Windows.Forms.Label
+        Me.vga_gpuoc = New System.Windows.Forms.TextBox
         Me.VideoGpuOverclockCaption = New System.Windows.Forms.Label
-        Me.VideoGpuOverclockLabel = New System.Windows.Forms.Label
+        Me.vga_gpuoc_l = New System.Windows.Forms.Label
         Me.vga_index = New System.Windows.Forms.Label
-        Me.Vga01Label = New System.Windows.Forms.Label
+        Me.vga_01 = New System.Windows.Forms.Label
         Me.vga_down = New System.Windows.Forms.PictureBox
-        Me.VgaUpButton = New System.Windows.Forms.PictureBox
+        Me.vga_up = New System.Windows.Forms.PictureBox
         Me.vga_logo = New System.Windows.Forms.PictureBox
         Me.tab_system = New System.Windows.Forms.TabPage
         Me.odd_revision = New System.Windows.Forms.TextBox
@@ -354,63 +354,63 @@ Partial Public Class gövde
         Me.mbo_kuzey_revision = New System.Windows.Forms.TextBox
         Me.mbo_bios_tarih = New System.Windows.Forms.TextBox
         Me.mbo_revision = New System.Windows.Forms.TextBox
-        Me.OddGroup = New System.Windows.Forms.GroupBox
-        Me.OddLabel01 = New System.Windows.Forms.Label
+        Me.odd_g = New System.Windows.Forms.GroupBox
+        Me.odd_01 = New System.Windows.Forms.Label
         Me.odd_index = New System.Windows.Forms.Label
         Me.odd_down = New System.Windows.Forms.PictureBox
-        Me.OddUpButton = New System.Windows.Forms.PictureBox
+        Me.odd_up = New System.Windows.Forms.PictureBox
         Me.odd_tür = New System.Windows.Forms.TextBox
         Me.odd_model = New System.Windows.Forms.TextBox
-        Me.OpticalDriveCaptionThree = New System.Windows.Forms.Label
-        Me.OpticalDriveCaptionTwo = New System.Windows.Forms.Label
+        Me.odd_03 = New System.Windows.Forms.Label
+        Me.odd_02 = New System.Windows.Forms.Label
         Me.odd_model_l = New System.Windows.Forms.Label
         Me.odd_tür_l = New System.Windows.Forms.Label
         Me.win_sp = New System.Windows.Forms.TextBox
         Me.win_sürüm = New System.Windows.Forms.TextBox
         Me.win_ad = New System.Windows.Forms.TextBox
         Me.mbo_logo = New System.Windows.Forms.PictureBox
-        Me.MotherboardFan = New System.Windows.Forms.TextBox
-        Me.MotherboardFanLabel = New System.Windows.Forms.Label
-        Me.MotherboardLabel12 = New System.Windows.Forms.Label
+        Me.mbo_fan = New System.Windows.Forms.TextBox
+        Me.mbo_fan_l = New System.Windows.Forms.Label
+        Me.mbo_12 = New System.Windows.Forms.Label
         Me.mbo_ısı = New System.Windows.Forms.TextBox
         Me.mbo_ısı_l = New System.Windows.Forms.Label
-        Me.MotherboardLabel11 = New System.Windows.Forms.Label
-        Me.MotherboardStandby5V = New System.Windows.Forms.TextBox
-        Me.MotherboardStandby5VLabel = New System.Windows.Forms.Label
-        Me.MotherboardLabel10 = New System.Windows.Forms.Label
-        Me.MotherboardVoltage5V = New System.Windows.Forms.TextBox
-        Me.MotherboardVoltage5VLabel = New System.Windows.Forms.Label
-        Me.MotherboardLabel09 = New System.Windows.Forms.Label
-        Me.MotherboardVoltage3V = New System.Windows.Forms.TextBox
-        Me.MotherboardVoltage3VLabel = New System.Windows.Forms.Label
-        Me.MotherboardLabel08 = New System.Windows.Forms.Label
-        Me.MotherboardVoltage12V = New System.Windows.Forms.TextBox
-        Me.MotherboardVoltage12VLabel = New System.Windows.Forms.Label
-        Me.MotherboardLabel07 = New System.Windows.Forms.Label
+        Me.mbo_11 = New System.Windows.Forms.Label
+        Me.mbo_5vsb = New System.Windows.Forms.TextBox
+        Me.mbo_5vsb_l = New System.Windows.Forms.Label
+        Me.mbo_10 = New System.Windows.Forms.Label
+        Me.mbo_5v = New System.Windows.Forms.TextBox
+        Me.mbo_5v_l = New System.Windows.Forms.Label
+        Me.mbo_09 = New System.Windows.Forms.Label
+        Me.mbo_3v = New System.Windows.Forms.TextBox
+        Me.mbo_3v_l = New System.Windows.Forms.Label
+        Me.mbo_08 = New System.Windows.Forms.Label
+        Me.mbo_12v = New System.Windows.Forms.TextBox
+        Me.mbo_12v_l = New System.Windows.Forms.Label
+        Me.mbo_07 = New System.Windows.Forms.Label
         Me.mbo_slot = New System.Windows.Forms.TextBox
         Me.mbo_güney = New System.Windows.Forms.TextBox
         Me.mbo_kuzey = New System.Windows.Forms.TextBox
         Me.mbo_bios = New System.Windows.Forms.TextBox
-        Me.MotherboardValue6Label = New System.Windows.Forms.Label
-        Me.EthernetGroup = New System.Windows.Forms.GroupBox
+        Me.mbo_06 = New System.Windows.Forms.Label
+        Me.eth_g = New System.Windows.Forms.GroupBox
         Me.eth_ortak = New System.Windows.Forms.TextBox
-        Me.EthernetLabel04 = New System.Windows.Forms.Label
-        Me.EthernetLabel01 = New System.Windows.Forms.Label
+        Me.eth_04 = New System.Windows.Forms.Label
+        Me.eth_01 = New System.Windows.Forms.Label
         Me.eth_index = New System.Windows.Forms.Label
         Me.eth_down = New System.Windows.Forms.PictureBox
-        Me.EthUpButton = New System.Windows.Forms.PictureBox
+        Me.eth_up = New System.Windows.Forms.PictureBox
         Me.eth_mac = New System.Windows.Forms.TextBox
         Me.eth_tür = New System.Windows.Forms.TextBox
         Me.eth_model = New System.Windows.Forms.TextBox
-        Me.EthernetLabel05 = New System.Windows.Forms.Label
-        Me.EthernetLabel03 = New System.Windows.Forms.Label
-        Me.EthernetLabel02 = New System.Windows.Forms.Label
+        Me.eth_05 = New System.Windows.Forms.Label
+        Me.eth_03 = New System.Windows.Forms.Label
+        Me.eth_02 = New System.Windows.Forms.Label
         Me.eth_mac_l = New System.Windows.Forms.Label
         Me.eth_model_l = New System.Windows.Forms.Label
         Me.eth_tür_l = New System.Windows.Forms.Label
         Me.eth_hız_l = New System.Windows.Forms.Label
         Me.eth_seri_l = New System.Windows.Forms.Label
-        Me.MotherboardValue5Label = New System.Windows.Forms.Label
+        Me.mbo_05 = New System.Windows.Forms.Label
         Me.hdd_g = New System.Windows.Forms.GroupBox
         Me.HddCapacity = New System.Windows.Forms.TextBox
         Me.hdd_seri = New System.Windows.Forms.TextBox
@@ -419,43 +419,43 @@ Partial Public Class gövde
         Me.hdd_yapı = New System.Windows.Forms.TextBox
         Me.hdd_performans = New System.Windows.Forms.TextBox
         Me.hdd_yapı_l = New System.Windows.Forms.Label
-        Me.HddLabel10 = New System.Windows.Forms.Label
-        Me.HddLabel09 = New System.Windows.Forms.Label
+        Me.hdd_10 = New System.Windows.Forms.Label
+        Me.hdd_09 = New System.Windows.Forms.Label
         Me.hdd_performans_l = New System.Windows.Forms.Label
         Me.hdd_üretici = New System.Windows.Forms.TextBox
-        Me.HddLabel02 = New System.Windows.Forms.Label
+        Me.hdd_02 = New System.Windows.Forms.Label
         Me.hdd_üretici_l = New System.Windows.Forms.Label
         Me.hdd_ısı = New System.Windows.Forms.TextBox
         Me.hdd_boyut = New System.Windows.Forms.TextBox
         Me.hdd_ısı_l = New System.Windows.Forms.Label
-        Me.HddLabel08 = New System.Windows.Forms.Label
-        Me.HddFirmware = New System.Windows.Forms.TextBox
+        Me.hdd_08 = New System.Windows.Forms.Label
+        Me.hdd_fw = New System.Windows.Forms.TextBox
         Me.hdd_tür = New System.Windows.Forms.TextBox
         Me.hdd_model = New System.Windows.Forms.TextBox
-        Me.HddLabel01 = New System.Windows.Forms.Label
+        Me.hdd_01 = New System.Windows.Forms.Label
         Me.hdd_index = New System.Windows.Forms.Label
         Me.hdd_down = New System.Windows.Forms.PictureBox
-        Me.HddUpButton = New System.Windows.Forms.PictureBox
+        Me.hdd_up = New System.Windows.Forms.PictureBox
         Me.hdd_07 = New System.Windows.Forms.Label
-        Me.HddValue6Label = New System.Windows.Forms.Label
-        Me.HddValue5Label = New System.Windows.Forms.Label
-        Me.HddLabel04 = New System.Windows.Forms.Label
+        Me.hdd_06 = New System.Windows.Forms.Label
+        Me.hdd_05 = New System.Windows.Forms.Label
+        Me.hdd_04 = New System.Windows.Forms.Label
         Me.hdd_boyut_l = New System.Windows.Forms.Label
-        Me.HddFirmwareLabel = New System.Windows.Forms.Label
+        Me.hdd_fw_l = New System.Windows.Forms.Label
         Me.hdd_model_l = New System.Windows.Forms.Label
         Me.hdd_tür_l = New System.Windows.Forms.Label
-        Me.MotherboardValue4Label = New System.Windows.Forms.Label
+        Me.mbo_04 = New System.Windows.Forms.Label
         Me.mbo_bios_l = New System.Windows.Forms.Label
         Me.mbo_slot_l = New System.Windows.Forms.Label
         Me.mbo_model = New System.Windows.Forms.TextBox
         Me.mbo_güney_l = New System.Windows.Forms.Label
         Me.mbo_üretici_l = New System.Windows.Forms.Label
         Me.mbo_kuzey_l = New System.Windows.Forms.Label
-        Me.MotherboardLabel13 = New System.Windows.Forms.Label
+        Me.mbo_13 = New System.Windows.Forms.Label
         Me.mbo_model_l = New System.Windows.Forms.Label
         Me.mbo_üretici = New System.Windows.Forms.TextBox
-        Me.MotherboardLabel01 = New System.Windows.Forms.Label
-        Me.MotherboardValue2Label = New System.Windows.Forms.Label
+        Me.mbo_01 = New System.Windows.Forms.Label
+        Me.mbo_02 = New System.Windows.Forms.Label
         Me.tab_winsat = New System.Windows.Forms.TabPage
         Me.winsat_g = New System.Windows.Forms.GroupBox
         Me.winsat_video_r = New System.Windows.Forms.PictureBox
@@ -502,19 +502,19 @@ Partial Public Class gövde
         Me.tab_son = New System.Windows.Forms.TabPage
         Me.sürüm = New System.Windows.Forms.Label
         Me.sdksürüm = New System.Windows.Forms.Label
-        Me.LogoPictureBox = New System.Windows.Forms.PictureBox
-        Me.HwmaniaLabel = New System.Windows.Forms.Label
-        Me.HwmaniaLinkLabel = New System.Windows.Forms.LinkLabel
+        Me.logo = New System.Windows.Forms.PictureBox
+        Me.hwmania_l = New System.Windows.Forms.Label
+        Me.hwmania = New System.Windows.Forms.LinkLabel
         Me.MellatixLabel = New System.Windows.Forms.Label
         Me.MellatixLinkLabel = New System.Windows.Forms.LinkLabel
         Me.hakkında = New System.Windows.Forms.TextBox
-        Me.UploadGroup = New System.Windows.Forms.GroupBox
+        Me.up_g = New System.Windows.Forms.GroupBox
         Me.valid = New System.Windows.Forms.PictureBox
         Me.up_forget = New System.Windows.Forms.LinkLabel
         Me.up_register = New System.Windows.Forms.LinkLabel
         Me.up_panel = New System.Windows.Forms.Panel
         Me.up_anonim = New System.Windows.Forms.RadioButton
-        Me.UploadHardwareRadioButton = New System.Windows.Forms.RadioButton
+        Me.up_lanlavio = New System.Windows.Forms.RadioButton
         Me.up_nick = New System.Windows.Forms.TextBox
         Me.up_nick_l = New System.Windows.Forms.Label
         Me.up_pass_l = New System.Windows.Forms.Label
@@ -580,8 +580,8 @@ Partial Public Class gövde
         Me.bar_novalid = New System.Windows.Forms.Label
         Me.bar_valid = New System.Windows.Forms.Label
         Me.bw_info = New System.ComponentModel.BackgroundWorker
-        Me.UpnpWorker = New System.ComponentModel.BackgroundWorker
-        Me.WmiWorker = New System.ComponentModel.BackgroundWorker
+        Me.bw_upnp = New System.ComponentModel.BackgroundWorker
+        Me.bw_wmi = New System.ComponentModel.BackgroundWorker
         Me.Tabs.SuspendLayout()
         Me.tab_cpu.SuspendLayout()
         CType(Me.cpu_down, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -600,19 +600,19 @@ Partial Public Class gövde
         Me.vga_shader_g.SuspendLayout()
         Me.vga_gpu_g.SuspendLayout()
         CType(Me.vga_down, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.VgaUpButton, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.vga_up, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.vga_logo, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.tab_system.SuspendLayout()
-        Me.OddGroup.SuspendLayout()
+        Me.odd_g.SuspendLayout()
         CType(Me.odd_down, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.OddUpButton, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.odd_up, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.mbo_logo, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.EthernetGroup.SuspendLayout()
+        Me.eth_g.SuspendLayout()
         CType(Me.eth_down, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.EthUpButton, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.eth_up, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.hdd_g.SuspendLayout()
         CType(Me.hdd_down, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.HddUpButton, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.hdd_up, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.tab_winsat.SuspendLayout()
         Me.winsat_g.SuspendLayout()
         CType(Me.winsat_video_r, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -631,8 +631,8 @@ Partial Public Class gövde
         CType(Me.winsat_pc_c, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.winsat_logo, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.tab_son.SuspendLayout()
-        CType(Me.LogoPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.UploadGroup.SuspendLayout()
+        CType(Me.logo, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.up_g.SuspendLayout()
         CType(Me.valid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.up_panel.SuspendLayout()
         CType(Me.load_logo, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -675,18 +675,18 @@ Partial Public Class gövde
         Me.tab_cpu.Controls.Add(Me.cpu_fullname)
         Me.tab_cpu.Controls.Add(Me.cpu_family)
         Me.tab_cpu.Controls.Add(Me.cpu_üretici)
-        Me.tab_cpu.Controls.Add(Me.CpuTdpBox)
+        Me.tab_cpu.Controls.Add(Me.cpu_tdp)
         Me.tab_cpu.Controls.Add(Me.cpu_tdp_l)
-        Me.tab_cpu.Controls.Add(Me.CpuCaption26)
+        Me.tab_cpu.Controls.Add(Me.cpu_26)
         Me.tab_cpu.Controls.Add(Me.cpu_ısı)
         Me.tab_cpu.Controls.Add(Me.cpu_ısı_l)
-        Me.tab_cpu.Controls.Add(Me.CpuLabel25)
+        Me.tab_cpu.Controls.Add(Me.cpu_25)
         Me.tab_cpu.Controls.Add(Me.cpu_rev)
-        Me.tab_cpu.Controls.Add(Me.CpuLabel08)
+        Me.tab_cpu.Controls.Add(Me.cpu_08)
         Me.tab_cpu.Controls.Add(Me.cpu_rev_l)
         Me.tab_cpu.Controls.Add(Me.cpu_fan)
         Me.tab_cpu.Controls.Add(Me.cpu_vcore)
-        Me.tab_cpu.Controls.Add(Me.CpuFsbBox)
+        Me.tab_cpu.Controls.Add(Me.cpu_fsb)
         Me.tab_cpu.Controls.Add(Me.cpu_saat)
         Me.tab_cpu.Controls.Add(Me.cpu_çarpan)
         Me.tab_cpu.Controls.Add(Me.cpu_kullanım)
@@ -705,20 +705,20 @@ Partial Public Class gövde
         Me.tab_cpu.Controls.Add(Me.cpu_thread)
         Me.tab_cpu.Controls.Add(Me.cpu_çekirdek)
         Me.tab_cpu.Controls.Add(Me.cpu_index)
-        Me.tab_cpu.Controls.Add(Me.CpuLabel01)
+        Me.tab_cpu.Controls.Add(Me.cpu_01)
         Me.tab_cpu.Controls.Add(Me.cpu_down)
         Me.tab_cpu.Controls.Add(Me.cpu_up)
-        Me.tab_cpu.Controls.Add(Me.CpuLabel09)
+        Me.tab_cpu.Controls.Add(Me.cpu_09)
         Me.tab_cpu.Controls.Add(Me.cpu_thread_l)
         Me.tab_cpu.Controls.Add(Me.cpu_çekirdek_l)
-        Me.tab_cpu.Controls.Add(Me.CpuLabel11)
-        Me.tab_cpu.Controls.Add(Me.CpuLabel10)
+        Me.tab_cpu.Controls.Add(Me.cpu_11)
+        Me.tab_cpu.Controls.Add(Me.cpu_10)
         Me.tab_cpu.Controls.Add(Me.cpu_kullanım_l)
         Me.tab_cpu.Controls.Add(Me.cpu_19)
-        Me.tab_cpu.Controls.Add(Me.CpuValue7Label)
-        Me.tab_cpu.Controls.Add(Me.CpuValue6Label)
-        Me.tab_cpu.Controls.Add(Me.CpuValue4Label)
-        Me.tab_cpu.Controls.Add(Me.CpuLabel03)
+        Me.tab_cpu.Controls.Add(Me.cpu_07)
+        Me.tab_cpu.Controls.Add(Me.cpu_06)
+        Me.tab_cpu.Controls.Add(Me.cpu_04)
+        Me.tab_cpu.Controls.Add(Me.cpu_03)
         Me.tab_cpu.Controls.Add(Me.cpu_oc_l)
         Me.tab_cpu.Controls.Add(Me.cpu_hız_l)
         Me.tab_cpu.Controls.Add(Me.cpu_çarpan_l)
@@ -739,22 +739,22 @@ Partial Public Class gövde
         Me.tab_cpu.Controls.Add(Me.cpu_18)
         Me.tab_cpu.Controls.Add(Me.cpu_17)
         Me.tab_cpu.Controls.Add(Me.cpu_20)
-        Me.tab_cpu.Controls.Add(Me.CpuLabel15)
-        Me.tab_cpu.Controls.Add(Me.CpuLabel14)
+        Me.tab_cpu.Controls.Add(Me.cpu_15)
+        Me.tab_cpu.Controls.Add(Me.cpu_14)
         Me.tab_cpu.Controls.Add(Me.cpu_21)
         Me.tab_cpu.Controls.Add(Me.cpu_16)
-        Me.tab_cpu.Controls.Add(Me.CpuLabel13)
-        Me.tab_cpu.Controls.Add(Me.CpuLabel12)
+        Me.tab_cpu.Controls.Add(Me.cpu_13)
+        Me.tab_cpu.Controls.Add(Me.cpu_12)
         Me.tab_cpu.Controls.Add(Me.cpu_22)
         Me.tab_cpu.Controls.Add(Me.cpu_24)
         Me.tab_cpu.Controls.Add(Me.cpu_23)
-        Me.tab_cpu.Controls.Add(Me.CpuLabel05)
+        Me.tab_cpu.Controls.Add(Me.cpu_05)
         Me.tab_cpu.Controls.Add(Me.cpu_logo)
         Me.tab_cpu.Controls.Add(Me.cpu_core)
         Me.tab_cpu.Controls.Add(Me.cpu_komut)
         Me.tab_cpu.Controls.Add(Me.cpu_fsb_l)
         Me.tab_cpu.Controls.Add(Me.cpu_htlink)
-        Me.tab_cpu.Controls.Add(Me.CpuQpi)
+        Me.tab_cpu.Controls.Add(Me.cpu_qpi)
         Me.tab_cpu.Location = New System.Drawing.Point(4, 34)
         Me.tab_cpu.Name = "tab_cpu"
         Me.tab_cpu.Padding = New System.Windows.Forms.Padding(3)
@@ -852,18 +852,18 @@ Partial Public Class gövde
         Me.cpu_üretici.Text = "-"
         Me.cpu_üretici.Visible = False
         '
-        'CpuTdpBox
+        'cpu_tdp
         '
-        Me.CpuTdpBox.BackColor = System.Drawing.Color.White
-        Me.CpuTdpBox.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.CpuTdpBox.ForeColor = System.Drawing.SystemColors.HotTrack
-        Me.CpuTdpBox.Location = New System.Drawing.Point(539, 321)
-        Me.CpuTdpBox.Name = "cpu_tdp"
-        Me.CpuTdpBox.ReadOnly = True
-        Me.CpuTdpBox.Size = New System.Drawing.Size(104, 16)
-        Me.CpuTdpBox.TabIndex = 238
-        Me.CpuTdpBox.TabStop = False
-        Me.CpuTdpBox.Text = "-"
+        Me.cpu_tdp.BackColor = System.Drawing.Color.White
+        Me.cpu_tdp.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.cpu_tdp.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.cpu_tdp.Location = New System.Drawing.Point(539, 321)
+        Me.cpu_tdp.Name = "cpu_tdp"
+        Me.cpu_tdp.ReadOnly = True
+        Me.cpu_tdp.Size = New System.Drawing.Size(104, 16)
+        Me.cpu_tdp.TabIndex = 238
+        Me.cpu_tdp.TabStop = False
+        Me.cpu_tdp.Text = "-"
         '
         'cpu_tdp_l
         '
@@ -874,15 +874,15 @@ Partial Public Class gövde
         Me.cpu_tdp_l.TabIndex = 236
         Me.cpu_tdp_l.Text = "-"
         '
-        'CpuCaption26
+        'cpu_26
         '
-        Me.CpuCaption26.AutoSize = True
-        Me.CpuCaption26.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.CpuCaption26.Location = New System.Drawing.Point(527, 321)
-        Me.CpuCaption26.Name = "cpu_26"
-        Me.CpuCaption26.Size = New System.Drawing.Size(10, 15)
-        Me.CpuCaption26.TabIndex = 237
-        Me.CpuCaption26.Text = ":"
+        Me.cpu_26.AutoSize = True
+        Me.cpu_26.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.cpu_26.Location = New System.Drawing.Point(527, 321)
+        Me.cpu_26.Name = "cpu_26"
+        Me.cpu_26.Size = New System.Drawing.Size(10, 15)
+        Me.cpu_26.TabIndex = 237
+        Me.cpu_26.Text = ":"
         '
         'cpu_ısı
         '
@@ -906,15 +906,15 @@ Partial Public Class gövde
         Me.cpu_ısı_l.TabIndex = 231
         Me.cpu_ısı_l.Text = "-"
         '
-        'CpuLabel25
+        'cpu_25
         '
-        Me.CpuLabel25.AutoSize = True
-        Me.CpuLabel25.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.CpuLabel25.Location = New System.Drawing.Point(527, 361)
-        Me.CpuLabel25.Name = "cpu_25"
-        Me.CpuLabel25.Size = New System.Drawing.Size(10, 15)
-        Me.CpuLabel25.TabIndex = 232
-        Me.CpuLabel25.Text = ":"
+        Me.cpu_25.AutoSize = True
+        Me.cpu_25.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.cpu_25.Location = New System.Drawing.Point(527, 361)
+        Me.cpu_25.Name = "cpu_25"
+        Me.cpu_25.Size = New System.Drawing.Size(10, 15)
+        Me.cpu_25.TabIndex = 232
+        Me.cpu_25.Text = ":"
         '
         'cpu_rev
         '
@@ -928,15 +928,15 @@ Partial Public Class gövde
         Me.cpu_rev.TabStop = False
         Me.cpu_rev.Text = "-"
         '
-        'CpuLabel08
+        'cpu_08
         '
-        Me.CpuLabel08.AutoSize = True
-        Me.CpuLabel08.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.CpuLabel08.Location = New System.Drawing.Point(177, 113)
-        Me.CpuLabel08.Name = "cpu_08"
-        Me.CpuLabel08.Size = New System.Drawing.Size(10, 15)
-        Me.CpuLabel08.TabIndex = 227
-        Me.CpuLabel08.Text = ":"
+        Me.cpu_08.AutoSize = True
+        Me.cpu_08.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.cpu_08.Location = New System.Drawing.Point(177, 113)
+        Me.cpu_08.Name = "cpu_08"
+        Me.cpu_08.Size = New System.Drawing.Size(10, 15)
+        Me.cpu_08.TabIndex = 227
+        Me.cpu_08.Text = ":"
         '
         'cpu_rev_l
         '
@@ -973,18 +973,18 @@ Partial Public Class gövde
         Me.cpu_vcore.TabStop = False
         Me.cpu_vcore.Text = "-"
         '
-        'CpuFsbBox
+        'cpu_fsb
         '
-        Me.CpuFsbBox.BackColor = System.Drawing.Color.White
-        Me.CpuFsbBox.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.CpuFsbBox.ForeColor = System.Drawing.SystemColors.HotTrack
-        Me.CpuFsbBox.Location = New System.Drawing.Point(539, 281)
-        Me.CpuFsbBox.Name = "cpu_fsb"
-        Me.CpuFsbBox.ReadOnly = True
-        Me.CpuFsbBox.Size = New System.Drawing.Size(104, 16)
-        Me.CpuFsbBox.TabIndex = 223
-        Me.CpuFsbBox.TabStop = False
-        Me.CpuFsbBox.Text = "-"
+        Me.cpu_fsb.BackColor = System.Drawing.Color.White
+        Me.cpu_fsb.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.cpu_fsb.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.cpu_fsb.Location = New System.Drawing.Point(539, 281)
+        Me.cpu_fsb.Name = "cpu_fsb"
+        Me.cpu_fsb.ReadOnly = True
+        Me.cpu_fsb.Size = New System.Drawing.Size(104, 16)
+        Me.cpu_fsb.TabIndex = 223
+        Me.cpu_fsb.TabStop = False
+        Me.cpu_fsb.Text = "-"
         '
         'cpu_saat
         '
@@ -1204,14 +1204,14 @@ Partial Public Class gövde
         Me.cpu_index.TabIndex = 185
         Me.cpu_index.Text = "0"
         '
-        'CpuLabel01
+        'cpu_01
         '
-        Me.CpuLabel01.AutoSize = True
-        Me.CpuLabel01.Location = New System.Drawing.Point(25, 107)
-        Me.CpuLabel01.Name = "cpu_01"
-        Me.CpuLabel01.Size = New System.Drawing.Size(40, 15)
-        Me.CpuLabel01.TabIndex = 186
-        Me.CpuLabel01.Text = "CPU #"
+        Me.cpu_01.AutoSize = True
+        Me.cpu_01.Location = New System.Drawing.Point(25, 107)
+        Me.cpu_01.Name = "cpu_01"
+        Me.cpu_01.Size = New System.Drawing.Size(40, 15)
+        Me.cpu_01.TabIndex = 186
+        Me.cpu_01.Text = "CPU #"
         '
         'cpu_down
         '
@@ -1235,15 +1235,15 @@ Partial Public Class gövde
         Me.cpu_up.TabIndex = 183
         Me.cpu_up.TabStop = False
         '
-        'CpuLabel09
+        'cpu_09
         '
-        Me.CpuLabel09.AutoSize = True
-        Me.CpuLabel09.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.CpuLabel09.Location = New System.Drawing.Point(177, 133)
-        Me.CpuLabel09.Name = "cpu_09"
-        Me.CpuLabel09.Size = New System.Drawing.Size(10, 15)
-        Me.CpuLabel09.TabIndex = 170
-        Me.CpuLabel09.Text = ":"
+        Me.cpu_09.AutoSize = True
+        Me.cpu_09.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.cpu_09.Location = New System.Drawing.Point(177, 133)
+        Me.cpu_09.Name = "cpu_09"
+        Me.cpu_09.Size = New System.Drawing.Size(10, 15)
+        Me.cpu_09.TabIndex = 170
+        Me.cpu_09.Text = ":"
         '
         'cpu_thread_l
         '
@@ -1263,25 +1263,25 @@ Partial Public Class gövde
         Me.cpu_çekirdek_l.TabIndex = 162
         Me.cpu_çekirdek_l.Text = "-"
         '
-        'CpuLabel11
+        'cpu_11
         '
-        Me.CpuLabel11.AutoSize = True
-        Me.CpuLabel11.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.CpuLabel11.Location = New System.Drawing.Point(527, 33)
-        Me.CpuLabel11.Name = "cpu_11"
-        Me.CpuLabel11.Size = New System.Drawing.Size(10, 15)
-        Me.CpuLabel11.TabIndex = 166
-        Me.CpuLabel11.Text = ":"
+        Me.cpu_11.AutoSize = True
+        Me.cpu_11.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.cpu_11.Location = New System.Drawing.Point(527, 33)
+        Me.cpu_11.Name = "cpu_11"
+        Me.cpu_11.Size = New System.Drawing.Size(10, 15)
+        Me.cpu_11.TabIndex = 166
+        Me.cpu_11.Text = ":"
         '
-        'CpuLabel10
+        'cpu_10
         '
-        Me.CpuLabel10.AutoSize = True
-        Me.CpuLabel10.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.CpuLabel10.Location = New System.Drawing.Point(527, 13)
-        Me.CpuLabel10.Name = "cpu_10"
-        Me.CpuLabel10.Size = New System.Drawing.Size(10, 15)
-        Me.CpuLabel10.TabIndex = 163
-        Me.CpuLabel10.Text = ":"
+        Me.cpu_10.AutoSize = True
+        Me.cpu_10.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.cpu_10.Location = New System.Drawing.Point(527, 13)
+        Me.cpu_10.Name = "cpu_10"
+        Me.cpu_10.Size = New System.Drawing.Size(10, 15)
+        Me.cpu_10.TabIndex = 163
+        Me.cpu_10.Text = ":"
         '
         'cpu_kullanım_l
         '
@@ -1302,45 +1302,45 @@ Partial Public Class gövde
         Me.cpu_19.TabIndex = 160
         Me.cpu_19.Text = ":"
         '
-        'CpuValue7Label
+        'cpu_07
         '
-        Me.CpuValue7Label.AutoSize = True
-        Me.CpuValue7Label.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.CpuValue7Label.Location = New System.Drawing.Point(177, 93)
-        Me.CpuValue7Label.Name = "cpu_07"
-        Me.CpuValue7Label.Size = New System.Drawing.Size(10, 15)
-        Me.CpuValue7Label.TabIndex = 113
-        Me.CpuValue7Label.Text = ":"
+        Me.cpu_07.AutoSize = True
+        Me.cpu_07.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.cpu_07.Location = New System.Drawing.Point(177, 93)
+        Me.cpu_07.Name = "cpu_07"
+        Me.cpu_07.Size = New System.Drawing.Size(10, 15)
+        Me.cpu_07.TabIndex = 113
+        Me.cpu_07.Text = ":"
         '
-        'CpuValue6Label
+        'cpu_06
         '
-        Me.CpuValue6Label.AutoSize = True
-        Me.CpuValue6Label.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.CpuValue6Label.Location = New System.Drawing.Point(177, 73)
-        Me.CpuValue6Label.Name = "cpu_06"
-        Me.CpuValue6Label.Size = New System.Drawing.Size(10, 15)
-        Me.CpuValue6Label.TabIndex = 99
-        Me.CpuValue6Label.Text = ":"
+        Me.cpu_06.AutoSize = True
+        Me.cpu_06.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.cpu_06.Location = New System.Drawing.Point(177, 73)
+        Me.cpu_06.Name = "cpu_06"
+        Me.cpu_06.Size = New System.Drawing.Size(10, 15)
+        Me.cpu_06.TabIndex = 99
+        Me.cpu_06.Text = ":"
         '
-        'CpuValue4Label
+        'cpu_04
         '
-        Me.CpuValue4Label.AutoSize = True
-        Me.CpuValue4Label.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.CpuValue4Label.Location = New System.Drawing.Point(177, 33)
-        Me.CpuValue4Label.Name = "cpu_04"
-        Me.CpuValue4Label.Size = New System.Drawing.Size(10, 15)
-        Me.CpuValue4Label.TabIndex = 97
-        Me.CpuValue4Label.Text = ":"
+        Me.cpu_04.AutoSize = True
+        Me.cpu_04.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.cpu_04.Location = New System.Drawing.Point(177, 33)
+        Me.cpu_04.Name = "cpu_04"
+        Me.cpu_04.Size = New System.Drawing.Size(10, 15)
+        Me.cpu_04.TabIndex = 97
+        Me.cpu_04.Text = ":"
         '
-        'CpuLabel03
+        'cpu_03
         '
-        Me.CpuLabel03.AutoSize = True
-        Me.CpuLabel03.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.CpuLabel03.Location = New System.Drawing.Point(177, 13)
-        Me.CpuLabel03.Name = "cpu_03"
-        Me.CpuLabel03.Size = New System.Drawing.Size(10, 15)
-        Me.CpuLabel03.TabIndex = 95
-        Me.CpuLabel03.Text = ":"
+        Me.cpu_03.AutoSize = True
+        Me.cpu_03.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.cpu_03.Location = New System.Drawing.Point(177, 13)
+        Me.cpu_03.Name = "cpu_03"
+        Me.cpu_03.Size = New System.Drawing.Size(10, 15)
+        Me.cpu_03.TabIndex = 95
+        Me.cpu_03.Text = ":"
         '
         'cpu_oc_l
         '
@@ -1525,25 +1525,25 @@ Partial Public Class gövde
         Me.cpu_20.TabIndex = 151
         Me.cpu_20.Text = ":"
         '
-        'CpuLabel15
+        'cpu_15
         '
-        Me.CpuLabel15.AutoSize = True
-        Me.CpuLabel15.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.CpuLabel15.Location = New System.Drawing.Point(527, 113)
-        Me.CpuLabel15.Name = "cpu_15"
-        Me.CpuLabel15.Size = New System.Drawing.Size(10, 15)
-        Me.CpuLabel15.TabIndex = 148
-        Me.CpuLabel15.Text = ":"
+        Me.cpu_15.AutoSize = True
+        Me.cpu_15.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.cpu_15.Location = New System.Drawing.Point(527, 113)
+        Me.cpu_15.Name = "cpu_15"
+        Me.cpu_15.Size = New System.Drawing.Size(10, 15)
+        Me.cpu_15.TabIndex = 148
+        Me.cpu_15.Text = ":"
         '
-        'CpuLabel14
+        'cpu_14
         '
-        Me.CpuLabel14.AutoSize = True
-        Me.CpuLabel14.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.CpuLabel14.Location = New System.Drawing.Point(527, 93)
-        Me.CpuLabel14.Name = "cpu_14"
-        Me.CpuLabel14.Size = New System.Drawing.Size(10, 15)
-        Me.CpuLabel14.TabIndex = 145
-        Me.CpuLabel14.Text = ":"
+        Me.cpu_14.AutoSize = True
+        Me.cpu_14.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.cpu_14.Location = New System.Drawing.Point(527, 93)
+        Me.cpu_14.Name = "cpu_14"
+        Me.cpu_14.Size = New System.Drawing.Size(10, 15)
+        Me.cpu_14.TabIndex = 145
+        Me.cpu_14.Text = ":"
         '
         'cpu_21
         '
@@ -1565,25 +1565,25 @@ Partial Public Class gövde
         Me.cpu_16.TabIndex = 139
         Me.cpu_16.Text = ":"
         '
-        'CpuLabel13
+        'cpu_13
         '
-        Me.CpuLabel13.AutoSize = True
-        Me.CpuLabel13.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.CpuLabel13.Location = New System.Drawing.Point(527, 73)
-        Me.CpuLabel13.Name = "cpu_13"
-        Me.CpuLabel13.Size = New System.Drawing.Size(10, 15)
-        Me.CpuLabel13.TabIndex = 136
-        Me.CpuLabel13.Text = ":"
+        Me.cpu_13.AutoSize = True
+        Me.cpu_13.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.cpu_13.Location = New System.Drawing.Point(527, 73)
+        Me.cpu_13.Name = "cpu_13"
+        Me.cpu_13.Size = New System.Drawing.Size(10, 15)
+        Me.cpu_13.TabIndex = 136
+        Me.cpu_13.Text = ":"
         '
-        'CpuLabel12
+        'cpu_12
         '
-        Me.CpuLabel12.AutoSize = True
-        Me.CpuLabel12.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.CpuLabel12.Location = New System.Drawing.Point(527, 53)
-        Me.CpuLabel12.Name = "cpu_12"
-        Me.CpuLabel12.Size = New System.Drawing.Size(10, 15)
-        Me.CpuLabel12.TabIndex = 133
-        Me.CpuLabel12.Text = ":"
+        Me.cpu_12.AutoSize = True
+        Me.cpu_12.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.cpu_12.Location = New System.Drawing.Point(527, 53)
+        Me.cpu_12.Name = "cpu_12"
+        Me.cpu_12.Size = New System.Drawing.Size(10, 15)
+        Me.cpu_12.TabIndex = 133
+        Me.cpu_12.Text = ":"
         '
         'cpu_22
         '
@@ -1615,15 +1615,15 @@ Partial Public Class gövde
         Me.cpu_23.TabIndex = 119
         Me.cpu_23.Text = ":"
         '
-        'CpuLabel05
+        'cpu_05
         '
-        Me.CpuLabel05.AutoSize = True
-        Me.CpuLabel05.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.CpuLabel05.Location = New System.Drawing.Point(177, 53)
-        Me.CpuLabel05.Name = "cpu_05"
-        Me.CpuLabel05.Size = New System.Drawing.Size(10, 15)
-        Me.CpuLabel05.TabIndex = 101
-        Me.CpuLabel05.Text = ":"
+        Me.cpu_05.AutoSize = True
+        Me.cpu_05.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.cpu_05.Location = New System.Drawing.Point(177, 53)
+        Me.cpu_05.Name = "cpu_05"
+        Me.cpu_05.Size = New System.Drawing.Size(10, 15)
+        Me.cpu_05.TabIndex = 101
+        Me.cpu_05.Text = ":"
         '
         'cpu_logo
         '
@@ -1785,9 +1785,7 @@ Partial Public Class gövde
     Friend WithEvents ram_18 As System.Windows.Forms.Label
     Friend WithEvents ram_17 As System.Windows.Forms.Label
     Friend WithEvents ram_19 As System.Windows.Forms.Label
-    Friend WithEvents HddGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents HddLabel07 As System.Windows.Forms.Label
-    Friend WithEvents CpuLabel08 As System.Windows.Forms.Label
+    Friend WithEvents cpu_08 As System.Windows.Forms.Label
     Friend WithEvents cpu_rev_l As System.Windows.Forms.Label
     Friend WithEvents menü_xml As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menü_it As System.Windows.Forms.ToolStripMenuItem
@@ -1795,43 +1793,43 @@ Partial Public Class gövde
     Friend WithEvents menü_kapat As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ram_voltaj As System.Windows.Forms.TextBox
     Friend WithEvents ram_voltaj_l As System.Windows.Forms.Label
-    Friend WithEvents Ram27Label As System.Windows.Forms.Label
+    Friend WithEvents ram_27 As System.Windows.Forms.Label
     Friend WithEvents cpu_ısı_l As System.Windows.Forms.Label
-    Friend WithEvents CpuLabel25 As System.Windows.Forms.Label
+    Friend WithEvents cpu_25 As System.Windows.Forms.Label
     Friend WithEvents ram_dw As System.Windows.Forms.TextBox
-    Friend WithEvents Ram21Label As System.Windows.Forms.Label
+    Friend WithEvents ram_21 As System.Windows.Forms.Label
     Friend WithEvents ram_dw_l As System.Windows.Forms.Label
     Friend WithEvents tab_vga As System.Windows.Forms.TabPage
     Friend WithEvents vga_logo As System.Windows.Forms.PictureBox
     Friend WithEvents vga_index As System.Windows.Forms.Label
-    Friend WithEvents Vga01Label As System.Windows.Forms.Label
+    Friend WithEvents vga_01 As System.Windows.Forms.Label
     Friend WithEvents vga_down As System.Windows.Forms.PictureBox
-    Friend WithEvents VgaUpButton As System.Windows.Forms.PictureBox
+    Friend WithEvents vga_up As System.Windows.Forms.PictureBox
     Friend WithEvents mbo_logo As System.Windows.Forms.PictureBox
-    Friend WithEvents MotherboardVoltage12V As System.Windows.Forms.TextBox
-    Friend WithEvents MotherboardVoltage12VLabel As System.Windows.Forms.Label
-    Friend WithEvents MotherboardLabel07 As System.Windows.Forms.Label
-    Friend WithEvents MotherboardFan As System.Windows.Forms.TextBox
-    Friend WithEvents MotherboardFanLabel As System.Windows.Forms.Label
-    Friend WithEvents MotherboardLabel12 As System.Windows.Forms.Label
+    Friend WithEvents mbo_12v As System.Windows.Forms.TextBox
+    Friend WithEvents mbo_12v_l As System.Windows.Forms.Label
+    Friend WithEvents mbo_07 As System.Windows.Forms.Label
+    Friend WithEvents mbo_fan As System.Windows.Forms.TextBox
+    Friend WithEvents mbo_fan_l As System.Windows.Forms.Label
+    Friend WithEvents mbo_12 As System.Windows.Forms.Label
     Friend WithEvents mbo_ısı As System.Windows.Forms.TextBox
     Friend WithEvents mbo_ısı_l As System.Windows.Forms.Label
-    Friend WithEvents MotherboardLabel11 As System.Windows.Forms.Label
-    Friend WithEvents MotherboardStandby5V As System.Windows.Forms.TextBox
-    Friend WithEvents MotherboardStandby5VLabel As System.Windows.Forms.Label
-    Friend WithEvents MotherboardLabel10 As System.Windows.Forms.Label
-    Friend WithEvents MotherboardVoltage5V As System.Windows.Forms.TextBox
-    Friend WithEvents MotherboardVoltage5VLabel As System.Windows.Forms.Label
-    Friend WithEvents MotherboardLabel09 As System.Windows.Forms.Label
-    Friend WithEvents MotherboardVoltage3V As System.Windows.Forms.TextBox
-    Friend WithEvents MotherboardVoltage3VLabel As System.Windows.Forms.Label
-    Friend WithEvents MotherboardLabel08 As System.Windows.Forms.Label
+    Friend WithEvents mbo_11 As System.Windows.Forms.Label
+    Friend WithEvents mbo_5vsb As System.Windows.Forms.TextBox
+    Friend WithEvents mbo_5vsb_l As System.Windows.Forms.Label
+    Friend WithEvents mbo_10 As System.Windows.Forms.Label
+    Friend WithEvents mbo_5v As System.Windows.Forms.TextBox
+    Friend WithEvents mbo_5v_l As System.Windows.Forms.Label
+    Friend WithEvents mbo_09 As System.Windows.Forms.Label
+    Friend WithEvents mbo_3v As System.Windows.Forms.TextBox
+    Friend WithEvents mbo_3v_l As System.Windows.Forms.Label
+    Friend WithEvents mbo_08 As System.Windows.Forms.Label
     Friend WithEvents win_sp As System.Windows.Forms.TextBox
     Friend WithEvents win_sürüm As System.Windows.Forms.TextBox
     Friend WithEvents win_ad As System.Windows.Forms.TextBox
     Friend WithEvents hdd_ısı As System.Windows.Forms.TextBox
     Friend WithEvents hdd_ısı_l As System.Windows.Forms.Label
-    Friend WithEvents HddLabel08 As System.Windows.Forms.Label
+    Friend WithEvents hdd_08 As System.Windows.Forms.Label
     ''' <summary>
     ''' A Label shows only the text it is given. A value longer than its AutoSize or fixed width
     ''' allows is cut off, not wrapped, unless the Label's size permits wrapping.
@@ -1866,30 +1864,30 @@ Partial Public Class gövde
     Friend WithEvents winsat_pc As System.Windows.Forms.Label
     Friend WithEvents winsat_pc_c As System.Windows.Forms.PictureBox
     Friend WithEvents hdd_üretici As System.Windows.Forms.TextBox
-    Friend WithEvents HddLabel02 As System.Windows.Forms.Label
+    Friend WithEvents hdd_02 As System.Windows.Forms.Label
     Friend WithEvents hdd_üretici_l As System.Windows.Forms.Label
     Friend WithEvents hdd_yapı As System.Windows.Forms.TextBox
     Friend WithEvents hdd_performans As System.Windows.Forms.TextBox
     Friend WithEvents hdd_yapı_l As System.Windows.Forms.Label
-    Friend WithEvents HddLabel10 As System.Windows.Forms.Label
-    Friend WithEvents HddLabel09 As System.Windows.Forms.Label
+    Friend WithEvents hdd_10 As System.Windows.Forms.Label
+    Friend WithEvents hdd_09 As System.Windows.Forms.Label
     Friend WithEvents hdd_performans_l As System.Windows.Forms.Label
-    Friend WithEvents OddGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents OddLabel01 As System.Windows.Forms.Label
+    Friend WithEvents odd_g As System.Windows.Forms.GroupBox
+    Friend WithEvents odd_01 As System.Windows.Forms.Label
 
-    Friend WithEvents HddValue6Label As System.Windows.Forms.Label
-    Friend WithEvents HddValue5Label As System.Windows.Forms.Label
+    Friend WithEvents hdd_06 As System.Windows.Forms.Label
+    Friend WithEvents hdd_05 As System.Windows.Forms.Label
     Friend WithEvents hdd_boyut_l As System.Windows.Forms.Label
-    Friend WithEvents HddFirmwareLabel As System.Windows.Forms.Label
+    Friend WithEvents hdd_fw_l As System.Windows.Forms.Label
     Friend WithEvents hdd_tür_l As System.Windows.Forms.Label
     Friend WithEvents mbo_slot_l As System.Windows.Forms.Label
     Friend WithEvents mbo_güney_l As System.Windows.Forms.Label
     Friend WithEvents mbo_kuzey_l As System.Windows.Forms.Label
     Friend WithEvents mbo_üretici_l As System.Windows.Forms.Label
-    Friend WithEvents MotherboardValue6Label As System.Windows.Forms.Label
-    Friend WithEvents MotherboardValue5Label As System.Windows.Forms.Label
-    Friend WithEvents MotherboardValue4Label As System.Windows.Forms.Label
-    Friend WithEvents MotherboardValue2Label As System.Windows.Forms.Label
+    Friend WithEvents mbo_06 As System.Windows.Forms.Label
+    Friend WithEvents mbo_05 As System.Windows.Forms.Label
+    Friend WithEvents mbo_04 As System.Windows.Forms.Label
+    Friend WithEvents mbo_02 As System.Windows.Forms.Label
     Friend WithEvents winsat_test As System.Windows.Forms.ListView
     Friend WithEvents winsat_hw_c As System.Windows.Forms.ColumnHeader
     Friend WithEvents winsat_test_c As System.Windows.Forms.ColumnHeader
@@ -1910,13 +1908,13 @@ Partial Public Class gövde
     Friend WithEvents winsat_spot As System.Windows.Forms.Label
     Friend WithEvents winsat_ad As System.Windows.Forms.Label
     Friend WithEvents winsat_run As System.Windows.Forms.Button
-    Friend WithEvents UploadGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents up_g As System.Windows.Forms.GroupBox
     Friend WithEvents up_fake As System.Windows.Forms.TextBox
     Friend WithEvents up_pass_l As System.Windows.Forms.Label
     Friend WithEvents up_pass As System.Windows.Forms.TextBox
     Friend WithEvents up_nick_l As System.Windows.Forms.Label
     Friend WithEvents up_nick As System.Windows.Forms.TextBox
-    Friend WithEvents UploadHardwareRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents up_lanlavio As System.Windows.Forms.RadioButton
     Friend WithEvents up_anonim As System.Windows.Forms.RadioButton
     Friend WithEvents up_run As System.Windows.Forms.Button
     Friend WithEvents up_run_l As System.Windows.Forms.Label
@@ -1947,7 +1945,7 @@ Partial Public Class gövde
     Friend WithEvents menü_de As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menü_fr As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menü_cn As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents LogoPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents logo As System.Windows.Forms.PictureBox
     Friend WithEvents animasyon As System.Windows.Forms.Timer
     Friend WithEvents winsat_run_l As System.Windows.Forms.Label
     Friend WithEvents winsat_cpu_r As System.Windows.Forms.PictureBox
@@ -1959,57 +1957,57 @@ Partial Public Class gövde
     Friend WithEvents menü_ocp As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents cpu_thread_l As System.Windows.Forms.Label
     Friend WithEvents cpu_çekirdek_l As System.Windows.Forms.Label
-    Friend WithEvents CpuValue7Label As System.Windows.Forms.Label
-    Friend WithEvents CpuValue6Label As System.Windows.Forms.Label
-    Friend WithEvents CpuValue4Label As System.Windows.Forms.Label
+    Friend WithEvents cpu_07 As System.Windows.Forms.Label
+    Friend WithEvents cpu_06 As System.Windows.Forms.Label
+    Friend WithEvents cpu_04 As System.Windows.Forms.Label
 
-    Friend WithEvents CpuLabel03 As System.Windows.Forms.Label
-    Friend WithEvents CpuLabel05 As System.Windows.Forms.Label
-    Friend WithEvents CpuLabel11 As System.Windows.Forms.Label
-    Friend WithEvents CpuLabel10 As System.Windows.Forms.Label
-    Friend WithEvents CpuLabel15 As System.Windows.Forms.Label
-    Friend WithEvents CpuLabel14 As System.Windows.Forms.Label
-    Friend WithEvents CpuLabel13 As System.Windows.Forms.Label
-    Friend WithEvents CpuLabel12 As System.Windows.Forms.Label
-    Friend WithEvents CpuLabel09 As System.Windows.Forms.Label
-    Friend WithEvents EthernetGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents EthernetLabel05 As System.Windows.Forms.Label
-    Friend WithEvents EthernetLabel03 As System.Windows.Forms.Label
+    Friend WithEvents cpu_03 As System.Windows.Forms.Label
+    Friend WithEvents cpu_05 As System.Windows.Forms.Label
+    Friend WithEvents cpu_11 As System.Windows.Forms.Label
+    Friend WithEvents cpu_10 As System.Windows.Forms.Label
+    Friend WithEvents cpu_15 As System.Windows.Forms.Label
+    Friend WithEvents cpu_14 As System.Windows.Forms.Label
+    Friend WithEvents cpu_13 As System.Windows.Forms.Label
+    Friend WithEvents cpu_12 As System.Windows.Forms.Label
+    Friend WithEvents cpu_09 As System.Windows.Forms.Label
+    Friend WithEvents eth_g As System.Windows.Forms.GroupBox
+    Friend WithEvents eth_05 As System.Windows.Forms.Label
+    Friend WithEvents eth_03 As System.Windows.Forms.Label
     Friend WithEvents eth_mac_l As System.Windows.Forms.Label
     Friend WithEvents eth_tür_l As System.Windows.Forms.Label
-    Friend WithEvents EthernetLabel04 As System.Windows.Forms.Label
+    Friend WithEvents eth_04 As System.Windows.Forms.Label
     Friend WithEvents eth_hız_l As System.Windows.Forms.Label
-    Friend WithEvents EthernetLabel02 As System.Windows.Forms.Label
+    Friend WithEvents eth_02 As System.Windows.Forms.Label
     Friend WithEvents eth_model_l As System.Windows.Forms.Label
-    Friend WithEvents HddLabel04 As System.Windows.Forms.Label
+    Friend WithEvents hdd_04 As System.Windows.Forms.Label
     Friend WithEvents hdd_model_l As System.Windows.Forms.Label
     Friend WithEvents mbo_bios_l As System.Windows.Forms.Label
-    Friend WithEvents MotherboardLabel13 As System.Windows.Forms.Label
-    Friend WithEvents MotherboardLabel01 As System.Windows.Forms.Label
+    Friend WithEvents mbo_13 As System.Windows.Forms.Label
+    Friend WithEvents mbo_01 As System.Windows.Forms.Label
     Friend WithEvents mbo_model_l As System.Windows.Forms.Label
     Friend WithEvents image_bos As System.Windows.Forms.ImageList
     Friend WithEvents eth_model As System.Windows.Forms.TextBox
     Friend WithEvents eth_ortak As System.Windows.Forms.TextBox
     Friend WithEvents eth_mac As System.Windows.Forms.TextBox
     Friend WithEvents eth_tür As System.Windows.Forms.TextBox
-    Friend WithEvents EthUpButton As System.Windows.Forms.PictureBox
+    Friend WithEvents eth_up As System.Windows.Forms.PictureBox
     Friend WithEvents eth_down As System.Windows.Forms.PictureBox
     Friend WithEvents eth_index As System.Windows.Forms.Label
-    Friend WithEvents EthernetLabel01 As System.Windows.Forms.Label
-    Friend WithEvents HddLabel01 As System.Windows.Forms.Label
+    Friend WithEvents eth_01 As System.Windows.Forms.Label
+    Friend WithEvents hdd_01 As System.Windows.Forms.Label
     Friend WithEvents hdd_index As System.Windows.Forms.Label
     Friend WithEvents hdd_down As System.Windows.Forms.PictureBox
-    Friend WithEvents HddUpButton As System.Windows.Forms.PictureBox
+    Friend WithEvents hdd_up As System.Windows.Forms.PictureBox
     Friend WithEvents ram_index As System.Windows.Forms.Label
     Friend WithEvents ram_down As System.Windows.Forms.PictureBox
     Friend WithEvents ram_up As System.Windows.Forms.PictureBox
-    Friend WithEvents RamLabel16 As System.Windows.Forms.Label
+    Friend WithEvents ram_16 As System.Windows.Forms.Label
     Friend WithEvents cpu_index As System.Windows.Forms.Label
-    Friend WithEvents CpuLabel01 As System.Windows.Forms.Label
+    Friend WithEvents cpu_01 As System.Windows.Forms.Label
     Friend WithEvents cpu_down As System.Windows.Forms.PictureBox
     Friend WithEvents cpu_up As System.Windows.Forms.PictureBox
     Friend WithEvents hdd_boyut As System.Windows.Forms.TextBox
-    Friend WithEvents HddFirmware As System.Windows.Forms.TextBox
+    Friend WithEvents hdd_fw As System.Windows.Forms.TextBox
     Friend WithEvents hdd_tür As System.Windows.Forms.TextBox
     Friend WithEvents hdd_model As System.Windows.Forms.TextBox
     Friend WithEvents mbo_bios As System.Windows.Forms.TextBox
@@ -2055,17 +2053,17 @@ Partial Public Class gövde
     Friend WithEvents cpu_model As System.Windows.Forms.TextBox
     Friend WithEvents cpu_fan As System.Windows.Forms.TextBox
     Friend WithEvents cpu_vcore As System.Windows.Forms.TextBox
-    Friend WithEvents CpuFsbBox As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_fsb As System.Windows.Forms.TextBox
     Friend WithEvents cpu_saat As System.Windows.Forms.TextBox
     Friend WithEvents cpu_çarpan As System.Windows.Forms.TextBox
 
     Friend WithEvents odd_index As System.Windows.Forms.Label
     Friend WithEvents odd_down As System.Windows.Forms.PictureBox
-    Friend WithEvents OddUpButton As System.Windows.Forms.PictureBox
+    Friend WithEvents odd_up As System.Windows.Forms.PictureBox
     Friend WithEvents odd_tür As System.Windows.Forms.TextBox
     Friend WithEvents odd_model As System.Windows.Forms.TextBox
-    Friend WithEvents OpticalDriveCaptionThree As System.Windows.Forms.Label
-    Friend WithEvents OpticalDriveCaptionTwo As System.Windows.Forms.Label
+    Friend WithEvents odd_03 As System.Windows.Forms.Label
+    Friend WithEvents odd_02 As System.Windows.Forms.Label
     Friend WithEvents odd_model_l As System.Windows.Forms.Label
     Friend WithEvents odd_tür_l As System.Windows.Forms.Label
     Friend WithEvents hdd_seri As System.Windows.Forms.TextBox
@@ -2079,12 +2077,12 @@ Partial Public Class gövde
     Friend WithEvents vga_gpuhız As System.Windows.Forms.TextBox
     Friend WithEvents VideoGpuSpeedCaption As System.Windows.Forms.Label
     Friend WithEvents vga_gpuhız_l As System.Windows.Forms.Label
-    Friend WithEvents VideoGpuMax As System.Windows.Forms.TextBox
+    Friend WithEvents vga_gpumax As System.Windows.Forms.TextBox
     Friend WithEvents VideoGpuMaxCaption As System.Windows.Forms.Label
-    Friend WithEvents VideoGpuMaxLabel As System.Windows.Forms.Label
-    Friend WithEvents VideoGpuOverclock As System.Windows.Forms.TextBox
+    Friend WithEvents vga_gpumax_l As System.Windows.Forms.Label
+    Friend WithEvents vga_gpuoc As System.Windows.Forms.TextBox
     Friend WithEvents VideoGpuOverclockCaption As System.Windows.Forms.Label
-    Friend WithEvents VideoGpuOverclockLabel As System.Windows.Forms.Label
+    Friend WithEvents vga_gpuoc_l As System.Windows.Forms.Label
     Friend WithEvents vga_ram_g As System.Windows.Forms.GroupBox
     Friend WithEvents vga_ramhız As System.Windows.Forms.TextBox
     Friend WithEvents VideoRamSpeedCaption As System.Windows.Forms.Label
@@ -2109,11 +2107,11 @@ Partial Public Class gövde
     Friend WithEvents VideoProfileCaption As System.Windows.Forms.Label
     Friend WithEvents vga_profil_l As System.Windows.Forms.Label
     Friend WithEvents vga_arabirim As System.Windows.Forms.TextBox
-    Friend WithEvents VideoGpu As System.Windows.Forms.TextBox
+    Friend WithEvents vga_gpu As System.Windows.Forms.TextBox
     Friend WithEvents vga_model As System.Windows.Forms.TextBox
     Friend WithEvents vga_seri As System.Windows.Forms.TextBox
     Friend WithEvents vga_üretici As System.Windows.Forms.TextBox
-    Friend WithEvents VideoFan As System.Windows.Forms.TextBox
+    Friend WithEvents vga_fan As System.Windows.Forms.TextBox
     Friend WithEvents vga_ısı As System.Windows.Forms.TextBox
     Friend WithEvents vga_bus As System.Windows.Forms.TextBox
     Friend WithEvents vga_ramsize As System.Windows.Forms.TextBox
@@ -2121,13 +2119,13 @@ Partial Public Class gövde
     Friend WithEvents VideoProcessNode As System.Windows.Forms.TextBox
     Friend WithEvents vga_transistor_l As System.Windows.Forms.Label
     Friend WithEvents VideoProcessNodeLabel As System.Windows.Forms.Label
-    Friend WithEvents VideoCaptionNine As System.Windows.Forms.Label
-    Friend WithEvents VideoCaptionEight As System.Windows.Forms.Label
-    Friend WithEvents VideoCaptionSix As System.Windows.Forms.Label
-    Friend WithEvents VideoCaptionFive As System.Windows.Forms.Label
-    Friend WithEvents VideoCaptionThree As System.Windows.Forms.Label
-    Friend WithEvents VideoCaptionTwo As System.Windows.Forms.Label
-    Friend WithEvents VideoFanLabel As System.Windows.Forms.Label
+    Friend WithEvents vga_09 As System.Windows.Forms.Label
+    Friend WithEvents vga_08 As System.Windows.Forms.Label
+    Friend WithEvents vga_06 As System.Windows.Forms.Label
+    Friend WithEvents vga_05 As System.Windows.Forms.Label
+    Friend WithEvents vga_03 As System.Windows.Forms.Label
+    Friend WithEvents vga_02 As System.Windows.Forms.Label
+    Friend WithEvents vga_fan_l As System.Windows.Forms.Label
     Friend WithEvents vga_ısı_l As System.Windows.Forms.Label
     Friend WithEvents vga_bus_l As System.Windows.Forms.Label
     Friend WithEvents vga_ram_l As System.Windows.Forms.Label
@@ -2136,11 +2134,11 @@ Partial Public Class gövde
     Friend WithEvents vga_gpu_l As System.Windows.Forms.Label
     Friend WithEvents vga_seri_l As System.Windows.Forms.Label
     Friend WithEvents vga_üretici_l As System.Windows.Forms.Label
-    Friend WithEvents VideoCaptionThirteen As System.Windows.Forms.Label
-    Friend WithEvents VideoCaptionTwelve As System.Windows.Forms.Label
-    Friend WithEvents VideoCaptionEleven As System.Windows.Forms.Label
-    Friend WithEvents VideoCaptionTen As System.Windows.Forms.Label
-    Friend WithEvents VideoCaptionFour As System.Windows.Forms.Label
+    Friend WithEvents vga_13 As System.Windows.Forms.Label
+    Friend WithEvents vga_12 As System.Windows.Forms.Label
+    Friend WithEvents vga_11 As System.Windows.Forms.Label
+    Friend WithEvents vga_10 As System.Windows.Forms.Label
+    Friend WithEvents vga_04 As System.Windows.Forms.Label
     Friend WithEvents vga_directx As System.Windows.Forms.TextBox
     Friend WithEvents VideoDirectXCaption As System.Windows.Forms.Label
     Friend WithEvents vga_directx_l As System.Windows.Forms.Label
@@ -2151,47 +2149,47 @@ Partial Public Class gövde
     Friend WithEvents vga_bandw As System.Windows.Forms.TextBox
     Friend WithEvents VideoDdrStandard As System.Windows.Forms.TextBox
     Friend WithEvents vga_opengl As System.Windows.Forms.TextBox
-    Friend WithEvents VideoCaptionTwentyEight As System.Windows.Forms.Label
-    Friend WithEvents VideoCaptionTwentySeven As System.Windows.Forms.Label
-    Friend WithEvents VideoCaptionTwentySix As System.Windows.Forms.Label
-    Friend WithEvents VideoCaptionTwentyFive As System.Windows.Forms.Label
+    Friend WithEvents vga_28 As System.Windows.Forms.Label
+    Friend WithEvents vga_27 As System.Windows.Forms.Label
+    Friend WithEvents vga_26 As System.Windows.Forms.Label
+    Friend WithEvents vga_25 As System.Windows.Forms.Label
     Friend WithEvents vga_shader_l As System.Windows.Forms.Label
     Friend WithEvents vga_bandw_l As System.Windows.Forms.Label
     Friend WithEvents vga_opengl_l As System.Windows.Forms.Label
     Friend WithEvents VideoDdrStandardLabel As System.Windows.Forms.Label
     Friend WithEvents VideoPixelFillRate As System.Windows.Forms.TextBox
-    Friend WithEvents VideoCaptionThirty As System.Windows.Forms.Label
+    Friend WithEvents vga_30 As System.Windows.Forms.Label
     Friend WithEvents VideoPixelFillRateLabel As System.Windows.Forms.Label
     Friend WithEvents vga_flops As System.Windows.Forms.TextBox
-    Friend WithEvents VideoCaptionTwentyNine As System.Windows.Forms.Label
+    Friend WithEvents vga_29 As System.Windows.Forms.Label
 
     Friend WithEvents vga_flops_l As Label
     Friend WithEvents vga_vshader As TextBox
     Friend WithEvents vga_pixel As TextBox
     Friend WithEvents vga_vertex As TextBox
-    Friend WithEvents VgaTfrBox As TextBox
-    Friend WithEvents VgaCaption34 As Label
-    Friend WithEvents VgaCaption33 As Label
-    Friend WithEvents VgaCaption32 As Label
-    Friend WithEvents VgaCaption31 As Label
+    Friend WithEvents vga_tfr As TextBox
+    Friend WithEvents vga_34 As Label
+    Friend WithEvents vga_33 As Label
+    Friend WithEvents vga_32 As Label
+    Friend WithEvents vga_31 As Label
     Friend WithEvents vga_vshader_l As Label
     Friend WithEvents vga_pixel_l As Label
-    Friend WithEvents VgaTfrLabel As Label
+    Friend WithEvents vga_tfr_l As Label
     Friend WithEvents vga_vertex_l As Label
     Friend WithEvents vga_ffpipe As TextBox
-    Friend WithEvents VgaCaption36 As Label
+    Friend WithEvents vga_36 As Label
     Friend WithEvents vga_ffpipe_l As Label
-    Friend WithEvents VgaScpuBox As TextBox
-    Friend WithEvents VgaCaption35 As Label
-    Friend WithEvents VgaScpuLabel As Label
+    Friend WithEvents vga_scpu As TextBox
+    Friend WithEvents vga_35 As Label
+    Friend WithEvents vga_scpu_l As Label
     Friend WithEvents vga_pipeline As TextBox
     Friend WithEvents vga_vpipe As TextBox
     Friend WithEvents vga_raster As TextBox
     Friend WithEvents vga_texture As TextBox
-    Friend WithEvents VgaCaption40 As Label
-    Friend WithEvents VgaCaption39 As Label
-    Friend WithEvents VgaCaption38 As Label
-    Friend WithEvents VgaCaption37 As Label
+    Friend WithEvents vga_40 As Label
+    Friend WithEvents vga_39 As Label
+    Friend WithEvents vga_38 As Label
+    Friend WithEvents vga_37 As Label
     Friend WithEvents vga_pipeline_l As Label
     Friend WithEvents vga_vpipe_l As Label
     Friend WithEvents vga_texture_l As Label
@@ -2207,9 +2205,9 @@ Partial Public Class gövde
     Friend WithEvents bar_info As System.Windows.Forms.Label
     Friend WithEvents bw_info As System.ComponentModel.BackgroundWorker
     Friend WithEvents top10logo As System.Windows.Forms.PictureBox
-    Friend WithEvents CpuTdpBox As System.Windows.Forms.TextBox
+    Friend WithEvents cpu_tdp As System.Windows.Forms.TextBox
     Friend WithEvents cpu_tdp_l As System.Windows.Forms.Label
-    Friend WithEvents CpuCaption26 As System.Windows.Forms.Label
+    Friend WithEvents cpu_26 As System.Windows.Forms.Label
     Friend WithEvents image_midi As System.Windows.Forms.ImageList
     Friend WithEvents cpu_üretici As System.Windows.Forms.TextBox
     Friend WithEvents cpu_family As System.Windows.Forms.TextBox
@@ -2241,8 +2239,8 @@ Partial Public Class gövde
     Friend WithEvents menü_sayaç As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menü_sayaç_kapalı As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menü_sayaç_açık As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents UpnpWorker As System.ComponentModel.BackgroundWorker
-    Friend WithEvents WmiWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bw_upnp As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bw_wmi As System.ComponentModel.BackgroundWorker
     Friend WithEvents eth_seri_l As Label
 
     ''' <summary>

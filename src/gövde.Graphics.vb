@@ -104,7 +104,7 @@ Partial Public Class gövde
             ' supply are shown as "-".
             If (dd_gfx Is Nothing) Then 'xml dataya bilgisi yoksa
                 DataBind(vga_seri, "-")
-                DataBind(VideoGpu, dd_sdk.DisplayAdapterCodeName(VGAIndexInt))
+                DataBind(vga_gpu, dd_sdk.DisplayAdapterCodeName(VGAIndexInt))
                 Select Case amd_BusType
                     Case CPUIDSDK.BusTypes.AGP : DataBind(vga_arabirim, "AGP " & amd_Link & "x")
                     ' For example, a link of 16 gives "PCI-E x16", shown as "PCI Express x16".
@@ -132,7 +132,7 @@ Partial Public Class gövde
                 DataBind(vga_opengl, "-")
                 DataBind(vga_pixel, "-")
                 DataBind(vga_vshader, "-")
-                DataBind(VgaScpuBox, "-")
+                DataBind(vga_scpu, "-")
                 DataBind(vga_ffpipe, "-")
                 DataBind(vga_texture, "-")
                 DataBind(vga_raster, "-")
@@ -152,7 +152,7 @@ Partial Public Class gövde
 
                 'dataya yazıyoruz
                 DataBind(vga_seri, dd_gfx.Attributes("series"))
-                DataBind(VideoGpu, dd_gfx.Attributes("gpu"))
+                DataBind(vga_gpu, dd_gfx.Attributes("gpu"))
                 DataBind(vga_arabirim, dd_gfx.Attributes("interface")) : vga_arabirim.Text = vga_arabirim.Text.Replace("PCI-E", "PCI Express")
                 DataBind(VideoProcessNode, dd_gfx.Attributes("process"), " nm")
                 DataBind(vga_transistor, dd_gfx.Attributes("transistors"), " M")
@@ -166,7 +166,7 @@ Partial Public Class gövde
                 DataBind(vga_pixel, dd_gfx.Attributes("pixel_shader"))
                 DataBind(vga_vshader, dd_gfx.Attributes("vertex_shader"))
                 DataBind(vga_ffpipe, dd_gfx.Attributes("fragment_pipeline"))
-                DataBind(VgaScpuBox, dd_gfx.Attributes("shader_processor"))
+                DataBind(vga_scpu, dd_gfx.Attributes("shader_processor"))
                 DataBind(vga_texture, dd_gfx.Attributes("texture_units"))
                 DataBind(vga_vpipe, dd_gfx.Attributes("vertex_units"))
                 DataBind(vga_raster, dd_gfx.Attributes("raster_operators"))
@@ -199,7 +199,7 @@ Partial Public Class gövde
             DynamicDataBind(vga_shader, "-")
             DynamicDataBind(vga_flops, "-")
             DynamicDataBind(VideoPixelFillRate, "-")
-            DynamicDataBind(VgaTfrBox, "-")
+            DynamicDataBind(vga_tfr, "-")
             DynamicDataBind(vga_vertex, "-")
         Else
             ' A clock below 1 MHz counts as no SDK reading, and the database clock is used
@@ -238,7 +238,7 @@ Partial Public Class gövde
                 DynamicDataBind(vga_flops, VGASHADERClock * dd_gfx.Attributes("flops").Value, "", "#0.00")
             End If
             DynamicDataBind(VideoPixelFillRate, VGAGPUClock * dd_gfx.Attributes("pixel_fillrate").Value, " MP/s", "#0")
-            DynamicDataBind(VgaTfrBox, VGAGPUClock * dd_gfx.Attributes("texture_fillrate").Value, " MT/s", "#0")
+            DynamicDataBind(vga_tfr, VGAGPUClock * dd_gfx.Attributes("texture_fillrate").Value, " MT/s", "#0")
             VGAString = dd_gfx.Attributes("vertex_operations").Value
             If VGAString = "-" Then
                 DynamicDataBind(vga_vertex, "-")
@@ -251,10 +251,10 @@ Partial Public Class gövde
 
         DynamicDataBind(vga_profil, dd_sdk.DisplayAdapterPerformanceLevelName(VGAIndex, VGAPerf))
 
-        DynamicDataBind(VideoGpuMax, VGAGPURated, " MHz", "#0.00")
+        DynamicDataBind(vga_gpumax, VGAGPURated, " MHz", "#0.00")
         DynamicDataBind(vga_gpuhız, VGAGPUClock, " MHz", "#0.00")
         ' The current clock is passed before the rated clock.
-        OCDrawing(VideoGpuOverclock, VGAGPUClock, VGAGPURated)
+        OCDrawing(vga_gpuoc, VGAGPUClock, VGAGPURated)
 
         If dd_gfx Is Nothing Then
             DynamicDataBind(vga_shadermax, VGASHADERRated, " MHz", "#0.00")
@@ -277,20 +277,20 @@ Partial Public Class gövde
         DynamicDataBind(vga_ramhız, VGAMEMORYClock, " MHz", "#0.00")
         OCDrawing(vga_ramoc, VGAMEMORYClock, VGAMEMORYRated)
         DynamicDataBind(vga_ısı, dd_sdk.DisplayAdapterTemperature(VGAIndex, CPUIDSDK.DisplaySource.GPU), " °C", "#0")
-        DynamicDataBind(VideoFan, dd_sdk.DisplayAdapterFanSpeed(VGAIndex), " RPM", "#0")
+        DynamicDataBind(vga_fan, dd_sdk.DisplayAdapterFanSpeed(VGAIndex), " RPM", "#0")
     End Sub
 
     Private Sub vga_down_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles vga_down.Click
         vga_index.Text = CInt(vga_index.Text) + 1
         ' Reaching the last index stored in Tag disables the down button.
         If vga_index.Text = vga_index.Tag Then vga_down.Enabled = False
-        VgaUpButton.Enabled = True
+        vga_up.Enabled = True
     End Sub
 
-    Private Sub vga_up_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles VgaUpButton.Click
+    Private Sub vga_up_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles vga_up.Click
         vga_index.Text = CInt(vga_index.Text) - 1
         ' Index 1 is the first adapter, so the up button is disabled there.
-        If vga_index.Text = 1 Then VgaUpButton.Enabled = False
+        If vga_index.Text = 1 Then vga_up.Enabled = False
         vga_down.Enabled = True
     End Sub
 #End Region

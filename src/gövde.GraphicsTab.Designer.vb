@@ -10,19 +10,19 @@ Partial Class gövde
         'vga_other
         '
         Me.vga_other.Controls.Add(Me.vga_pipeline)
-        Me.vga_other.Controls.Add(Me.VideoCaptionTwentySeven)
+        Me.vga_other.Controls.Add(Me.vga_27)
         Me.vga_other.Controls.Add(Me.vga_vpipe)
-        Me.vga_other.Controls.Add(Me.VideoCaptionTwentyEight)
+        Me.vga_other.Controls.Add(Me.vga_28)
         Me.vga_other.Controls.Add(Me.vga_raster)
         Me.vga_other.Controls.Add(Me.vga_opengl)
         Me.vga_other.Controls.Add(Me.vga_texture)
-        Me.vga_other.Controls.Add(Me.VgaCaption40)
-        Me.vga_other.Controls.Add(Me.VgaCaption39)
+        Me.vga_other.Controls.Add(Me.vga_40)
+        Me.vga_other.Controls.Add(Me.vga_39)
         Me.vga_other.Controls.Add(Me.vga_shader)
-        Me.vga_other.Controls.Add(Me.VgaCaption38)
+        Me.vga_other.Controls.Add(Me.vga_38)
         Me.vga_other.Controls.Add(Me.VideoPowerCaption)
-        Me.vga_other.Controls.Add(Me.VideoFanLabel)
-        Me.vga_other.Controls.Add(Me.VgaCaption37)
+        Me.vga_other.Controls.Add(Me.vga_fan_l)
+        Me.vga_other.Controls.Add(Me.vga_37)
         Me.vga_other.Controls.Add(Me.vga_watt)
         Me.vga_other.Controls.Add(Me.vga_pipeline_l)
         Me.vga_other.Controls.Add(Me.vga_directx_l)
@@ -33,21 +33,21 @@ Partial Class gövde
         Me.vga_other.Controls.Add(Me.vga_raster_l)
         Me.vga_other.Controls.Add(Me.vga_vertex_l)
         Me.vga_other.Controls.Add(Me.VideoPixelFillRate)
-        Me.vga_other.Controls.Add(Me.VgaTfrLabel)
-        Me.vga_other.Controls.Add(Me.VideoCaptionThirty)
+        Me.vga_other.Controls.Add(Me.vga_tfr_l)
+        Me.vga_other.Controls.Add(Me.vga_30)
         Me.vga_other.Controls.Add(Me.vga_pixel_l)
         Me.vga_other.Controls.Add(Me.VideoPixelFillRateLabel)
         Me.vga_other.Controls.Add(Me.vga_vshader_l)
         Me.vga_other.Controls.Add(Me.vga_flops)
-        Me.vga_other.Controls.Add(Me.VgaCaption31)
-        Me.vga_other.Controls.Add(Me.VideoCaptionTwentyNine)
-        Me.vga_other.Controls.Add(Me.VgaCaption32)
+        Me.vga_other.Controls.Add(Me.vga_31)
+        Me.vga_other.Controls.Add(Me.vga_29)
+        Me.vga_other.Controls.Add(Me.vga_32)
         Me.vga_other.Controls.Add(Me.vga_flops_l)
-        Me.vga_other.Controls.Add(Me.VgaCaption33)
+        Me.vga_other.Controls.Add(Me.vga_33)
         Me.vga_other.Controls.Add(Me.vga_vshader)
-        Me.vga_other.Controls.Add(Me.VgaCaption34)
+        Me.vga_other.Controls.Add(Me.vga_34)
         Me.vga_other.Controls.Add(Me.vga_pixel)
-        Me.vga_other.Controls.Add(Me.VgaTfrBox)
+        Me.vga_other.Controls.Add(Me.vga_tfr)
         Me.vga_other.Controls.Add(Me.vga_vertex)
         Me.vga_other.Location = New System.Drawing.Point(10, 230)
         Me.vga_other.Name = "vga_other"
@@ -89,16 +89,16 @@ Partial Class gövde
         Me.vga_ffpipe.TabStop = False
         Me.vga_ffpipe.Text = "-"
         '
-        'VgaCaption36
+        'vga_36
         '
-        Me.VgaCaption36.AutoSize = True
-        Me.VgaCaption36.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VgaCaption36.Location = New System.Drawing.Point(531, 39)
-        Me.VgaCaption36.Name = "VgaCaption36"
-        Me.VgaCaption36.Size = New System.Drawing.Size(10, 15)
-        Me.VgaCaption36.TabIndex = 304
-        Me.VgaCaption36.Text = ":"
-        Me.VgaCaption36.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_36.AutoSize = True
+        Me.vga_36.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_36.Location = New System.Drawing.Point(531, 39)
+        Me.vga_36.Name = "vga_36"
+        Me.vga_36.Size = New System.Drawing.Size(10, 15)
+        Me.vga_36.TabIndex = 304
+        Me.vga_36.Text = ":"
+        Me.vga_36.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'vga_opengl_l
         '
@@ -129,17 +129,17 @@ Partial Class gövde
         Me.vga_ffpipe_l.Text = "-"
         Me.vga_ffpipe_l.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VgaScpuBox
+        'vga_scpu
         '
-        Me.VgaScpuBox.BackColor = System.Drawing.Color.White
-        Me.VgaScpuBox.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.VgaScpuBox.Location = New System.Drawing.Point(332, 18)
-        Me.VgaScpuBox.Name = "VgaScpuBox"
-        Me.VgaScpuBox.ReadOnly = True
-        Me.VgaScpuBox.Size = New System.Drawing.Size(86, 16)
-        Me.VgaScpuBox.TabIndex = 302
-        Me.VgaScpuBox.TabStop = False
-        Me.VgaScpuBox.Text = "-"
+        Me.vga_scpu.BackColor = System.Drawing.Color.White
+        Me.vga_scpu.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.vga_scpu.Location = New System.Drawing.Point(332, 18)
+        Me.vga_scpu.Name = "vga_scpu"
+        Me.vga_scpu.ReadOnly = True
+        Me.vga_scpu.Size = New System.Drawing.Size(86, 16)
+        Me.vga_scpu.TabIndex = 302
+        Me.vga_scpu.TabStop = False
+        Me.vga_scpu.Text = "-"
         '
         'vga_shader_l
         '
@@ -151,61 +151,61 @@ Partial Class gövde
         Me.vga_shader_l.Text = "-"
         Me.vga_shader_l.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VideoFan
+        'vga_fan
         '
-        Me.VideoFan.BackColor = System.Drawing.Color.White
-        Me.VideoFan.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.VideoFan.ForeColor = System.Drawing.SystemColors.HotTrack
-        Me.VideoFan.Location = New System.Drawing.Point(542, 123)
-        Me.VideoFan.Name = "VideoFan"
-        Me.VideoFan.ReadOnly = True
-        Me.VideoFan.Size = New System.Drawing.Size(86, 16)
-        Me.VideoFan.TabIndex = 256
-        Me.VideoFan.TabStop = False
-        Me.VideoFan.Text = "-"
+        Me.vga_fan.BackColor = System.Drawing.Color.White
+        Me.vga_fan.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.vga_fan.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.vga_fan.Location = New System.Drawing.Point(542, 123)
+        Me.vga_fan.Name = "vga_fan"
+        Me.vga_fan.ReadOnly = True
+        Me.vga_fan.Size = New System.Drawing.Size(86, 16)
+        Me.vga_fan.TabIndex = 256
+        Me.vga_fan.TabStop = False
+        Me.vga_fan.Text = "-"
         '
-        'VgaCaption35
+        'vga_35
         '
-        Me.VgaCaption35.AutoSize = True
-        Me.VgaCaption35.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VgaCaption35.Location = New System.Drawing.Point(531, 18)
-        Me.VgaCaption35.Name = "VgaCaption35"
-        Me.VgaCaption35.Size = New System.Drawing.Size(10, 15)
-        Me.VgaCaption35.TabIndex = 301
-        Me.VgaCaption35.Text = ":"
-        Me.VgaCaption35.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_35.AutoSize = True
+        Me.vga_35.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_35.Location = New System.Drawing.Point(531, 18)
+        Me.vga_35.Name = "vga_35"
+        Me.vga_35.Size = New System.Drawing.Size(10, 15)
+        Me.vga_35.TabIndex = 301
+        Me.vga_35.Text = ":"
+        Me.vga_35.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VideoCaptionTwentyFive
+        'vga_25
         '
-        Me.VideoCaptionTwentyFive.AutoSize = True
-        Me.VideoCaptionTwentyFive.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionTwentyFive.Location = New System.Drawing.Point(108, 60)
-        Me.VideoCaptionTwentyFive.Name = "VideoCaptionTwentyFive"
-        Me.VideoCaptionTwentyFive.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionTwentyFive.TabIndex = 34
-        Me.VideoCaptionTwentyFive.Text = ":"
-        Me.VideoCaptionTwentyFive.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_25.AutoSize = True
+        Me.vga_25.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_25.Location = New System.Drawing.Point(108, 60)
+        Me.vga_25.Name = "vga_25"
+        Me.vga_25.Size = New System.Drawing.Size(10, 15)
+        Me.vga_25.TabIndex = 34
+        Me.vga_25.Text = ":"
+        Me.vga_25.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VgaScpuLabel
+        'vga_scpu_l
         '
-        Me.VgaScpuLabel.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VgaScpuLabel.Location = New System.Drawing.Point(220, 18)
-        Me.VgaScpuLabel.Name = "VgaScpuLabel"
-        Me.VgaScpuLabel.Size = New System.Drawing.Size(104, 15)
-        Me.VgaScpuLabel.TabIndex = 300
-        Me.VgaScpuLabel.Text = "-"
-        Me.VgaScpuLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_scpu_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_scpu_l.Location = New System.Drawing.Point(220, 18)
+        Me.vga_scpu_l.Name = "vga_scpu_l"
+        Me.vga_scpu_l.Size = New System.Drawing.Size(104, 15)
+        Me.vga_scpu_l.TabIndex = 300
+        Me.vga_scpu_l.Text = "-"
+        Me.vga_scpu_l.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VideoCaptionTwentySix
+        'vga_26
         '
-        Me.VideoCaptionTwentySix.AutoSize = True
-        Me.VideoCaptionTwentySix.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionTwentySix.Location = New System.Drawing.Point(108, 81)
-        Me.VideoCaptionTwentySix.Name = "VideoCaptionTwentySix"
-        Me.VideoCaptionTwentySix.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionTwentySix.TabIndex = 36
-        Me.VideoCaptionTwentySix.Text = ":"
-        Me.VideoCaptionTwentySix.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_26.AutoSize = True
+        Me.vga_26.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_26.Location = New System.Drawing.Point(108, 81)
+        Me.vga_26.Name = "vga_26"
+        Me.vga_26.Size = New System.Drawing.Size(10, 15)
+        Me.vga_26.TabIndex = 36
+        Me.vga_26.Text = ":"
+        Me.vga_26.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'vga_pipeline
         '
@@ -219,16 +219,16 @@ Partial Class gövde
         Me.vga_pipeline.TabStop = False
         Me.vga_pipeline.Text = "-"
         '
-        'VideoCaptionTwentySeven
+        'vga_27
         '
-        Me.VideoCaptionTwentySeven.AutoSize = True
-        Me.VideoCaptionTwentySeven.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionTwentySeven.Location = New System.Drawing.Point(108, 102)
-        Me.VideoCaptionTwentySeven.Name = "VideoCaptionTwentySeven"
-        Me.VideoCaptionTwentySeven.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionTwentySeven.TabIndex = 38
-        Me.VideoCaptionTwentySeven.Text = ":"
-        Me.VideoCaptionTwentySeven.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_27.AutoSize = True
+        Me.vga_27.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_27.Location = New System.Drawing.Point(108, 102)
+        Me.vga_27.Name = "vga_27"
+        Me.vga_27.Size = New System.Drawing.Size(10, 15)
+        Me.vga_27.TabIndex = 38
+        Me.vga_27.Text = ":"
+        Me.vga_27.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'vga_vpipe
         '
@@ -242,16 +242,16 @@ Partial Class gövde
         Me.vga_vpipe.TabStop = False
         Me.vga_vpipe.Text = "-"
         '
-        'VideoCaptionTwentyEight
+        'vga_28
         '
-        Me.VideoCaptionTwentyEight.AutoSize = True
-        Me.VideoCaptionTwentyEight.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionTwentyEight.Location = New System.Drawing.Point(108, 123)
-        Me.VideoCaptionTwentyEight.Name = "VideoCaptionTwentyEight"
-        Me.VideoCaptionTwentyEight.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionTwentyEight.TabIndex = 40
-        Me.VideoCaptionTwentyEight.Text = ":"
-        Me.VideoCaptionTwentyEight.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_28.AutoSize = True
+        Me.vga_28.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_28.Location = New System.Drawing.Point(108, 123)
+        Me.vga_28.Name = "vga_28"
+        Me.vga_28.Size = New System.Drawing.Size(10, 15)
+        Me.vga_28.TabIndex = 40
+        Me.vga_28.Text = ":"
+        Me.vga_28.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'vga_raster
         '
@@ -289,27 +289,27 @@ Partial Class gövde
         Me.vga_texture.TabStop = False
         Me.vga_texture.Text = "-"
         '
-        'VgaCaption40
+        'vga_40
         '
-        Me.VgaCaption40.AutoSize = True
-        Me.VgaCaption40.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VgaCaption40.Location = New System.Drawing.Point(531, 123)
-        Me.VgaCaption40.Name = "VgaCaption40"
-        Me.VgaCaption40.Size = New System.Drawing.Size(10, 15)
-        Me.VgaCaption40.TabIndex = 295
-        Me.VgaCaption40.Text = ":"
-        Me.VgaCaption40.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_40.AutoSize = True
+        Me.vga_40.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_40.Location = New System.Drawing.Point(531, 123)
+        Me.vga_40.Name = "vga_40"
+        Me.vga_40.Size = New System.Drawing.Size(10, 15)
+        Me.vga_40.TabIndex = 295
+        Me.vga_40.Text = ":"
+        Me.vga_40.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VgaCaption39
+        'vga_39
         '
-        Me.VgaCaption39.AutoSize = True
-        Me.VgaCaption39.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VgaCaption39.Location = New System.Drawing.Point(531, 102)
-        Me.VgaCaption39.Name = "VgaCaption39"
-        Me.VgaCaption39.Size = New System.Drawing.Size(10, 15)
-        Me.VgaCaption39.TabIndex = 293
-        Me.VgaCaption39.Text = ":"
-        Me.VgaCaption39.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_39.AutoSize = True
+        Me.vga_39.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_39.Location = New System.Drawing.Point(531, 102)
+        Me.vga_39.Name = "vga_39"
+        Me.vga_39.Size = New System.Drawing.Size(10, 15)
+        Me.vga_39.TabIndex = 293
+        Me.vga_39.Text = ":"
+        Me.vga_39.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'vga_shader
         '
@@ -324,16 +324,16 @@ Partial Class gövde
         Me.vga_shader.TabStop = False
         Me.vga_shader.Text = "-"
         '
-        'VgaCaption38
+        'vga_38
         '
-        Me.VgaCaption38.AutoSize = True
-        Me.VgaCaption38.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VgaCaption38.Location = New System.Drawing.Point(531, 81)
-        Me.VgaCaption38.Name = "VgaCaption38"
-        Me.VgaCaption38.Size = New System.Drawing.Size(10, 15)
-        Me.VgaCaption38.TabIndex = 291
-        Me.VgaCaption38.Text = ":"
-        Me.VgaCaption38.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_38.AutoSize = True
+        Me.vga_38.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_38.Location = New System.Drawing.Point(531, 81)
+        Me.vga_38.Name = "vga_38"
+        Me.vga_38.Size = New System.Drawing.Size(10, 15)
+        Me.vga_38.TabIndex = 291
+        Me.vga_38.Text = ":"
+        Me.vga_38.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'VideoPowerCaption
         '
@@ -346,25 +346,25 @@ Partial Class gövde
         Me.VideoPowerCaption.Text = ":"
         Me.VideoPowerCaption.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VideoFanLabel
+        'vga_fan_l
         '
-        Me.VideoFanLabel.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoFanLabel.Location = New System.Drawing.Point(430, 122)
-        Me.VideoFanLabel.Name = "VideoFanLabel"
-        Me.VideoFanLabel.Size = New System.Drawing.Size(104, 15)
-        Me.VideoFanLabel.TabIndex = 245
-        Me.VideoFanLabel.Text = "-"
+        Me.vga_fan_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_fan_l.Location = New System.Drawing.Point(430, 122)
+        Me.vga_fan_l.Name = "vga_fan_l"
+        Me.vga_fan_l.Size = New System.Drawing.Size(104, 15)
+        Me.vga_fan_l.TabIndex = 245
+        Me.vga_fan_l.Text = "-"
         '
-        'VgaCaption37
+        'vga_37
         '
-        Me.VgaCaption37.AutoSize = True
-        Me.VgaCaption37.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VgaCaption37.Location = New System.Drawing.Point(531, 60)
-        Me.VgaCaption37.Name = "VgaCaption37"
-        Me.VgaCaption37.Size = New System.Drawing.Size(10, 15)
-        Me.VgaCaption37.TabIndex = 289
-        Me.VgaCaption37.Text = ":"
-        Me.VgaCaption37.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_37.AutoSize = True
+        Me.vga_37.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_37.Location = New System.Drawing.Point(531, 60)
+        Me.vga_37.Name = "vga_37"
+        Me.vga_37.Size = New System.Drawing.Size(10, 15)
+        Me.vga_37.TabIndex = 289
+        Me.vga_37.Text = ":"
+        Me.vga_37.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'vga_watt
         '
@@ -474,26 +474,26 @@ Partial Class gövde
         Me.VideoPixelFillRate.TabStop = False
         Me.VideoPixelFillRate.Text = "-"
         '
-        'VgaTfrLabel
+        'vga_tfr_l
         '
-        Me.VgaTfrLabel.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VgaTfrLabel.Location = New System.Drawing.Point(220, 123)
-        Me.VgaTfrLabel.Name = "VgaTfrLabel"
-        Me.VgaTfrLabel.Size = New System.Drawing.Size(104, 15)
-        Me.VgaTfrLabel.TabIndex = 270
-        Me.VgaTfrLabel.Text = "-"
-        Me.VgaTfrLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_tfr_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_tfr_l.Location = New System.Drawing.Point(220, 123)
+        Me.vga_tfr_l.Name = "vga_tfr_l"
+        Me.vga_tfr_l.Size = New System.Drawing.Size(104, 15)
+        Me.vga_tfr_l.TabIndex = 270
+        Me.vga_tfr_l.Text = "-"
+        Me.vga_tfr_l.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VideoCaptionThirty
+        'vga_30
         '
-        Me.VideoCaptionThirty.AutoSize = True
-        Me.VideoCaptionThirty.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionThirty.Location = New System.Drawing.Point(321, 39)
-        Me.VideoCaptionThirty.Name = "VideoCaptionThirty"
-        Me.VideoCaptionThirty.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionThirty.TabIndex = 286
-        Me.VideoCaptionThirty.Text = ":"
-        Me.VideoCaptionThirty.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_30.AutoSize = True
+        Me.vga_30.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_30.Location = New System.Drawing.Point(321, 39)
+        Me.vga_30.Name = "vga_30"
+        Me.vga_30.Size = New System.Drawing.Size(10, 15)
+        Me.vga_30.TabIndex = 286
+        Me.vga_30.Text = ":"
+        Me.vga_30.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'vga_pixel_l
         '
@@ -538,38 +538,38 @@ Partial Class gövde
         Me.vga_flops.TabStop = False
         Me.vga_flops.Text = "-"
         '
-        'VgaCaption31
+        'vga_31
         '
-        Me.VgaCaption31.AutoSize = True
-        Me.VgaCaption31.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VgaCaption31.Location = New System.Drawing.Point(321, 60)
-        Me.VgaCaption31.Name = "VgaCaption31"
-        Me.VgaCaption31.Size = New System.Drawing.Size(10, 15)
-        Me.VgaCaption31.TabIndex = 271
-        Me.VgaCaption31.Text = ":"
-        Me.VgaCaption31.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_31.AutoSize = True
+        Me.vga_31.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_31.Location = New System.Drawing.Point(321, 60)
+        Me.vga_31.Name = "vga_31"
+        Me.vga_31.Size = New System.Drawing.Size(10, 15)
+        Me.vga_31.TabIndex = 271
+        Me.vga_31.Text = ":"
+        Me.vga_31.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VideoCaptionTwentyNine
+        'vga_29
         '
-        Me.VideoCaptionTwentyNine.AutoSize = True
-        Me.VideoCaptionTwentyNine.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionTwentyNine.Location = New System.Drawing.Point(321, 18)
-        Me.VideoCaptionTwentyNine.Name = "VideoCaptionTwentyNine"
-        Me.VideoCaptionTwentyNine.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionTwentyNine.TabIndex = 283
-        Me.VideoCaptionTwentyNine.Text = ":"
-        Me.VideoCaptionTwentyNine.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_29.AutoSize = True
+        Me.vga_29.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_29.Location = New System.Drawing.Point(321, 18)
+        Me.vga_29.Name = "vga_29"
+        Me.vga_29.Size = New System.Drawing.Size(10, 15)
+        Me.vga_29.TabIndex = 283
+        Me.vga_29.Text = ":"
+        Me.vga_29.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VgaCaption32
+        'vga_32
         '
-        Me.VgaCaption32.AutoSize = True
-        Me.VgaCaption32.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VgaCaption32.Location = New System.Drawing.Point(321, 81)
-        Me.VgaCaption32.Name = "VgaCaption32"
-        Me.VgaCaption32.Size = New System.Drawing.Size(10, 15)
-        Me.VgaCaption32.TabIndex = 273
-        Me.VgaCaption32.Text = ":"
-        Me.VgaCaption32.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_32.AutoSize = True
+        Me.vga_32.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_32.Location = New System.Drawing.Point(321, 81)
+        Me.vga_32.Name = "vga_32"
+        Me.vga_32.Size = New System.Drawing.Size(10, 15)
+        Me.vga_32.TabIndex = 273
+        Me.vga_32.Text = ":"
+        Me.vga_32.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'vga_flops_l
         '
@@ -581,16 +581,16 @@ Partial Class gövde
         Me.vga_flops_l.Text = "-"
         Me.vga_flops_l.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VgaCaption33
+        'vga_33
         '
-        Me.VgaCaption33.AutoSize = True
-        Me.VgaCaption33.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VgaCaption33.Location = New System.Drawing.Point(321, 102)
-        Me.VgaCaption33.Name = "VgaCaption33"
-        Me.VgaCaption33.Size = New System.Drawing.Size(10, 15)
-        Me.VgaCaption33.TabIndex = 275
-        Me.VgaCaption33.Text = ":"
-        Me.VgaCaption33.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_33.AutoSize = True
+        Me.vga_33.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_33.Location = New System.Drawing.Point(321, 102)
+        Me.vga_33.Name = "vga_33"
+        Me.vga_33.Size = New System.Drawing.Size(10, 15)
+        Me.vga_33.TabIndex = 275
+        Me.vga_33.Text = ":"
+        Me.vga_33.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'vga_vshader
         '
@@ -604,16 +604,16 @@ Partial Class gövde
         Me.vga_vshader.TabStop = False
         Me.vga_vshader.Text = "-"
         '
-        'VgaCaption34
+        'vga_34
         '
-        Me.VgaCaption34.AutoSize = True
-        Me.VgaCaption34.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VgaCaption34.Location = New System.Drawing.Point(321, 123)
-        Me.VgaCaption34.Name = "VgaCaption34"
-        Me.VgaCaption34.Size = New System.Drawing.Size(10, 15)
-        Me.VgaCaption34.TabIndex = 277
-        Me.VgaCaption34.Text = ":"
-        Me.VgaCaption34.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.vga_34.AutoSize = True
+        Me.vga_34.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_34.Location = New System.Drawing.Point(321, 123)
+        Me.vga_34.Name = "vga_34"
+        Me.vga_34.Size = New System.Drawing.Size(10, 15)
+        Me.vga_34.TabIndex = 277
+        Me.vga_34.Text = ":"
+        Me.vga_34.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'vga_pixel
         '
@@ -627,18 +627,18 @@ Partial Class gövde
         Me.vga_pixel.TabStop = False
         Me.vga_pixel.Text = "-"
         '
-        'VgaTfrBox
+        'vga_tfr
         '
-        Me.VgaTfrBox.BackColor = System.Drawing.Color.White
-        Me.VgaTfrBox.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.VgaTfrBox.ForeColor = System.Drawing.SystemColors.HotTrack
-        Me.VgaTfrBox.Location = New System.Drawing.Point(332, 123)
-        Me.VgaTfrBox.Name = "VgaTfrBox"
-        Me.VgaTfrBox.ReadOnly = True
-        Me.VgaTfrBox.Size = New System.Drawing.Size(86, 16)
-        Me.VgaTfrBox.TabIndex = 278
-        Me.VgaTfrBox.TabStop = False
-        Me.VgaTfrBox.Text = "-"
+        Me.vga_tfr.BackColor = System.Drawing.Color.White
+        Me.vga_tfr.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.vga_tfr.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.vga_tfr.Location = New System.Drawing.Point(332, 123)
+        Me.vga_tfr.Name = "vga_tfr"
+        Me.vga_tfr.ReadOnly = True
+        Me.vga_tfr.Size = New System.Drawing.Size(86, 16)
+        Me.vga_tfr.TabIndex = 278
+        Me.vga_tfr.TabStop = False
+        Me.vga_tfr.Text = "-"
         '
         'vga_vertex
         '
@@ -695,17 +695,17 @@ Partial Class gövde
         Me.vga_bandw_l.Text = "-"
         Me.vga_bandw_l.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VideoGpu
+        'vga_gpu
         '
-        Me.VideoGpu.BackColor = System.Drawing.Color.White
-        Me.VideoGpu.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.VideoGpu.Location = New System.Drawing.Point(519, 14)
-        Me.VideoGpu.Name = "VideoGpu"
-        Me.VideoGpu.ReadOnly = True
-        Me.VideoGpu.Size = New System.Drawing.Size(129, 16)
-        Me.VideoGpu.TabIndex = 260
-        Me.VideoGpu.TabStop = False
-        Me.VideoGpu.Text = "-"
+        Me.vga_gpu.BackColor = System.Drawing.Color.White
+        Me.vga_gpu.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.vga_gpu.Location = New System.Drawing.Point(519, 14)
+        Me.vga_gpu.Name = "vga_gpu"
+        Me.vga_gpu.ReadOnly = True
+        Me.vga_gpu.Size = New System.Drawing.Size(129, 16)
+        Me.vga_gpu.TabIndex = 260
+        Me.vga_gpu.TabStop = False
+        Me.vga_gpu.Text = "-"
         '
         'vga_model
         '
@@ -822,25 +822,25 @@ Partial Class gövde
         Me.VideoProcessNodeLabel.TabIndex = 247
         Me.VideoProcessNodeLabel.Text = "-"
         '
-        'VideoCaptionNine
+        'vga_09
         '
-        Me.VideoCaptionNine.AutoSize = True
-        Me.VideoCaptionNine.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionNine.Location = New System.Drawing.Point(507, 34)
-        Me.VideoCaptionNine.Name = "VideoCaptionNine"
-        Me.VideoCaptionNine.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionNine.TabIndex = 250
-        Me.VideoCaptionNine.Text = ":"
+        Me.vga_09.AutoSize = True
+        Me.vga_09.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_09.Location = New System.Drawing.Point(507, 34)
+        Me.vga_09.Name = "vga_09"
+        Me.vga_09.Size = New System.Drawing.Size(10, 15)
+        Me.vga_09.TabIndex = 250
+        Me.vga_09.Text = ":"
         '
-        'VideoCaptionEight
+        'vga_08
         '
-        Me.VideoCaptionEight.AutoSize = True
-        Me.VideoCaptionEight.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionEight.Location = New System.Drawing.Point(507, 14)
-        Me.VideoCaptionEight.Name = "VideoCaptionEight"
-        Me.VideoCaptionEight.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionEight.TabIndex = 248
-        Me.VideoCaptionEight.Text = ":"
+        Me.vga_08.AutoSize = True
+        Me.vga_08.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_08.Location = New System.Drawing.Point(507, 14)
+        Me.vga_08.Name = "vga_08"
+        Me.vga_08.Size = New System.Drawing.Size(10, 15)
+        Me.vga_08.TabIndex = 248
+        Me.vga_08.Text = ":"
         '
         'VideoDdrStandard
         '
@@ -855,25 +855,25 @@ Partial Class gövde
         Me.VideoDdrStandard.TabStop = False
         Me.VideoDdrStandard.Text = "-"
         '
-        'VideoCaptionSix
+        'vga_06
         '
-        Me.VideoCaptionSix.AutoSize = True
-        Me.VideoCaptionSix.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionSix.Location = New System.Drawing.Point(192, 94)
-        Me.VideoCaptionSix.Name = "VideoCaptionSix"
-        Me.VideoCaptionSix.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionSix.TabIndex = 238
-        Me.VideoCaptionSix.Text = ":"
+        Me.vga_06.AutoSize = True
+        Me.vga_06.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_06.Location = New System.Drawing.Point(192, 94)
+        Me.vga_06.Name = "vga_06"
+        Me.vga_06.Size = New System.Drawing.Size(10, 15)
+        Me.vga_06.TabIndex = 238
+        Me.vga_06.Text = ":"
         '
-        'VideoCaptionFive
+        'vga_05
         '
-        Me.VideoCaptionFive.AutoSize = True
-        Me.VideoCaptionFive.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionFive.Location = New System.Drawing.Point(192, 74)
-        Me.VideoCaptionFive.Name = "VideoCaptionFive"
-        Me.VideoCaptionFive.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionFive.TabIndex = 234
-        Me.VideoCaptionFive.Text = ":"
+        Me.vga_05.AutoSize = True
+        Me.vga_05.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_05.Location = New System.Drawing.Point(192, 74)
+        Me.vga_05.Name = "vga_05"
+        Me.vga_05.Size = New System.Drawing.Size(10, 15)
+        Me.vga_05.TabIndex = 234
+        Me.vga_05.Text = ":"
         '
         'vga_bandw
         '
@@ -888,25 +888,25 @@ Partial Class gövde
         Me.vga_bandw.TabStop = False
         Me.vga_bandw.Text = "-"
         '
-        'VideoCaptionThree
+        'vga_03
         '
-        Me.VideoCaptionThree.AutoSize = True
-        Me.VideoCaptionThree.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionThree.Location = New System.Drawing.Point(192, 34)
-        Me.VideoCaptionThree.Name = "VideoCaptionThree"
-        Me.VideoCaptionThree.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionThree.TabIndex = 232
-        Me.VideoCaptionThree.Text = ":"
+        Me.vga_03.AutoSize = True
+        Me.vga_03.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_03.Location = New System.Drawing.Point(192, 34)
+        Me.vga_03.Name = "vga_03"
+        Me.vga_03.Size = New System.Drawing.Size(10, 15)
+        Me.vga_03.TabIndex = 232
+        Me.vga_03.Text = ":"
         '
-        'VideoCaptionTwo
+        'vga_02
         '
-        Me.VideoCaptionTwo.AutoSize = True
-        Me.VideoCaptionTwo.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionTwo.Location = New System.Drawing.Point(192, 14)
-        Me.VideoCaptionTwo.Name = "VideoCaptionTwo"
-        Me.VideoCaptionTwo.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionTwo.TabIndex = 230
-        Me.VideoCaptionTwo.Text = ":"
+        Me.vga_02.AutoSize = True
+        Me.vga_02.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_02.Location = New System.Drawing.Point(192, 14)
+        Me.vga_02.Name = "vga_02"
+        Me.vga_02.Size = New System.Drawing.Size(10, 15)
+        Me.vga_02.TabIndex = 230
+        Me.vga_02.Text = ":"
         '
         'vga_ısı_l
         '
@@ -980,55 +980,55 @@ Partial Class gövde
         Me.vga_üretici_l.TabIndex = 229
         Me.vga_üretici_l.Text = "-"
         '
-        'VideoCaptionThirteen
+        'vga_13
         '
-        Me.VideoCaptionThirteen.AutoSize = True
-        Me.VideoCaptionThirteen.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionThirteen.Location = New System.Drawing.Point(507, 114)
-        Me.VideoCaptionThirteen.Name = "VideoCaptionThirteen"
-        Me.VideoCaptionThirteen.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionThirteen.TabIndex = 246
-        Me.VideoCaptionThirteen.Text = ":"
+        Me.vga_13.AutoSize = True
+        Me.vga_13.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_13.Location = New System.Drawing.Point(507, 114)
+        Me.vga_13.Name = "vga_13"
+        Me.vga_13.Size = New System.Drawing.Size(10, 15)
+        Me.vga_13.TabIndex = 246
+        Me.vga_13.Text = ":"
         '
-        'VideoCaptionTwelve
+        'vga_12
         '
-        Me.VideoCaptionTwelve.AutoSize = True
-        Me.VideoCaptionTwelve.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionTwelve.Location = New System.Drawing.Point(507, 94)
-        Me.VideoCaptionTwelve.Name = "VideoCaptionTwelve"
-        Me.VideoCaptionTwelve.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionTwelve.TabIndex = 244
-        Me.VideoCaptionTwelve.Text = ":"
+        Me.vga_12.AutoSize = True
+        Me.vga_12.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_12.Location = New System.Drawing.Point(507, 94)
+        Me.vga_12.Name = "vga_12"
+        Me.vga_12.Size = New System.Drawing.Size(10, 15)
+        Me.vga_12.TabIndex = 244
+        Me.vga_12.Text = ":"
         '
-        'VideoCaptionEleven
+        'vga_11
         '
-        Me.VideoCaptionEleven.AutoSize = True
-        Me.VideoCaptionEleven.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionEleven.Location = New System.Drawing.Point(507, 74)
-        Me.VideoCaptionEleven.Name = "VideoCaptionEleven"
-        Me.VideoCaptionEleven.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionEleven.TabIndex = 242
-        Me.VideoCaptionEleven.Text = ":"
+        Me.vga_11.AutoSize = True
+        Me.vga_11.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_11.Location = New System.Drawing.Point(507, 74)
+        Me.vga_11.Name = "vga_11"
+        Me.vga_11.Size = New System.Drawing.Size(10, 15)
+        Me.vga_11.TabIndex = 242
+        Me.vga_11.Text = ":"
         '
-        'VideoCaptionTen
+        'vga_10
         '
-        Me.VideoCaptionTen.AutoSize = True
-        Me.VideoCaptionTen.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionTen.Location = New System.Drawing.Point(507, 54)
-        Me.VideoCaptionTen.Name = "VideoCaptionTen"
-        Me.VideoCaptionTen.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionTen.TabIndex = 240
-        Me.VideoCaptionTen.Text = ":"
+        Me.vga_10.AutoSize = True
+        Me.vga_10.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_10.Location = New System.Drawing.Point(507, 54)
+        Me.vga_10.Name = "vga_10"
+        Me.vga_10.Size = New System.Drawing.Size(10, 15)
+        Me.vga_10.TabIndex = 240
+        Me.vga_10.Text = ":"
         '
-        'VideoCaptionFour
+        'vga_04
         '
-        Me.VideoCaptionFour.AutoSize = True
-        Me.VideoCaptionFour.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.VideoCaptionFour.Location = New System.Drawing.Point(192, 54)
-        Me.VideoCaptionFour.Name = "VideoCaptionFour"
-        Me.VideoCaptionFour.Size = New System.Drawing.Size(10, 15)
-        Me.VideoCaptionFour.TabIndex = 236
-        Me.VideoCaptionFour.Text = ":"
+        Me.vga_04.AutoSize = True
+        Me.vga_04.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.vga_04.Location = New System.Drawing.Point(192, 54)
+        Me.vga_04.Name = "vga_04"
+        Me.vga_04.Size = New System.Drawing.Size(10, 15)
+        Me.vga_04.TabIndex = 236
+        Me.vga_04.Text = ":"
         '
         'vga_ram_g
         '

@@ -171,7 +171,7 @@ Partial Public Class gövde
                 Select Case dd_info.Attributes("item").Value
                     Case "vendor" : Return info_compare(dd_info, vga_üretici)
                     Case "series" : Return info_compare(dd_info, vga_seri)
-                    Case "gpu" : Return info_compare(dd_info, VideoGpu)
+                    Case "gpu" : Return info_compare(dd_info, vga_gpu)
                     Case "model" : Return info_compare(dd_info, vga_model)
                     Case "ram_type" : Return info_compare(dd_info, vga_ramtype)
                     Case "ram_size" : Return info_compare(dd_info, vga_ramsize)

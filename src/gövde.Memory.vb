@@ -343,10 +343,10 @@ Partial Public Class gövde
         Dim value_temp As Integer
         Dim value As Single
 
-        MotherboardVoltage12V.DynamicDataBind(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.VoltageP12V, value_temp, value_temp), " V", "#0.00")
-        MotherboardVoltage3V.DynamicDataBind(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.Voltage33V, value_temp, value_temp), " V", "#0.00")
-        MotherboardVoltage5V.DynamicDataBind(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.VoltageP5V, value_temp, value_temp), " V", "#0.00")
-        MotherboardStandby5V.DynamicDataBind(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.Voltage5VSB, value_temp, value_temp), " V", "#0.00")
+        mbo_12v.DynamicDataBind(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.VoltageP12V, value_temp, value_temp), " V", "#0.00")
+        mbo_3v.DynamicDataBind(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.Voltage33V, value_temp, value_temp), " V", "#0.00")
+        mbo_5v.DynamicDataBind(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.VoltageP5V, value_temp, value_temp), " V", "#0.00")
+        mbo_5vsb.DynamicDataBind(dd_sdk.HardwareMonitorSensorValue(CPUIDSDK.SensorTypes.Voltage5VSB, value_temp, value_temp), " V", "#0.00")
 
         ' With no sensor, these boxes keep whatever they held before.
         If Not sensor_mbotmp Is Nothing Then
@@ -356,7 +356,7 @@ Partial Public Class gövde
         End If
         If Not sensor_mbofan Is Nothing Then
             dd_sdk.HardwareMonitorSensorInfo(sensor_mbofan.Monitor, sensor_mbofan.Index, CPUIDSDK.SensorClasses.Fan, Nothing, 0, value, 0, 0)
-            MotherboardFan.DynamicDataBind(value, " RPM", "#0")
+            mbo_fan.DynamicDataBind(value, " RPM", "#0")
         End If
 
     End Sub

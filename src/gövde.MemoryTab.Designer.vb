@@ -82,15 +82,15 @@ Partial Class gövde
         Me.cpu_htlink.Text = "-"
         Me.cpu_htlink.UseWaitCursor = True
         '
-        'CpuQpi
+        'cpu_qpi
         '
-        Me.CpuQpi.Enabled = False
-        Me.CpuQpi.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.CpuQpi.Location = New System.Drawing.Point(428, 282)
-        Me.CpuQpi.Name = "CpuQpi"
-        Me.CpuQpi.Size = New System.Drawing.Size(93, 15)
-        Me.CpuQpi.TabIndex = 229
-        Me.CpuQpi.Text = "-"
+        Me.cpu_qpi.Enabled = False
+        Me.cpu_qpi.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.cpu_qpi.Location = New System.Drawing.Point(428, 282)
+        Me.cpu_qpi.Name = "cpu_qpi"
+        Me.cpu_qpi.Size = New System.Drawing.Size(93, 15)
+        Me.cpu_qpi.TabIndex = 229
+        Me.cpu_qpi.Text = "-"
         '
         'tab_ram
         '
@@ -326,7 +326,7 @@ Partial Class gövde
         Me.ram_g.Controls.Add(Me.ram_slot)
         Me.ram_g.Controls.Add(Me.ram_voltaj)
         Me.ram_g.Controls.Add(Me.ram_voltaj_l)
-        Me.ram_g.Controls.Add(Me.Ram27Label)
+        Me.ram_g.Controls.Add(Me.ram_27)
         Me.ram_g.Controls.Add(Me.ram_kullanım)
         Me.ram_g.Controls.Add(Me.ram_oc)
         Me.ram_g.Controls.Add(Me.ram_oran)
@@ -445,15 +445,15 @@ Partial Class gövde
         Me.ram_voltaj_l.TabIndex = 211
         Me.ram_voltaj_l.Text = "-"
         '
-        'Ram27Label
+        'ram_27
         '
-        Me.Ram27Label.AutoSize = True
-        Me.Ram27Label.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.Ram27Label.Location = New System.Drawing.Point(101, 159)
-        Me.Ram27Label.Name = "Ram27Label"
-        Me.Ram27Label.Size = New System.Drawing.Size(10, 15)
-        Me.Ram27Label.TabIndex = 210
-        Me.Ram27Label.Text = ":"
+        Me.ram_27.AutoSize = True
+        Me.ram_27.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.ram_27.Location = New System.Drawing.Point(101, 159)
+        Me.ram_27.Name = "ram_27"
+        Me.ram_27.Size = New System.Drawing.Size(10, 15)
+        Me.ram_27.TabIndex = 210
+        Me.ram_27.Text = ":"
         '
         'ram_kullanım
         '
@@ -708,7 +708,7 @@ Partial Class gövde
         'ram_spd_g
         '
         Me.ram_spd_g.Controls.Add(Me.ram_dw)
-        Me.ram_spd_g.Controls.Add(Me.Ram21Label)
+        Me.ram_spd_g.Controls.Add(Me.ram_21)
         Me.ram_spd_g.Controls.Add(Me.ram_dw_l)
         Me.ram_spd_g.Controls.Add(Me.ram_max)
         Me.ram_spd_g.Controls.Add(Me.ram_bant)
@@ -741,7 +741,7 @@ Partial Class gövde
         Me.ram_spd_g.Controls.Add(Me.ram_kapasite_l)
         Me.ram_spd_g.Controls.Add(Me.ram_yuva_l)
         Me.ram_spd_g.Controls.Add(Me.ram_19)
-        Me.ram_spd_g.Controls.Add(Me.RamLabel16)
+        Me.ram_spd_g.Controls.Add(Me.ram_16)
         Me.ram_spd_g.Location = New System.Drawing.Point(227, 10)
         Me.ram_spd_g.Name = "ram_spd_g"
         Me.ram_spd_g.Size = New System.Drawing.Size(419, 366)
@@ -760,15 +760,15 @@ Partial Class gövde
         Me.ram_dw.TabStop = False
         Me.ram_dw.Text = "-"
         '
-        'Ram21Label
+        'ram_21
         '
-        Me.Ram21Label.AutoSize = True
-        Me.Ram21Label.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.Ram21Label.Location = New System.Drawing.Point(98, 132)
-        Me.Ram21Label.Name = "Ram21Label"
-        Me.Ram21Label.Size = New System.Drawing.Size(10, 15)
-        Me.Ram21Label.TabIndex = 194
-        Me.Ram21Label.Text = ":"
+        Me.ram_21.AutoSize = True
+        Me.ram_21.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        Me.ram_21.Location = New System.Drawing.Point(98, 132)
+        Me.ram_21.Name = "ram_21"
+        Me.ram_21.Size = New System.Drawing.Size(10, 15)
+        Me.ram_21.TabIndex = 194
+        Me.ram_21.Text = ":"
         '
         'ram_dw_l
         '
@@ -1149,14 +1149,14 @@ Partial Class gövde
         Me.ram_19.TabIndex = 93
         Me.ram_19.Text = ":"
         '
-        'RamLabel16
+        'ram_16
         '
-        Me.RamLabel16.AutoSize = True
-        Me.RamLabel16.Location = New System.Drawing.Point(52, 26)
-        Me.RamLabel16.Name = "RamLabel16"
-        Me.RamLabel16.Size = New System.Drawing.Size(43, 15)
-        Me.RamLabel16.TabIndex = 184
-        Me.RamLabel16.Text = "RAM #"
+        Me.ram_16.AutoSize = True
+        Me.ram_16.Location = New System.Drawing.Point(52, 26)
+        Me.ram_16.Name = "ram_16"
+        Me.ram_16.Size = New System.Drawing.Size(43, 15)
+        Me.ram_16.TabIndex = 184
+        Me.ram_16.Text = "RAM #"
         '
         'tab_vga
         '
@@ -1167,7 +1167,7 @@ Partial Class gövde
         Me.tab_vga.Controls.Add(Me.VideoProfileCaption)
         Me.tab_vga.Controls.Add(Me.vga_arabirim)
         Me.tab_vga.Controls.Add(Me.vga_bandw_l)
-        Me.tab_vga.Controls.Add(Me.VideoGpu)
+        Me.tab_vga.Controls.Add(Me.vga_gpu)
         Me.tab_vga.Controls.Add(Me.vga_model)
         Me.tab_vga.Controls.Add(Me.vga_seri)
         Me.tab_vga.Controls.Add(Me.vga_üretici)
@@ -1178,14 +1178,14 @@ Partial Class gövde
         Me.tab_vga.Controls.Add(Me.VideoProcessNode)
         Me.tab_vga.Controls.Add(Me.vga_transistor_l)
         Me.tab_vga.Controls.Add(Me.VideoProcessNodeLabel)
-        Me.tab_vga.Controls.Add(Me.VideoCaptionNine)
-        Me.tab_vga.Controls.Add(Me.VideoCaptionEight)
+        Me.tab_vga.Controls.Add(Me.vga_09)
+        Me.tab_vga.Controls.Add(Me.vga_08)
         Me.tab_vga.Controls.Add(Me.VideoDdrStandard)
-        Me.tab_vga.Controls.Add(Me.VideoCaptionSix)
-        Me.tab_vga.Controls.Add(Me.VideoCaptionFive)
+        Me.tab_vga.Controls.Add(Me.vga_06)
+        Me.tab_vga.Controls.Add(Me.vga_05)
         Me.tab_vga.Controls.Add(Me.vga_bandw)
-        Me.tab_vga.Controls.Add(Me.VideoCaptionThree)
-        Me.tab_vga.Controls.Add(Me.VideoCaptionTwo)
+        Me.tab_vga.Controls.Add(Me.vga_03)
+        Me.tab_vga.Controls.Add(Me.vga_02)
         Me.tab_vga.Controls.Add(Me.vga_ısı_l)
         Me.tab_vga.Controls.Add(Me.vga_bus_l)
         Me.tab_vga.Controls.Add(Me.vga_ram_l)
@@ -1194,18 +1194,18 @@ Partial Class gövde
         Me.tab_vga.Controls.Add(Me.vga_gpu_l)
         Me.tab_vga.Controls.Add(Me.vga_seri_l)
         Me.tab_vga.Controls.Add(Me.vga_üretici_l)
-        Me.tab_vga.Controls.Add(Me.VideoCaptionThirteen)
-        Me.tab_vga.Controls.Add(Me.VideoCaptionTwelve)
-        Me.tab_vga.Controls.Add(Me.VideoCaptionEleven)
-        Me.tab_vga.Controls.Add(Me.VideoCaptionTen)
-        Me.tab_vga.Controls.Add(Me.VideoCaptionFour)
+        Me.tab_vga.Controls.Add(Me.vga_13)
+        Me.tab_vga.Controls.Add(Me.vga_12)
+        Me.tab_vga.Controls.Add(Me.vga_11)
+        Me.tab_vga.Controls.Add(Me.vga_10)
+        Me.tab_vga.Controls.Add(Me.vga_04)
         Me.tab_vga.Controls.Add(Me.vga_ram_g)
         Me.tab_vga.Controls.Add(Me.vga_shader_g)
         Me.tab_vga.Controls.Add(Me.vga_gpu_g)
         Me.tab_vga.Controls.Add(Me.vga_index)
-        Me.tab_vga.Controls.Add(Me.Vga01Label)
+        Me.tab_vga.Controls.Add(Me.vga_01)
         Me.tab_vga.Controls.Add(Me.vga_down)
-        Me.tab_vga.Controls.Add(Me.VgaUpButton)
+        Me.tab_vga.Controls.Add(Me.vga_up)
         Me.tab_vga.Controls.Add(Me.vga_logo)
         Me.tab_vga.Location = New System.Drawing.Point(4, 34)
         Me.tab_vga.Name = "tab_vga"
@@ -1231,16 +1231,16 @@ Partial Class gövde
         Me.vga_other.Controls.Add(Me.vga_watt_l)
         Me.vga_other.Controls.Add(Me.vga_profil)
         Me.vga_other.Controls.Add(Me.vga_ffpipe)
-        Me.vga_other.Controls.Add(Me.VgaCaption36)
+        Me.vga_other.Controls.Add(Me.vga_36)
         Me.vga_other.Controls.Add(Me.vga_opengl_l)
         Me.vga_other.Controls.Add(Me.vga_profil_l)
         Me.vga_other.Controls.Add(Me.vga_ffpipe_l)
-        Me.vga_other.Controls.Add(Me.VgaScpuBox)
+        Me.vga_other.Controls.Add(Me.vga_scpu)
         Me.vga_other.Controls.Add(Me.vga_shader_l)
-        Me.vga_other.Controls.Add(Me.VideoFan)
-        Me.vga_other.Controls.Add(Me.VgaCaption35)
-        Me.vga_other.Controls.Add(Me.VideoCaptionTwentyFive)
-        Me.vga_other.Controls.Add(Me.VgaScpuLabel)
-        Me.vga_other.Controls.Add(Me.VideoCaptionTwentySix)
+        Me.vga_other.Controls.Add(Me.vga_fan)
+        Me.vga_other.Controls.Add(Me.vga_35)
+        Me.vga_other.Controls.Add(Me.vga_25)
+        Me.vga_other.Controls.Add(Me.vga_scpu_l)
+        Me.vga_other.Controls.Add(Me.vga_26)
     End Sub
 End Class

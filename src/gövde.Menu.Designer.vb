@@ -335,13 +335,13 @@ Partial Class gövde
         Me.bw_info.WorkerReportsProgress = True
         Me.bw_info.WorkerSupportsCancellation = True
         '
-        'UpnpWorker
+        'bw_upnp
         '
-        Me.UpnpWorker.WorkerReportsProgress = True
+        Me.bw_upnp.WorkerReportsProgress = True
         '
-        'WmiWorker
+        'bw_wmi
         '
-        Me.WmiWorker.WorkerReportsProgress = True
+        Me.bw_wmi.WorkerReportsProgress = True
         '
         'gövde
         '
@@ -388,23 +388,23 @@ Partial Class gövde
         Me.vga_gpu_g.ResumeLayout(False)
         Me.vga_gpu_g.PerformLayout()
         CType(Me.vga_down, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.VgaUpButton, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.vga_up, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.vga_logo, System.ComponentModel.ISupportInitialize).EndInit()
         Me.tab_system.ResumeLayout(False)
         Me.tab_system.PerformLayout()
-        Me.OddGroup.ResumeLayout(False)
-        Me.OddGroup.PerformLayout()
+        Me.odd_g.ResumeLayout(False)
+        Me.odd_g.PerformLayout()
         CType(Me.odd_down, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.OddUpButton, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.odd_up, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.mbo_logo, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.EthernetGroup.ResumeLayout(False)
-        Me.EthernetGroup.PerformLayout()
+        Me.eth_g.ResumeLayout(False)
+        Me.eth_g.PerformLayout()
         CType(Me.eth_down, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EthUpButton, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.eth_up, System.ComponentModel.ISupportInitialize).EndInit()
         Me.hdd_g.ResumeLayout(False)
         Me.hdd_g.PerformLayout()
         CType(Me.hdd_down, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.HddUpButton, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.hdd_up, System.ComponentModel.ISupportInitialize).EndInit()
         Me.tab_winsat.ResumeLayout(False)
         Me.tab_winsat.PerformLayout()
         Me.winsat_g.ResumeLayout(False)
@@ -426,9 +426,9 @@ Partial Class gövde
         CType(Me.winsat_logo, System.ComponentModel.ISupportInitialize).EndInit()
         Me.tab_son.ResumeLayout(False)
         Me.tab_son.PerformLayout()
-        CType(Me.LogoPictureBox, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.UploadGroup.ResumeLayout(False)
-        Me.UploadGroup.PerformLayout()
+        CType(Me.logo, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.up_g.ResumeLayout(False)
+        Me.up_g.PerformLayout()
         CType(Me.valid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.up_panel.ResumeLayout(False)
         Me.up_panel.PerformLayout()

@@ -1,8 +1,8 @@
 Partial Public Class gövde
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents HwmaniaLabel As System.Windows.Forms.Label
-    Friend WithEvents HwmaniaLinkLabel As System.Windows.Forms.LinkLabel
+    Friend WithEvents hwmania_l As System.Windows.Forms.Label
+    Friend WithEvents hwmania As System.Windows.Forms.LinkLabel
 
     ''' <summary>
     ''' Runs on the UI thread. An error saved by the worker in bw_upload_hata opens the crash
@@ -94,9 +94,9 @@ Partial Public Class gövde
 
         ' Only "tr" uses the link exactly as stored in Tag; every other language adds "/en".
         If dd_ayar.GetValue("arayüz") = "tr" Then
-            HwmaniaLinkLabel.Text = HwmaniaLinkLabel.Tag
+            hwmania.Text = hwmania.Tag
         Else
-            HwmaniaLinkLabel.Text = HwmaniaLinkLabel.Tag & "/en"
+            hwmania.Text = hwmania.Tag & "/en"
         End If
 
         winsat_start()
@@ -289,8 +289,8 @@ Partial Public Class gövde
     ''' <summary>
     ''' Each control's Tag holds the target passed to Process.Start. Failures are only logged.
     ''' </summary>
-    Private Sub ClickEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles HwmaniaLinkLabel.LinkClicked, _
-                                                                                        LogoPictureBox.Click, _
+    Private Sub ClickEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles hwmania.LinkClicked, _
+                                                                                        logo.Click, _
                                                                                         up_register.LinkClicked, _
                                                                                         up_forget.LinkClicked, _
                                                                                         valid.Click, bar_novalid.Click, bar_valid.Click, top10logo.Click

@@ -441,7 +441,7 @@ Partial Public Class gövde
         dd_registry.SetValue("cpu_saat_a", HtmlEncode(cpu_saat_l.Text))
         dd_registry.SetValue("cpu_saat_b", HtmlEncode(cpu_saat.Text))
         dd_registry.SetValue("cpu_fsb_a", HtmlEncode(cpu_fsb_l.Text))
-        dd_registry.SetValue("cpu_fsb_b", HtmlEncode(CpuFsbBox.Text))
+        dd_registry.SetValue("cpu_fsb_b", HtmlEncode(cpu_fsb.Text))
 
         dd_dynamic.AppendLine("Gadget değerler")
         dd_registry.SetValue("ram_tab", HtmlEncode(tab_ram.Text))

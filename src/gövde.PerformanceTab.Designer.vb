@@ -26,14 +26,14 @@ Partial Public Class gövde
 			Me.hdd_üretici.TabIndex = 260
 			Me.hdd_üretici.TabStop = False
 			Me.hdd_üretici.Text = "-"
-			Me.HddLabel02.AutoSize = True
-			Me.HddLabel02.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-			Me.HddLabel02.Location = New System.Drawing.Point(97, 24)
-			Me.HddLabel02.Name = "hdd_02"
-			Me.HddLabel02.Size = New System.Drawing.Size(10, 15)
-			Me.HddLabel02.TabIndex = 259
-			Me.HddLabel02.Text = ":"
-			Me.HddLabel02.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+			Me.hdd_02.AutoSize = True
+			Me.hdd_02.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+			Me.hdd_02.Location = New System.Drawing.Point(97, 24)
+			Me.hdd_02.Name = "hdd_02"
+			Me.hdd_02.Size = New System.Drawing.Size(10, 15)
+			Me.hdd_02.TabIndex = 259
+			Me.hdd_02.Text = ":"
+			Me.hdd_02.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
 			Me.hdd_üretici_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
 			Me.hdd_üretici_l.Location = New System.Drawing.Point(7, 24)
 			Me.hdd_üretici_l.Name = "hdd_üretici_l"
@@ -66,22 +66,22 @@ Partial Public Class gövde
 			Me.hdd_ısı_l.Size = New System.Drawing.Size(88, 15)
 			Me.hdd_ısı_l.TabIndex = 255
 			Me.hdd_ısı_l.Text = "-"
-			Me.HddLabel08.AutoSize = True
-			Me.HddLabel08.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-			Me.HddLabel08.Location = New System.Drawing.Point(97, 150)
-			Me.HddLabel08.Name = "hdd_08"
-			Me.HddLabel08.Size = New System.Drawing.Size(10, 15)
-			Me.HddLabel08.TabIndex = 256
-			Me.HddLabel08.Text = ":"
-			Me.HddFirmware.BackColor = System.Drawing.Color.White
-			Me.HddFirmware.BorderStyle = System.Windows.Forms.BorderStyle.None
-			Me.HddFirmware.Location = New System.Drawing.Point(109, 108)
-			Me.HddFirmware.Name = "hdd_fw"
-			Me.HddFirmware.ReadOnly = True
-			Me.HddFirmware.Size = New System.Drawing.Size(200, 16)
-			Me.HddFirmware.TabIndex = 68
-			Me.HddFirmware.TabStop = False
-			Me.HddFirmware.Text = "-"
+			Me.hdd_08.AutoSize = True
+			Me.hdd_08.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+			Me.hdd_08.Location = New System.Drawing.Point(97, 150)
+			Me.hdd_08.Name = "hdd_08"
+			Me.hdd_08.Size = New System.Drawing.Size(10, 15)
+			Me.hdd_08.TabIndex = 256
+			Me.hdd_08.Text = ":"
+			Me.hdd_fw.BackColor = System.Drawing.Color.White
+			Me.hdd_fw.BorderStyle = System.Windows.Forms.BorderStyle.None
+			Me.hdd_fw.Location = New System.Drawing.Point(109, 108)
+			Me.hdd_fw.Name = "hdd_fw"
+			Me.hdd_fw.ReadOnly = True
+			Me.hdd_fw.Size = New System.Drawing.Size(200, 16)
+			Me.hdd_fw.TabIndex = 68
+			Me.hdd_fw.TabStop = False
+			Me.hdd_fw.Text = "-"
 			Me.hdd_tür.BackColor = System.Drawing.Color.White
 			Me.hdd_tür.BorderStyle = System.Windows.Forms.BorderStyle.None
 			Me.hdd_tür.Location = New System.Drawing.Point(109, 87)
@@ -100,13 +100,13 @@ Partial Public Class gövde
 			Me.hdd_model.TabIndex = 66
 			Me.hdd_model.TabStop = False
 			Me.hdd_model.Text = "-"
-			Me.HddLabel01.Anchor = (System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left)
-			Me.HddLabel01.AutoSize = True
-			Me.HddLabel01.Location = New System.Drawing.Point(57, 211)
-			Me.HddLabel01.Name = "hdd_01"
-			Me.HddLabel01.Size = New System.Drawing.Size(14, 15)
-			Me.HddLabel01.TabIndex = 65
-			Me.HddLabel01.Text = "#"
+			Me.hdd_01.Anchor = (System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left)
+			Me.hdd_01.AutoSize = True
+			Me.hdd_01.Location = New System.Drawing.Point(57, 211)
+			Me.hdd_01.Name = "hdd_01"
+			Me.hdd_01.Size = New System.Drawing.Size(14, 15)
+			Me.hdd_01.TabIndex = 65
+			Me.hdd_01.Text = "#"
 			Me.hdd_index.Anchor = (System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left)
 			Me.hdd_index.AutoSize = True
 			Me.hdd_index.Location = New System.Drawing.Point(68, 211)
@@ -123,15 +123,15 @@ Partial Public Class gövde
 			Me.hdd_down.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
 			Me.hdd_down.TabIndex = 63
 			Me.hdd_down.TabStop = False
-			Me.HddUpButton.Anchor = (System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left)
-			Me.HddUpButton.Cursor = System.Windows.Forms.Cursors.Hand
-			Me.HddUpButton.Enabled = False
-			Me.HddUpButton.Location = New System.Drawing.Point(13, 214)
-			Me.HddUpButton.Name = "hdd_up"
-			Me.HddUpButton.Size = New System.Drawing.Size(16, 16)
-			Me.HddUpButton.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-			Me.HddUpButton.TabIndex = 62
-			Me.HddUpButton.TabStop = False
+			Me.hdd_up.Anchor = (System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left)
+			Me.hdd_up.Cursor = System.Windows.Forms.Cursors.Hand
+			Me.hdd_up.Enabled = False
+			Me.hdd_up.Location = New System.Drawing.Point(13, 214)
+			Me.hdd_up.Name = "hdd_up"
+			Me.hdd_up.Size = New System.Drawing.Size(16, 16)
+			Me.hdd_up.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+			Me.hdd_up.TabIndex = 62
+			Me.hdd_up.TabStop = False
 			Me.hdd_07.AutoSize = True
 			Me.hdd_07.ForeColor = System.Drawing.SystemColors.ControlDarkDark
 			Me.hdd_07.Location = New System.Drawing.Point(97, 129)
@@ -140,30 +140,30 @@ Partial Public Class gövde
 			Me.hdd_07.TabIndex = 40
 			Me.hdd_07.Text = ":"
 			Me.hdd_07.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-			Me.HddValue6Label.AutoSize = True
-			Me.HddValue6Label.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-			Me.HddValue6Label.Location = New System.Drawing.Point(97, 108)
-			Me.HddValue6Label.Name = "hdd_06"
-			Me.HddValue6Label.Size = New System.Drawing.Size(10, 15)
-			Me.HddValue6Label.TabIndex = 38
-			Me.HddValue6Label.Text = ":"
-			Me.HddValue6Label.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-			Me.HddValue5Label.AutoSize = True
-			Me.HddValue5Label.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-			Me.HddValue5Label.Location = New System.Drawing.Point(97, 87)
-			Me.HddValue5Label.Name = "hdd_05"
-			Me.HddValue5Label.Size = New System.Drawing.Size(10, 15)
-			Me.HddValue5Label.TabIndex = 36
-			Me.HddValue5Label.Text = ":"
-			Me.HddValue5Label.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-			Me.HddLabel04.AutoSize = True
-			Me.HddLabel04.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-			Me.HddLabel04.Location = New System.Drawing.Point(97, 66)
-			Me.HddLabel04.Name = "hdd_04"
-			Me.HddLabel04.Size = New System.Drawing.Size(10, 15)
-			Me.HddLabel04.TabIndex = 34
-			Me.HddLabel04.Text = ":"
-			Me.HddLabel04.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+			Me.hdd_06.AutoSize = True
+			Me.hdd_06.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+			Me.hdd_06.Location = New System.Drawing.Point(97, 108)
+			Me.hdd_06.Name = "hdd_06"
+			Me.hdd_06.Size = New System.Drawing.Size(10, 15)
+			Me.hdd_06.TabIndex = 38
+			Me.hdd_06.Text = ":"
+			Me.hdd_06.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+			Me.hdd_05.AutoSize = True
+			Me.hdd_05.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+			Me.hdd_05.Location = New System.Drawing.Point(97, 87)
+			Me.hdd_05.Name = "hdd_05"
+			Me.hdd_05.Size = New System.Drawing.Size(10, 15)
+			Me.hdd_05.TabIndex = 36
+			Me.hdd_05.Text = ":"
+			Me.hdd_05.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+			Me.hdd_04.AutoSize = True
+			Me.hdd_04.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+			Me.hdd_04.Location = New System.Drawing.Point(97, 66)
+			Me.hdd_04.Name = "hdd_04"
+			Me.hdd_04.Size = New System.Drawing.Size(10, 15)
+			Me.hdd_04.TabIndex = 34
+			Me.hdd_04.Text = ":"
+			Me.hdd_04.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
 			Me.hdd_boyut_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
 			Me.hdd_boyut_l.Location = New System.Drawing.Point(7, 129)
 			Me.hdd_boyut_l.Name = "hdd_boyut_l"
@@ -171,13 +171,13 @@ Partial Public Class gövde
 			Me.hdd_boyut_l.TabIndex = 39
 			Me.hdd_boyut_l.Text = "-"
 			Me.hdd_boyut_l.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-			Me.HddFirmwareLabel.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-			Me.HddFirmwareLabel.Location = New System.Drawing.Point(7, 108)
-			Me.HddFirmwareLabel.Name = "hdd_fw_l"
-			Me.HddFirmwareLabel.Size = New System.Drawing.Size(88, 15)
-			Me.HddFirmwareLabel.TabIndex = 37
-			Me.HddFirmwareLabel.Text = "-"
-			Me.HddFirmwareLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+			Me.hdd_fw_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+			Me.hdd_fw_l.Location = New System.Drawing.Point(7, 108)
+			Me.hdd_fw_l.Name = "hdd_fw_l"
+			Me.hdd_fw_l.Size = New System.Drawing.Size(88, 15)
+			Me.hdd_fw_l.TabIndex = 37
+			Me.hdd_fw_l.Text = "-"
+			Me.hdd_fw_l.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
 			Me.hdd_model_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
 			Me.hdd_model_l.Location = New System.Drawing.Point(7, 66)
 			Me.hdd_model_l.Name = "hdd_model_l"
@@ -192,14 +192,14 @@ Partial Public Class gövde
 			Me.hdd_tür_l.TabIndex = 35
 			Me.hdd_tür_l.Text = "-"
 			Me.hdd_tür_l.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-			Me.MotherboardValue4Label.AutoSize = True
-			Me.MotherboardValue4Label.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-			Me.MotherboardValue4Label.Location = New System.Drawing.Point(101, 77)
-			Me.MotherboardValue4Label.Name = "mbo_04"
-			Me.MotherboardValue4Label.Size = New System.Drawing.Size(10, 15)
-			Me.MotherboardValue4Label.TabIndex = 40
-			Me.MotherboardValue4Label.Text = ":"
-			Me.MotherboardValue4Label.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+			Me.mbo_04.AutoSize = True
+			Me.mbo_04.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+			Me.mbo_04.Location = New System.Drawing.Point(101, 77)
+			Me.mbo_04.Name = "mbo_04"
+			Me.mbo_04.Size = New System.Drawing.Size(10, 15)
+			Me.mbo_04.TabIndex = 40
+			Me.mbo_04.Text = ":"
+			Me.mbo_04.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
 			Me.mbo_bios_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
 			Me.mbo_bios_l.Location = New System.Drawing.Point(12, 56)
 			Me.mbo_bios_l.Name = "mbo_bios_l"
@@ -244,14 +244,14 @@ Partial Public Class gövde
 			Me.mbo_kuzey_l.TabIndex = 39
 			Me.mbo_kuzey_l.Text = "-"
 			Me.mbo_kuzey_l.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-			Me.MotherboardLabel13.AutoSize = True
-			Me.MotherboardLabel13.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-			Me.MotherboardLabel13.Location = New System.Drawing.Point(101, 56)
-			Me.MotherboardLabel13.Name = "mbo_13"
-			Me.MotherboardLabel13.Size = New System.Drawing.Size(10, 15)
-			Me.MotherboardLabel13.TabIndex = 34
-			Me.MotherboardLabel13.Text = ":"
-			Me.MotherboardLabel13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+			Me.mbo_13.AutoSize = True
+			Me.mbo_13.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+			Me.mbo_13.Location = New System.Drawing.Point(101, 56)
+			Me.mbo_13.Name = "mbo_13"
+			Me.mbo_13.Size = New System.Drawing.Size(10, 15)
+			Me.mbo_13.TabIndex = 34
+			Me.mbo_13.Text = ":"
+			Me.mbo_13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
 			Me.mbo_model_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
 			Me.mbo_model_l.Location = New System.Drawing.Point(12, 35)
 			Me.mbo_model_l.Name = "mbo_model_l"
@@ -268,22 +268,22 @@ Partial Public Class gövde
 			Me.mbo_üretici.TabIndex = 78
 			Me.mbo_üretici.TabStop = False
 			Me.mbo_üretici.Text = "-"
-			Me.MotherboardLabel01.AutoSize = True
-			Me.MotherboardLabel01.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-			Me.MotherboardLabel01.Location = New System.Drawing.Point(101, 14)
-			Me.MotherboardLabel01.Name = "mbo_01"
-			Me.MotherboardLabel01.Size = New System.Drawing.Size(10, 15)
-			Me.MotherboardLabel01.TabIndex = 34
-			Me.MotherboardLabel01.Text = ":"
-			Me.MotherboardLabel01.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-			Me.MotherboardValue2Label.AutoSize = True
-			Me.MotherboardValue2Label.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-			Me.MotherboardValue2Label.Location = New System.Drawing.Point(101, 35)
-			Me.MotherboardValue2Label.Name = "mbo_02"
-			Me.MotherboardValue2Label.Size = New System.Drawing.Size(10, 15)
-			Me.MotherboardValue2Label.TabIndex = 36
-			Me.MotherboardValue2Label.Text = ":"
-			Me.MotherboardValue2Label.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+			Me.mbo_01.AutoSize = True
+			Me.mbo_01.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+			Me.mbo_01.Location = New System.Drawing.Point(101, 14)
+			Me.mbo_01.Name = "mbo_01"
+			Me.mbo_01.Size = New System.Drawing.Size(10, 15)
+			Me.mbo_01.TabIndex = 34
+			Me.mbo_01.Text = ":"
+			Me.mbo_01.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+			Me.mbo_02.AutoSize = True
+			Me.mbo_02.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+			Me.mbo_02.Location = New System.Drawing.Point(101, 35)
+			Me.mbo_02.Name = "mbo_02"
+			Me.mbo_02.Size = New System.Drawing.Size(10, 15)
+			Me.mbo_02.TabIndex = 36
+			Me.mbo_02.Text = ":"
+			Me.mbo_02.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
 			Me.tab_winsat.BackColor = System.Drawing.Color.White
 			Me.tab_winsat.Controls.Add(Me.winsat_g)
 			Me.tab_winsat.Controls.Add(Me.winsat_run_l)
@@ -616,11 +616,11 @@ Partial Public Class gövde
 			Me.tab_son.BackColor = System.Drawing.Color.White
 			Me.tab_son.Controls.Add(Me.sürüm)
 			Me.tab_son.Controls.Add(Me.sdksürüm)
-			Me.tab_son.Controls.Add(Me.LogoPictureBox)
-			Me.tab_son.Controls.Add(Me.HwmaniaLabel)
-			Me.tab_son.Controls.Add(Me.HwmaniaLinkLabel)
+			Me.tab_son.Controls.Add(Me.logo)
+			Me.tab_son.Controls.Add(Me.hwmania_l)
+			Me.tab_son.Controls.Add(Me.hwmania)
 			Me.tab_son.Controls.Add(Me.hakkında)
-			Me.tab_son.Controls.Add(Me.UploadGroup)
+			Me.tab_son.Controls.Add(Me.up_g)
 			Me.tab_son.Location = New System.Drawing.Point(4, 34)
 			Me.tab_son.Name = "tab_son"
 			Me.tab_son.Padding = New System.Windows.Forms.Padding(3)
@@ -638,28 +638,28 @@ Partial Public Class gövde
 			Me.sdksürüm.Size = New System.Drawing.Size(276, 15)
 			Me.sdksürüm.TabIndex = 151
 			Me.sdksürüm.Text = "-"
-			Me.LogoPictureBox.Cursor = System.Windows.Forms.Cursors.Hand
-			Me.LogoPictureBox.Image = My.Resources.Resources.logolar
-			Me.LogoPictureBox.Location = New System.Drawing.Point(12, 299)
-			Me.LogoPictureBox.Name = "logo"
-			Me.LogoPictureBox.Size = New System.Drawing.Size(325, 72)
-			Me.LogoPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-			Me.LogoPictureBox.TabIndex = 150
-			Me.LogoPictureBox.TabStop = False
-			Me.LogoPictureBox.Tag = "http://www.hardware-portal.example"
-			Me.HwmaniaLabel.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-			Me.HwmaniaLabel.Location = New System.Drawing.Point(358, 338)
-			Me.HwmaniaLabel.Name = "hwmania_l"
-			Me.HwmaniaLabel.Size = New System.Drawing.Size(276, 15)
-			Me.HwmaniaLabel.TabIndex = 149
-			Me.HwmaniaLabel.Text = "-"
-			Me.HwmaniaLinkLabel.Location = New System.Drawing.Point(358, 357)
-			Me.HwmaniaLinkLabel.Name = "hwmania"
-			Me.HwmaniaLinkLabel.Size = New System.Drawing.Size(276, 15)
-			Me.HwmaniaLinkLabel.TabIndex = 147
-			Me.HwmaniaLinkLabel.TabStop = True
-			Me.HwmaniaLinkLabel.Tag = "http://www.diagnostic-suite.example"
-			Me.HwmaniaLinkLabel.Text = "http://www.diagnostic-suite.example"
+			Me.logo.Cursor = System.Windows.Forms.Cursors.Hand
+			Me.logo.Image = My.Resources.Resources.logolar
+			Me.logo.Location = New System.Drawing.Point(12, 299)
+			Me.logo.Name = "logo"
+			Me.logo.Size = New System.Drawing.Size(325, 72)
+			Me.logo.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+			Me.logo.TabIndex = 150
+			Me.logo.TabStop = False
+			Me.logo.Tag = "http://www.hardware-portal.example"
+			Me.hwmania_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+			Me.hwmania_l.Location = New System.Drawing.Point(358, 338)
+			Me.hwmania_l.Name = "hwmania_l"
+			Me.hwmania_l.Size = New System.Drawing.Size(276, 15)
+			Me.hwmania_l.TabIndex = 149
+			Me.hwmania_l.Text = "-"
+			Me.hwmania.Location = New System.Drawing.Point(358, 357)
+			Me.hwmania.Name = "hwmania"
+			Me.hwmania.Size = New System.Drawing.Size(276, 15)
+			Me.hwmania.TabIndex = 147
+			Me.hwmania.TabStop = True
+			Me.hwmania.Tag = "http://www.diagnostic-suite.example"
+			Me.hwmania.Text = "http://www.diagnostic-suite.example"
 			Me.hakkında.BackColor = System.Drawing.Color.White
 			Me.hakkında.Font = New System.Drawing.Font("Segoe UI", 8.0!)
 			Me.hakkında.ForeColor = System.Drawing.SystemColors.ControlDarkDark
@@ -671,21 +671,21 @@ Partial Public Class gövde
 			Me.hakkında.Size = New System.Drawing.Size(325, 269)
 			Me.hakkında.TabIndex = 145
 			Me.hakkında.Text = resources.GetString("hakkında.Text")
-			Me.UploadGroup.Controls.Add(Me.valid)
-			Me.UploadGroup.Controls.Add(Me.up_forget)
-			Me.UploadGroup.Controls.Add(Me.up_register)
-			Me.UploadGroup.Controls.Add(Me.up_panel)
-			Me.UploadGroup.Controls.Add(Me.up_adres)
-			Me.UploadGroup.Controls.Add(Me.up_run)
-			Me.UploadGroup.Controls.Add(Me.up_dosya)
-			Me.UploadGroup.Controls.Add(Me.up_run_l)
-			Me.UploadGroup.Controls.Add(Me.up_güncel)
-			Me.UploadGroup.Controls.Add(Me.up_seç)
-			Me.UploadGroup.Location = New System.Drawing.Point(355, 11)
-			Me.UploadGroup.Name = "up_g"
-			Me.UploadGroup.Size = New System.Drawing.Size(286, 278)
-			Me.UploadGroup.TabIndex = 144
-			Me.UploadGroup.TabStop = False
+			Me.up_g.Controls.Add(Me.valid)
+			Me.up_g.Controls.Add(Me.up_forget)
+			Me.up_g.Controls.Add(Me.up_register)
+			Me.up_g.Controls.Add(Me.up_panel)
+			Me.up_g.Controls.Add(Me.up_adres)
+			Me.up_g.Controls.Add(Me.up_run)
+			Me.up_g.Controls.Add(Me.up_dosya)
+			Me.up_g.Controls.Add(Me.up_run_l)
+			Me.up_g.Controls.Add(Me.up_güncel)
+			Me.up_g.Controls.Add(Me.up_seç)
+			Me.up_g.Location = New System.Drawing.Point(355, 11)
+			Me.up_g.Name = "up_g"
+			Me.up_g.Size = New System.Drawing.Size(286, 278)
+			Me.up_g.TabIndex = 144
+			Me.up_g.TabStop = False
 			Me.valid.Cursor = System.Windows.Forms.Cursors.Hand
 			Me.valid.Image = My.Resources.Resources.validate
 			Me.valid.Location = New System.Drawing.Point(6, 199)
@@ -713,7 +713,7 @@ Partial Public Class gövde
 			Me.up_register.Tag = "http://go.hardware-portal.example/register"
 			Me.up_register.Text = "-"
 			Me.up_panel.Controls.Add(Me.up_anonim)
-			Me.up_panel.Controls.Add(Me.UploadHardwareRadioButton)
+			Me.up_panel.Controls.Add(Me.up_lanlavio)
 			Me.up_panel.Controls.Add(Me.up_nick)
 			Me.up_panel.Controls.Add(Me.up_nick_l)
 			Me.up_panel.Controls.Add(Me.up_pass_l)
@@ -732,13 +732,13 @@ Partial Public Class gövde
 			Me.up_anonim.TabStop = True
 			Me.up_anonim.Text = "-"
 			Me.up_anonim.UseVisualStyleBackColor = True
-			Me.UploadHardwareRadioButton.AutoSize = True
-			Me.UploadHardwareRadioButton.Location = New System.Drawing.Point(9, 28)
-			Me.UploadHardwareRadioButton.Name = "up_lanlavio"
-			Me.UploadHardwareRadioButton.Size = New System.Drawing.Size(28, 17)
-			Me.UploadHardwareRadioButton.TabIndex = 153
-			Me.UploadHardwareRadioButton.Text = "-"
-			Me.UploadHardwareRadioButton.UseVisualStyleBackColor = True
+			Me.up_lanlavio.AutoSize = True
+			Me.up_lanlavio.Location = New System.Drawing.Point(9, 28)
+			Me.up_lanlavio.Name = "up_lanlavio"
+			Me.up_lanlavio.Size = New System.Drawing.Size(28, 17)
+			Me.up_lanlavio.TabIndex = 153
+			Me.up_lanlavio.Text = "-"
+			Me.up_lanlavio.UseVisualStyleBackColor = True
 			Me.up_nick.Enabled = False
 			Me.up_nick.Location = New System.Drawing.Point(102, 53)
 			Me.up_nick.Name = "up_nick"

@@ -14,7 +14,7 @@ Partial Public Class gövde
     Friend WithEvents cpu_max As System.Windows.Forms.TextBox
     Friend WithEvents cpu_rev As System.Windows.Forms.TextBox
     Friend WithEvents cpu_htlink As System.Windows.Forms.Label
-    Friend WithEvents CpuQpi As System.Windows.Forms.Label
+    Friend WithEvents cpu_qpi As System.Windows.Forms.Label
     Friend WithEvents cpu_ısı As System.Windows.Forms.TextBox
     Friend WithEvents ram_modül As System.Windows.Forms.TextBox
 
@@ -68,13 +68,13 @@ Partial Public Class gövde
 
             If (cpu_model_value.Contains("Corei5") Or cpu_model_value.Contains("Corei7")) Then
                 cpu_fsb_l.Enabled = False
-                CpuQpi.Enabled = True
+                cpu_qpi.Enabled = True
             End If
 
             ' Visible follows the Enabled flags set above, so those flags decide which bus label
             ' is shown.
             cpu_fsb_l.Visible = cpu_fsb_l.Enabled
-            CpuQpi.Visible = CpuQpi.Enabled
+            cpu_qpi.Visible = cpu_qpi.Enabled
             cpu_htlink.Visible = cpu_htlink.Enabled
 
             DataBind(cpu_model, dd_sdk.ProcessorName(cpu_indx))
@@ -184,7 +184,7 @@ Partial Public Class gövde
         DynamicDataBind(cpu_hız, cpu_val, " MHz", "#0.00")
         DynamicDataBind(cpu_çarpan, dd_sdk.ProcessorCoreClockMultiplier(cpu_indx, 0), " x", "#0.0")
         DynamicDataBind(cpu_saat, dd_sdk.ProcessorBusFrequency, " MHz", "#0.00")
-        DynamicDataBind(CpuFsbBox, dd_sdk.ProcessorRatedBusFrequency(cpu_indx), " MHz", "#0.00")
+        DynamicDataBind(cpu_fsb, dd_sdk.ProcessorRatedBusFrequency(cpu_indx), " MHz", "#0.00")
         OCDrawing(cpu_oc, cpu_val, dd_cpumax)
 
         dd_dynamic.AppendLine("Dynamic CPU Core")
@@ -218,7 +218,7 @@ Partial Public Class gövde
 
         If (sensor_cputdp IsNot Nothing) Then
             dd_sdk.HardwareMonitorSensorInfo(sensor_cputdp.Monitor, sensor_cputdp.Index, CPUIDSDK.SensorClasses.Power, Nothing, Nothing, sensor_value, Nothing, Nothing)
-            DynamicDataBind(CpuTdpBox, sensor_value, " W", "#0")
+            DynamicDataBind(cpu_tdp, sensor_value, " W", "#0")
         End If
     End Sub
 

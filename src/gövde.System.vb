@@ -47,7 +47,7 @@ Partial Public Class gövde
                 hdd_performans.Text = hdd_performans.Text & " - " & hdd_bellek.Text & " - " & hdd_seek.Text
             End If
             DataBind(hdd_tür, GetWin32String("MediaType"))
-            DataBind(HddFirmware, GetWin32String("FirmwareRevision"))
+            DataBind(hdd_fw, GetWin32String("FirmwareRevision"))
 
             If sensor_hdd IsNot Nothing Then
                 sensor_hddtmp = Nothing
@@ -78,13 +78,13 @@ Partial Public Class gövde
         If hdd_index.Text = hdd_index.Tag Then
             hdd_down.Enabled = False
         End If
-        HddUpButton.Enabled = True
+        hdd_up.Enabled = True
     End Sub
 
-    Private Sub hdd_up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HddUpButton.Click
+    Private Sub hdd_up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hdd_up.Click
         hdd_index.Text = CInt(hdd_index.Text) - 1
         If hdd_index.Text = 1 Then
-            HddUpButton.Enabled = False
+            hdd_up.Enabled = False
         End If
         hdd_down.Enabled = True
     End Sub
@@ -130,13 +130,13 @@ Partial Public Class gövde
         If odd_index.Text = odd_index.Tag Then
             odd_down.Enabled = False
         End If
-        OddUpButton.Enabled = True
+        odd_up.Enabled = True
     End Sub
 
-    Private Sub odd_up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OddUpButton.Click
+    Private Sub odd_up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles odd_up.Click
         odd_index.Text = CInt(odd_index.Text) - 1
         If odd_index.Text = 1 Then
-            OddUpButton.Enabled = False
+            odd_up.Enabled = False
         End If
         odd_down.Enabled = True
     End Sub
@@ -168,13 +168,13 @@ Partial Public Class gövde
         If eth_index.Text = eth_index.Tag Then
             eth_down.Enabled = False
         End If
-        EthUpButton.Enabled = True
+        eth_up.Enabled = True
     End Sub
 
-    Private Sub eth_up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EthUpButton.Click
+    Private Sub eth_up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eth_up.Click
         eth_index.Text = CInt(eth_index.Text) - 1
         If eth_index.Text = 1 Then
-            EthUpButton.Enabled = False
+            eth_up.Enabled = False
         End If
         eth_down.Enabled = True
     End Sub
@@ -278,7 +278,7 @@ Partial Public Class gövde
     End Sub
 
     Private Sub up_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
- Handles EthUpButton.EnabledChanged, HddUpButton.EnabledChanged, ram_up.EnabledChanged, cpu_up.EnabledChanged, VgaUpButton.EnabledChanged, OddUpButton.EnabledChanged
+ Handles eth_up.EnabledChanged, hdd_up.EnabledChanged, ram_up.EnabledChanged, cpu_up.EnabledChanged, vga_up.EnabledChanged, odd_up.EnabledChanged
         If sender.Enabled = True Then
             sender.Image = My.Resources.upa
         Else

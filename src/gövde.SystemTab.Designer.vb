@@ -57,12 +57,12 @@ Partial Class gövde
         vga_gpu_g.Controls.Add(vga_gpuhız)
         vga_gpu_g.Controls.Add(VideoGpuSpeedCaption)
         vga_gpu_g.Controls.Add(vga_gpuhız_l)
-        vga_gpu_g.Controls.Add(VideoGpuMax)
+        vga_gpu_g.Controls.Add(vga_gpumax)
         vga_gpu_g.Controls.Add(VideoGpuMaxCaption)
-        vga_gpu_g.Controls.Add(VideoGpuMaxLabel)
-        vga_gpu_g.Controls.Add(VideoGpuOverclock)
+        vga_gpu_g.Controls.Add(vga_gpumax_l)
+        vga_gpu_g.Controls.Add(vga_gpuoc)
         vga_gpu_g.Controls.Add(VideoGpuOverclockCaption)
-        vga_gpu_g.Controls.Add(VideoGpuOverclockLabel)
+        vga_gpu_g.Controls.Add(vga_gpuoc_l)
         vga_gpu_g.Location = New System.Drawing.Point(10, 140)
         vga_gpu_g.Name = "vga_gpu_g"
         vga_gpu_g.Size = New System.Drawing.Size(205, 90)
@@ -103,17 +103,17 @@ Partial Class gövde
         vga_gpuhız_l.Text = "-"
         vga_gpuhız_l.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VideoGpuMax
+        'vga_gpumax
         '
-        VideoGpuMax.BackColor = System.Drawing.Color.White
-        VideoGpuMax.BorderStyle = System.Windows.Forms.BorderStyle.None
-        VideoGpuMax.Location = New System.Drawing.Point(110, 24)
-        VideoGpuMax.Name = "VideoGpuMax"
-        VideoGpuMax.ReadOnly = True
-        VideoGpuMax.Size = New System.Drawing.Size(89, 16)
-        VideoGpuMax.TabIndex = 260
-        VideoGpuMax.TabStop = False
-        VideoGpuMax.Text = "-"
+        vga_gpumax.BackColor = System.Drawing.Color.White
+        vga_gpumax.BorderStyle = System.Windows.Forms.BorderStyle.None
+        vga_gpumax.Location = New System.Drawing.Point(110, 24)
+        vga_gpumax.Name = "vga_gpumax"
+        vga_gpumax.ReadOnly = True
+        vga_gpumax.Size = New System.Drawing.Size(89, 16)
+        vga_gpumax.TabIndex = 260
+        vga_gpumax.TabStop = False
+        vga_gpumax.Text = "-"
         '
         'VideoGpuMaxCaption
         '
@@ -126,28 +126,28 @@ Partial Class gövde
         VideoGpuMaxCaption.Text = ":"
         VideoGpuMaxCaption.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VideoGpuMaxLabel
+        'vga_gpumax_l
         '
-        VideoGpuMaxLabel.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        VideoGpuMaxLabel.Location = New System.Drawing.Point(8, 24)
-        VideoGpuMaxLabel.Name = "VideoGpuMaxLabel"
-        VideoGpuMaxLabel.Size = New System.Drawing.Size(88, 15)
-        VideoGpuMaxLabel.TabIndex = 258
-        VideoGpuMaxLabel.Text = "-"
-        VideoGpuMaxLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        vga_gpumax_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        vga_gpumax_l.Location = New System.Drawing.Point(8, 24)
+        vga_gpumax_l.Name = "vga_gpumax_l"
+        vga_gpumax_l.Size = New System.Drawing.Size(88, 15)
+        vga_gpumax_l.TabIndex = 258
+        vga_gpumax_l.Text = "-"
+        vga_gpumax_l.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VideoGpuOverclock
+        'vga_gpuoc
         '
-        VideoGpuOverclock.BackColor = System.Drawing.Color.White
-        VideoGpuOverclock.BorderStyle = System.Windows.Forms.BorderStyle.None
-        VideoGpuOverclock.ForeColor = System.Drawing.SystemColors.HotTrack
-        VideoGpuOverclock.Location = New System.Drawing.Point(110, 66)
-        VideoGpuOverclock.Name = "VideoGpuOverclock"
-        VideoGpuOverclock.ReadOnly = True
-        VideoGpuOverclock.Size = New System.Drawing.Size(89, 16)
-        VideoGpuOverclock.TabIndex = 66
-        VideoGpuOverclock.TabStop = False
-        VideoGpuOverclock.Text = "-"
+        vga_gpuoc.BackColor = System.Drawing.Color.White
+        vga_gpuoc.BorderStyle = System.Windows.Forms.BorderStyle.None
+        vga_gpuoc.ForeColor = System.Drawing.SystemColors.HotTrack
+        vga_gpuoc.Location = New System.Drawing.Point(110, 66)
+        vga_gpuoc.Name = "vga_gpuoc"
+        vga_gpuoc.ReadOnly = True
+        vga_gpuoc.Size = New System.Drawing.Size(89, 16)
+        vga_gpuoc.TabIndex = 66
+        vga_gpuoc.TabStop = False
+        vga_gpuoc.Text = "-"
         '
         'VideoGpuOverclockCaption
         '
@@ -160,15 +160,15 @@ Partial Class gövde
         VideoGpuOverclockCaption.Text = ":"
         VideoGpuOverclockCaption.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'VideoGpuOverclockLabel
+        'vga_gpuoc_l
         '
-        VideoGpuOverclockLabel.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        VideoGpuOverclockLabel.Location = New System.Drawing.Point(8, 66)
-        VideoGpuOverclockLabel.Name = "VideoGpuOverclockLabel"
-        VideoGpuOverclockLabel.Size = New System.Drawing.Size(89, 15)
-        VideoGpuOverclockLabel.TabIndex = 33
-        VideoGpuOverclockLabel.Text = "-"
-        VideoGpuOverclockLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        vga_gpuoc_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        vga_gpuoc_l.Location = New System.Drawing.Point(8, 66)
+        vga_gpuoc_l.Name = "vga_gpuoc_l"
+        vga_gpuoc_l.Size = New System.Drawing.Size(89, 15)
+        vga_gpuoc_l.TabIndex = 33
+        vga_gpuoc_l.Text = "-"
+        vga_gpuoc_l.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'vga_index
         '
@@ -179,14 +179,14 @@ Partial Class gövde
         vga_index.TabIndex = 189
         vga_index.Text = "0"
         '
-        'Vga01Label
+        'vga_01
         '
-        Vga01Label.AutoSize = True
-        Vga01Label.Location = New System.Drawing.Point(26, 100)
-        Vga01Label.Name = "Vga01Label"
-        Vga01Label.Size = New System.Drawing.Size(40, 15)
-        Vga01Label.TabIndex = 190
-        Vga01Label.Text = "VGA #"
+        vga_01.AutoSize = True
+        vga_01.Location = New System.Drawing.Point(26, 100)
+        vga_01.Name = "vga_01"
+        vga_01.Size = New System.Drawing.Size(40, 15)
+        vga_01.TabIndex = 190
+        vga_01.Text = "VGA #"
         '
         'vga_down
         '
@@ -199,16 +199,16 @@ Partial Class gövde
         vga_down.TabIndex = 188
         vga_down.TabStop = False
         '
-        'VgaUpButton
+        'vga_up
         '
-        VgaUpButton.Cursor = System.Windows.Forms.Cursors.Hand
-        VgaUpButton.Enabled = False
-        VgaUpButton.Location = New System.Drawing.Point(31, 119)
-        VgaUpButton.Name = "VgaUpButton"
-        VgaUpButton.Size = New System.Drawing.Size(16, 16)
-        VgaUpButton.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        VgaUpButton.TabIndex = 187
-        VgaUpButton.TabStop = False
+        vga_up.Cursor = System.Windows.Forms.Cursors.Hand
+        vga_up.Enabled = False
+        vga_up.Location = New System.Drawing.Point(31, 119)
+        vga_up.Name = "vga_up"
+        vga_up.Size = New System.Drawing.Size(16, 16)
+        vga_up.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        vga_up.TabIndex = 187
+        vga_up.TabStop = False
         '
         'vga_logo
         '
@@ -230,49 +230,49 @@ Partial Class gövde
         tab_system.Controls.Add(mbo_kuzey_revision)
         tab_system.Controls.Add(mbo_bios_tarih)
         tab_system.Controls.Add(mbo_revision)
-        tab_system.Controls.Add(OddGroup)
+        tab_system.Controls.Add(odd_g)
         tab_system.Controls.Add(win_sp)
         tab_system.Controls.Add(win_sürüm)
         tab_system.Controls.Add(win_ad)
         tab_system.Controls.Add(mbo_logo)
-        tab_system.Controls.Add(MotherboardFan)
-        tab_system.Controls.Add(MotherboardFanLabel)
-        tab_system.Controls.Add(MotherboardLabel12)
+        tab_system.Controls.Add(mbo_fan)
+        tab_system.Controls.Add(mbo_fan_l)
+        tab_system.Controls.Add(mbo_12)
         tab_system.Controls.Add(mbo_ısı)
         tab_system.Controls.Add(mbo_ısı_l)
-        tab_system.Controls.Add(MotherboardLabel11)
-        tab_system.Controls.Add(MotherboardStandby5V)
-        tab_system.Controls.Add(MotherboardStandby5VLabel)
-        tab_system.Controls.Add(MotherboardLabel10)
-        tab_system.Controls.Add(MotherboardVoltage5V)
-        tab_system.Controls.Add(MotherboardVoltage5VLabel)
-        tab_system.Controls.Add(MotherboardLabel09)
-        tab_system.Controls.Add(MotherboardVoltage3V)
-        tab_system.Controls.Add(MotherboardVoltage3VLabel)
-        tab_system.Controls.Add(MotherboardLabel08)
-        tab_system.Controls.Add(MotherboardVoltage12V)
-        tab_system.Controls.Add(MotherboardVoltage12VLabel)
-        tab_system.Controls.Add(MotherboardLabel07)
+        tab_system.Controls.Add(mbo_11)
+        tab_system.Controls.Add(mbo_5vsb)
+        tab_system.Controls.Add(mbo_5vsb_l)
+        tab_system.Controls.Add(mbo_10)
+        tab_system.Controls.Add(mbo_5v)
+        tab_system.Controls.Add(mbo_5v_l)
+        tab_system.Controls.Add(mbo_09)
+        tab_system.Controls.Add(mbo_3v)
+        tab_system.Controls.Add(mbo_3v_l)
+        tab_system.Controls.Add(mbo_08)
+        tab_system.Controls.Add(mbo_12v)
+        tab_system.Controls.Add(mbo_12v_l)
+        tab_system.Controls.Add(mbo_07)
         tab_system.Controls.Add(mbo_slot)
         tab_system.Controls.Add(mbo_güney)
         tab_system.Controls.Add(mbo_kuzey)
         tab_system.Controls.Add(mbo_bios)
-        tab_system.Controls.Add(MotherboardValue6Label)
-        tab_system.Controls.Add(EthernetGroup)
-        tab_system.Controls.Add(MotherboardValue5Label)
+        tab_system.Controls.Add(mbo_06)
+        tab_system.Controls.Add(eth_g)
+        tab_system.Controls.Add(mbo_05)
         tab_system.Controls.Add(hdd_g)
-        tab_system.Controls.Add(MotherboardValue4Label)
+        tab_system.Controls.Add(mbo_04)
         tab_system.Controls.Add(mbo_bios_l)
         tab_system.Controls.Add(mbo_slot_l)
         tab_system.Controls.Add(mbo_model)
         tab_system.Controls.Add(mbo_güney_l)
         tab_system.Controls.Add(mbo_üretici_l)
         tab_system.Controls.Add(mbo_kuzey_l)
-        tab_system.Controls.Add(MotherboardLabel13)
+        tab_system.Controls.Add(mbo_13)
         tab_system.Controls.Add(mbo_model_l)
         tab_system.Controls.Add(mbo_üretici)
-        tab_system.Controls.Add(MotherboardLabel01)
-        tab_system.Controls.Add(MotherboardValue2Label)
+        tab_system.Controls.Add(mbo_01)
+        tab_system.Controls.Add(mbo_02)
         tab_system.Location = New System.Drawing.Point(4, 34)
         tab_system.Name = "tab_system"
         tab_system.Padding = New System.Windows.Forms.Padding(3)
@@ -396,33 +396,33 @@ Partial Class gövde
         mbo_revision.Text = "-"
         mbo_revision.Visible = False
         '
-        'OddGroup
+        'odd_g
         '
-        OddGroup.Controls.Add(OddLabel01)
-        OddGroup.Controls.Add(odd_index)
-        OddGroup.Controls.Add(odd_down)
-        OddGroup.Controls.Add(OddUpButton)
-        OddGroup.Controls.Add(odd_tür)
-        OddGroup.Controls.Add(odd_model)
-        OddGroup.Controls.Add(OpticalDriveCaptionThree)
-        OddGroup.Controls.Add(OpticalDriveCaptionTwo)
-        OddGroup.Controls.Add(odd_model_l)
-        OddGroup.Controls.Add(odd_tür_l)
-        OddGroup.Location = New System.Drawing.Point(333, 143)
-        OddGroup.Name = "OddGroup"
-        OddGroup.Size = New System.Drawing.Size(313, 92)
-        OddGroup.TabIndex = 255
-        OddGroup.TabStop = False
+        odd_g.Controls.Add(odd_01)
+        odd_g.Controls.Add(odd_index)
+        odd_g.Controls.Add(odd_down)
+        odd_g.Controls.Add(odd_up)
+        odd_g.Controls.Add(odd_tür)
+        odd_g.Controls.Add(odd_model)
+        odd_g.Controls.Add(odd_03)
+        odd_g.Controls.Add(odd_02)
+        odd_g.Controls.Add(odd_model_l)
+        odd_g.Controls.Add(odd_tür_l)
+        odd_g.Location = New System.Drawing.Point(333, 143)
+        odd_g.Name = "odd_g"
+        odd_g.Size = New System.Drawing.Size(313, 92)
+        odd_g.TabIndex = 255
+        odd_g.TabStop = False
         '
-        'OddLabel01
+        'odd_01
         '
-        OddLabel01.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        OddLabel01.AutoSize = True
-        OddLabel01.Location = New System.Drawing.Point(57, 70)
-        OddLabel01.Name = "OddLabel01"
-        OddLabel01.Size = New System.Drawing.Size(14, 15)
-        OddLabel01.TabIndex = 61
-        OddLabel01.Text = "#"
+        odd_01.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        odd_01.AutoSize = True
+        odd_01.Location = New System.Drawing.Point(57, 70)
+        odd_01.Name = "odd_01"
+        odd_01.Size = New System.Drawing.Size(14, 15)
+        odd_01.TabIndex = 61
+        odd_01.Text = "#"
         '
         'odd_index
         '
@@ -446,17 +446,17 @@ Partial Class gövde
         odd_down.TabIndex = 58
         odd_down.TabStop = False
         '
-        'OddUpButton
+        'odd_up
         '
-        OddUpButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        OddUpButton.Cursor = System.Windows.Forms.Cursors.Hand
-        OddUpButton.Enabled = False
-        OddUpButton.Location = New System.Drawing.Point(13, 73)
-        OddUpButton.Name = "OddUpButton"
-        OddUpButton.Size = New System.Drawing.Size(16, 16)
-        OddUpButton.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        OddUpButton.TabIndex = 57
-        OddUpButton.TabStop = False
+        odd_up.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        odd_up.Cursor = System.Windows.Forms.Cursors.Hand
+        odd_up.Enabled = False
+        odd_up.Location = New System.Drawing.Point(13, 73)
+        odd_up.Name = "odd_up"
+        odd_up.Size = New System.Drawing.Size(16, 16)
+        odd_up.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        odd_up.TabIndex = 57
+        odd_up.TabStop = False
         '
         'odd_tür
         '
@@ -482,27 +482,27 @@ Partial Class gövde
         odd_model.TabStop = False
         odd_model.Text = "-"
         '
-        'OpticalDriveCaptionThree
+        'odd_03
         '
-        OpticalDriveCaptionThree.AutoSize = True
-        OpticalDriveCaptionThree.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        OpticalDriveCaptionThree.Location = New System.Drawing.Point(97, 45)
-        OpticalDriveCaptionThree.Name = "OpticalDriveCaptionThree"
-        OpticalDriveCaptionThree.Size = New System.Drawing.Size(10, 15)
-        OpticalDriveCaptionThree.TabIndex = 36
-        OpticalDriveCaptionThree.Text = ":"
-        OpticalDriveCaptionThree.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        odd_03.AutoSize = True
+        odd_03.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        odd_03.Location = New System.Drawing.Point(97, 45)
+        odd_03.Name = "odd_03"
+        odd_03.Size = New System.Drawing.Size(10, 15)
+        odd_03.TabIndex = 36
+        odd_03.Text = ":"
+        odd_03.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'OpticalDriveCaptionTwo
+        'odd_02
         '
-        OpticalDriveCaptionTwo.AutoSize = True
-        OpticalDriveCaptionTwo.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        OpticalDriveCaptionTwo.Location = New System.Drawing.Point(97, 24)
-        OpticalDriveCaptionTwo.Name = "OpticalDriveCaptionTwo"
-        OpticalDriveCaptionTwo.Size = New System.Drawing.Size(10, 15)
-        OpticalDriveCaptionTwo.TabIndex = 34
-        OpticalDriveCaptionTwo.Text = ":"
-        OpticalDriveCaptionTwo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        odd_02.AutoSize = True
+        odd_02.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        odd_02.Location = New System.Drawing.Point(97, 24)
+        odd_02.Name = "odd_02"
+        odd_02.Size = New System.Drawing.Size(10, 15)
+        odd_02.TabIndex = 34
+        odd_02.Text = ":"
+        odd_02.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'odd_model_l
         '
@@ -571,37 +571,37 @@ Partial Class gövde
         mbo_logo.TabIndex = 188
         mbo_logo.TabStop = False
         '
-        'MotherboardFan
+        'mbo_fan
         '
-        MotherboardFan.BackColor = System.Drawing.Color.White
-        MotherboardFan.BorderStyle = System.Windows.Forms.BorderStyle.None
-        MotherboardFan.ForeColor = System.Drawing.SystemColors.HotTrack
-        MotherboardFan.Location = New System.Drawing.Point(411, 119)
-        MotherboardFan.Name = "MotherboardFan"
-        MotherboardFan.ReadOnly = True
-        MotherboardFan.Size = New System.Drawing.Size(55, 16)
-        MotherboardFan.TabIndex = 251
-        MotherboardFan.TabStop = False
-        MotherboardFan.Text = "-"
+        mbo_fan.BackColor = System.Drawing.Color.White
+        mbo_fan.BorderStyle = System.Windows.Forms.BorderStyle.None
+        mbo_fan.ForeColor = System.Drawing.SystemColors.HotTrack
+        mbo_fan.Location = New System.Drawing.Point(411, 119)
+        mbo_fan.Name = "mbo_fan"
+        mbo_fan.ReadOnly = True
+        mbo_fan.Size = New System.Drawing.Size(55, 16)
+        mbo_fan.TabIndex = 251
+        mbo_fan.TabStop = False
+        mbo_fan.Text = "-"
         '
-        'MotherboardFanLabel
+        'mbo_fan_l
         '
-        MotherboardFanLabel.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        MotherboardFanLabel.Location = New System.Drawing.Point(301, 119)
-        MotherboardFanLabel.Name = "MotherboardFanLabel"
-        MotherboardFanLabel.Size = New System.Drawing.Size(93, 15)
-        MotherboardFanLabel.TabIndex = 249
-        MotherboardFanLabel.Text = "-"
+        mbo_fan_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        mbo_fan_l.Location = New System.Drawing.Point(301, 119)
+        mbo_fan_l.Name = "mbo_fan_l"
+        mbo_fan_l.Size = New System.Drawing.Size(93, 15)
+        mbo_fan_l.TabIndex = 249
+        mbo_fan_l.Text = "-"
         '
-        'MotherboardLabel12
+        'mbo_12
         '
-        MotherboardLabel12.AutoSize = True
-        MotherboardLabel12.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        MotherboardLabel12.Location = New System.Drawing.Point(400, 119)
-        MotherboardLabel12.Name = "MotherboardLabel12"
-        MotherboardLabel12.Size = New System.Drawing.Size(10, 15)
-        MotherboardLabel12.TabIndex = 250
-        MotherboardLabel12.Text = ":"
+        mbo_12.AutoSize = True
+        mbo_12.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        mbo_12.Location = New System.Drawing.Point(400, 119)
+        mbo_12.Name = "mbo_12"
+        mbo_12.Size = New System.Drawing.Size(10, 15)
+        mbo_12.TabIndex = 250
+        mbo_12.Text = ":"
         '
         'mbo_ısı
         '
@@ -625,143 +625,143 @@ Partial Class gövde
         mbo_ısı_l.TabIndex = 246
         mbo_ısı_l.Text = "-"
         '
-        'MotherboardLabel11
+        'mbo_11
         '
-        MotherboardLabel11.AutoSize = True
-        MotherboardLabel11.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        MotherboardLabel11.Location = New System.Drawing.Point(400, 98)
-        MotherboardLabel11.Name = "MotherboardLabel11"
-        MotherboardLabel11.Size = New System.Drawing.Size(10, 15)
-        MotherboardLabel11.TabIndex = 247
-        MotherboardLabel11.Text = ":"
+        mbo_11.AutoSize = True
+        mbo_11.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        mbo_11.Location = New System.Drawing.Point(400, 98)
+        mbo_11.Name = "mbo_11"
+        mbo_11.Size = New System.Drawing.Size(10, 15)
+        mbo_11.TabIndex = 247
+        mbo_11.Text = ":"
         '
-        'MotherboardStandby5V
+        'mbo_5vsb
         '
-        MotherboardStandby5V.BackColor = System.Drawing.Color.White
-        MotherboardStandby5V.BorderStyle = System.Windows.Forms.BorderStyle.None
-        MotherboardStandby5V.ForeColor = System.Drawing.SystemColors.HotTrack
-        MotherboardStandby5V.Location = New System.Drawing.Point(411, 77)
-        MotherboardStandby5V.Name = "MotherboardStandby5V"
-        MotherboardStandby5V.ReadOnly = True
-        MotherboardStandby5V.Size = New System.Drawing.Size(55, 16)
-        MotherboardStandby5V.TabIndex = 245
-        MotherboardStandby5V.TabStop = False
-        MotherboardStandby5V.Text = "-"
+        mbo_5vsb.BackColor = System.Drawing.Color.White
+        mbo_5vsb.BorderStyle = System.Windows.Forms.BorderStyle.None
+        mbo_5vsb.ForeColor = System.Drawing.SystemColors.HotTrack
+        mbo_5vsb.Location = New System.Drawing.Point(411, 77)
+        mbo_5vsb.Name = "mbo_5vsb"
+        mbo_5vsb.ReadOnly = True
+        mbo_5vsb.Size = New System.Drawing.Size(55, 16)
+        mbo_5vsb.TabIndex = 245
+        mbo_5vsb.TabStop = False
+        mbo_5vsb.Text = "-"
         '
-        'MotherboardStandby5VLabel
+        'mbo_5vsb_l
         '
-        MotherboardStandby5VLabel.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        MotherboardStandby5VLabel.Location = New System.Drawing.Point(301, 77)
-        MotherboardStandby5VLabel.Name = "MotherboardStandby5VLabel"
-        MotherboardStandby5VLabel.Size = New System.Drawing.Size(93, 15)
-        MotherboardStandby5VLabel.TabIndex = 243
-        MotherboardStandby5VLabel.Text = "-"
+        mbo_5vsb_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        mbo_5vsb_l.Location = New System.Drawing.Point(301, 77)
+        mbo_5vsb_l.Name = "mbo_5vsb_l"
+        mbo_5vsb_l.Size = New System.Drawing.Size(93, 15)
+        mbo_5vsb_l.TabIndex = 243
+        mbo_5vsb_l.Text = "-"
         '
-        'MotherboardLabel10
+        'mbo_10
         '
-        MotherboardLabel10.AutoSize = True
-        MotherboardLabel10.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        MotherboardLabel10.Location = New System.Drawing.Point(400, 77)
-        MotherboardLabel10.Name = "MotherboardLabel10"
-        MotherboardLabel10.Size = New System.Drawing.Size(10, 15)
-        MotherboardLabel10.TabIndex = 244
-        MotherboardLabel10.Text = ":"
+        mbo_10.AutoSize = True
+        mbo_10.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        mbo_10.Location = New System.Drawing.Point(400, 77)
+        mbo_10.Name = "mbo_10"
+        mbo_10.Size = New System.Drawing.Size(10, 15)
+        mbo_10.TabIndex = 244
+        mbo_10.Text = ":"
         '
-        'MotherboardVoltage5V
+        'mbo_5v
         '
-        MotherboardVoltage5V.BackColor = System.Drawing.Color.White
-        MotherboardVoltage5V.BorderStyle = System.Windows.Forms.BorderStyle.None
-        MotherboardVoltage5V.ForeColor = System.Drawing.SystemColors.HotTrack
-        MotherboardVoltage5V.Location = New System.Drawing.Point(411, 56)
-        MotherboardVoltage5V.Name = "MotherboardVoltage5V"
-        MotherboardVoltage5V.ReadOnly = True
-        MotherboardVoltage5V.Size = New System.Drawing.Size(55, 16)
-        MotherboardVoltage5V.TabIndex = 242
-        MotherboardVoltage5V.TabStop = False
-        MotherboardVoltage5V.Text = "-"
+        mbo_5v.BackColor = System.Drawing.Color.White
+        mbo_5v.BorderStyle = System.Windows.Forms.BorderStyle.None
+        mbo_5v.ForeColor = System.Drawing.SystemColors.HotTrack
+        mbo_5v.Location = New System.Drawing.Point(411, 56)
+        mbo_5v.Name = "mbo_5v"
+        mbo_5v.ReadOnly = True
+        mbo_5v.Size = New System.Drawing.Size(55, 16)
+        mbo_5v.TabIndex = 242
+        mbo_5v.TabStop = False
+        mbo_5v.Text = "-"
         '
-        'MotherboardVoltage5VLabel
+        'mbo_5v_l
         '
-        MotherboardVoltage5VLabel.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        MotherboardVoltage5VLabel.Location = New System.Drawing.Point(301, 56)
-        MotherboardVoltage5VLabel.Name = "MotherboardVoltage5VLabel"
-        MotherboardVoltage5VLabel.Size = New System.Drawing.Size(93, 15)
-        MotherboardVoltage5VLabel.TabIndex = 240
-        MotherboardVoltage5VLabel.Text = "-"
+        mbo_5v_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        mbo_5v_l.Location = New System.Drawing.Point(301, 56)
+        mbo_5v_l.Name = "mbo_5v_l"
+        mbo_5v_l.Size = New System.Drawing.Size(93, 15)
+        mbo_5v_l.TabIndex = 240
+        mbo_5v_l.Text = "-"
         '
-        'MotherboardLabel09
+        'mbo_09
         '
-        MotherboardLabel09.AutoSize = True
-        MotherboardLabel09.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        MotherboardLabel09.Location = New System.Drawing.Point(400, 56)
-        MotherboardLabel09.Name = "MotherboardLabel09"
-        MotherboardLabel09.Size = New System.Drawing.Size(10, 15)
-        MotherboardLabel09.TabIndex = 241
-        MotherboardLabel09.Text = ":"
+        mbo_09.AutoSize = True
+        mbo_09.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        mbo_09.Location = New System.Drawing.Point(400, 56)
+        mbo_09.Name = "mbo_09"
+        mbo_09.Size = New System.Drawing.Size(10, 15)
+        mbo_09.TabIndex = 241
+        mbo_09.Text = ":"
         '
-        'MotherboardVoltage3V
+        'mbo_3v
         '
-        MotherboardVoltage3V.BackColor = System.Drawing.Color.White
-        MotherboardVoltage3V.BorderStyle = System.Windows.Forms.BorderStyle.None
-        MotherboardVoltage3V.ForeColor = System.Drawing.SystemColors.HotTrack
-        MotherboardVoltage3V.Location = New System.Drawing.Point(411, 35)
-        MotherboardVoltage3V.Name = "MotherboardVoltage3V"
-        MotherboardVoltage3V.ReadOnly = True
-        MotherboardVoltage3V.Size = New System.Drawing.Size(55, 16)
-        MotherboardVoltage3V.TabIndex = 239
-        MotherboardVoltage3V.TabStop = False
-        MotherboardVoltage3V.Text = "-"
+        mbo_3v.BackColor = System.Drawing.Color.White
+        mbo_3v.BorderStyle = System.Windows.Forms.BorderStyle.None
+        mbo_3v.ForeColor = System.Drawing.SystemColors.HotTrack
+        mbo_3v.Location = New System.Drawing.Point(411, 35)
+        mbo_3v.Name = "mbo_3v"
+        mbo_3v.ReadOnly = True
+        mbo_3v.Size = New System.Drawing.Size(55, 16)
+        mbo_3v.TabIndex = 239
+        mbo_3v.TabStop = False
+        mbo_3v.Text = "-"
         '
-        'MotherboardVoltage3VLabel
+        'mbo_3v_l
         '
-        MotherboardVoltage3VLabel.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        MotherboardVoltage3VLabel.Location = New System.Drawing.Point(301, 35)
-        MotherboardVoltage3VLabel.Name = "MotherboardVoltage3VLabel"
-        MotherboardVoltage3VLabel.Size = New System.Drawing.Size(93, 15)
-        MotherboardVoltage3VLabel.TabIndex = 237
-        MotherboardVoltage3VLabel.Text = "-"
+        mbo_3v_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        mbo_3v_l.Location = New System.Drawing.Point(301, 35)
+        mbo_3v_l.Name = "mbo_3v_l"
+        mbo_3v_l.Size = New System.Drawing.Size(93, 15)
+        mbo_3v_l.TabIndex = 237
+        mbo_3v_l.Text = "-"
         '
-        'MotherboardLabel08
+        'mbo_08
         '
-        MotherboardLabel08.AutoSize = True
-        MotherboardLabel08.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        MotherboardLabel08.Location = New System.Drawing.Point(400, 35)
-        MotherboardLabel08.Name = "MotherboardLabel08"
-        MotherboardLabel08.Size = New System.Drawing.Size(10, 15)
-        MotherboardLabel08.TabIndex = 238
-        MotherboardLabel08.Text = ":"
+        mbo_08.AutoSize = True
+        mbo_08.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        mbo_08.Location = New System.Drawing.Point(400, 35)
+        mbo_08.Name = "mbo_08"
+        mbo_08.Size = New System.Drawing.Size(10, 15)
+        mbo_08.TabIndex = 238
+        mbo_08.Text = ":"
         '
-        'MotherboardVoltage12V
+        'mbo_12v
         '
-        MotherboardVoltage12V.BackColor = System.Drawing.Color.White
-        MotherboardVoltage12V.BorderStyle = System.Windows.Forms.BorderStyle.None
-        MotherboardVoltage12V.ForeColor = System.Drawing.SystemColors.HotTrack
-        MotherboardVoltage12V.Location = New System.Drawing.Point(411, 14)
-        MotherboardVoltage12V.Name = "MotherboardVoltage12V"
-        MotherboardVoltage12V.ReadOnly = True
-        MotherboardVoltage12V.Size = New System.Drawing.Size(55, 16)
-        MotherboardVoltage12V.TabIndex = 236
-        MotherboardVoltage12V.TabStop = False
-        MotherboardVoltage12V.Text = "-"
+        mbo_12v.BackColor = System.Drawing.Color.White
+        mbo_12v.BorderStyle = System.Windows.Forms.BorderStyle.None
+        mbo_12v.ForeColor = System.Drawing.SystemColors.HotTrack
+        mbo_12v.Location = New System.Drawing.Point(411, 14)
+        mbo_12v.Name = "mbo_12v"
+        mbo_12v.ReadOnly = True
+        mbo_12v.Size = New System.Drawing.Size(55, 16)
+        mbo_12v.TabIndex = 236
+        mbo_12v.TabStop = False
+        mbo_12v.Text = "-"
         '
-        'MotherboardVoltage12VLabel
+        'mbo_12v_l
         '
-        MotherboardVoltage12VLabel.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        MotherboardVoltage12VLabel.Location = New System.Drawing.Point(301, 14)
-        MotherboardVoltage12VLabel.Name = "MotherboardVoltage12VLabel"
-        MotherboardVoltage12VLabel.Size = New System.Drawing.Size(93, 15)
-        MotherboardVoltage12VLabel.TabIndex = 234
-        MotherboardVoltage12VLabel.Text = "-"
+        mbo_12v_l.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        mbo_12v_l.Location = New System.Drawing.Point(301, 14)
+        mbo_12v_l.Name = "mbo_12v_l"
+        mbo_12v_l.Size = New System.Drawing.Size(93, 15)
+        mbo_12v_l.TabIndex = 234
+        mbo_12v_l.Text = "-"
         '
-        'MotherboardLabel07
+        'mbo_07
         '
-        MotherboardLabel07.AutoSize = True
-        MotherboardLabel07.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        MotherboardLabel07.Location = New System.Drawing.Point(400, 14)
-        MotherboardLabel07.Name = "MotherboardLabel07"
-        MotherboardLabel07.Size = New System.Drawing.Size(10, 15)
-        MotherboardLabel07.TabIndex = 235
-        MotherboardLabel07.Text = ":"
+        mbo_07.AutoSize = True
+        mbo_07.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        mbo_07.Location = New System.Drawing.Point(400, 14)
+        mbo_07.Name = "mbo_07"
+        mbo_07.Size = New System.Drawing.Size(10, 15)
+        mbo_07.TabIndex = 235
+        mbo_07.Text = ":"
         '
         'mbo_slot
         '
@@ -811,41 +811,41 @@ Partial Class gövde
         mbo_bios.TabStop = False
         mbo_bios.Text = "-"
         '
-        'MotherboardValue6Label
+        'mbo_06
         '
-        MotherboardValue6Label.AutoSize = True
-        MotherboardValue6Label.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        MotherboardValue6Label.Location = New System.Drawing.Point(101, 119)
-        MotherboardValue6Label.Name = "MotherboardValue6Label"
-        MotherboardValue6Label.Size = New System.Drawing.Size(10, 15)
-        MotherboardValue6Label.TabIndex = 70
-        MotherboardValue6Label.Text = ":"
-        MotherboardValue6Label.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        mbo_06.AutoSize = True
+        mbo_06.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        mbo_06.Location = New System.Drawing.Point(101, 119)
+        mbo_06.Name = "mbo_06"
+        mbo_06.Size = New System.Drawing.Size(10, 15)
+        mbo_06.TabIndex = 70
+        mbo_06.Text = ":"
+        mbo_06.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'EthernetGroup
+        'eth_g
         '
-        EthernetGroup.Controls.Add(eth_ortak)
-        EthernetGroup.Controls.Add(EthernetLabel04)
-        EthernetGroup.Controls.Add(EthernetLabel01)
-        EthernetGroup.Controls.Add(eth_index)
-        EthernetGroup.Controls.Add(eth_down)
-        EthernetGroup.Controls.Add(EthUpButton)
-        EthernetGroup.Controls.Add(eth_mac)
-        EthernetGroup.Controls.Add(eth_tür)
-        EthernetGroup.Controls.Add(eth_model)
-        EthernetGroup.Controls.Add(EthernetLabel05)
-        EthernetGroup.Controls.Add(EthernetLabel03)
-        EthernetGroup.Controls.Add(EthernetLabel02)
-        EthernetGroup.Controls.Add(eth_mac_l)
-        EthernetGroup.Controls.Add(eth_model_l)
-        EthernetGroup.Controls.Add(eth_tür_l)
-        EthernetGroup.Controls.Add(eth_hız_l)
-        EthernetGroup.Controls.Add(eth_seri_l)
-        EthernetGroup.Location = New System.Drawing.Point(333, 243)
-        EthernetGroup.Name = "EthernetGroup"
-        EthernetGroup.Size = New System.Drawing.Size(313, 133)
-        EthernetGroup.TabIndex = 187
-        EthernetGroup.TabStop = False
+        eth_g.Controls.Add(eth_ortak)
+        eth_g.Controls.Add(eth_04)
+        eth_g.Controls.Add(eth_01)
+        eth_g.Controls.Add(eth_index)
+        eth_g.Controls.Add(eth_down)
+        eth_g.Controls.Add(eth_up)
+        eth_g.Controls.Add(eth_mac)
+        eth_g.Controls.Add(eth_tür)
+        eth_g.Controls.Add(eth_model)
+        eth_g.Controls.Add(eth_05)
+        eth_g.Controls.Add(eth_03)
+        eth_g.Controls.Add(eth_02)
+        eth_g.Controls.Add(eth_mac_l)
+        eth_g.Controls.Add(eth_model_l)
+        eth_g.Controls.Add(eth_tür_l)
+        eth_g.Controls.Add(eth_hız_l)
+        eth_g.Controls.Add(eth_seri_l)
+        eth_g.Location = New System.Drawing.Point(333, 243)
+        eth_g.Name = "eth_g"
+        eth_g.Size = New System.Drawing.Size(313, 133)
+        eth_g.TabIndex = 187
+        eth_g.TabStop = False
         '
         'eth_ortak
         '
@@ -859,26 +859,26 @@ Partial Class gövde
         eth_ortak.TabStop = False
         eth_ortak.Text = "-"
         '
-        'EthernetLabel04
+        'eth_04
         '
-        EthernetLabel04.AutoSize = True
-        EthernetLabel04.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        EthernetLabel04.Location = New System.Drawing.Point(97, 66)
-        EthernetLabel04.Name = "EthernetLabel04"
-        EthernetLabel04.Size = New System.Drawing.Size(10, 15)
-        EthernetLabel04.TabIndex = 53
-        EthernetLabel04.Text = ":"
-        EthernetLabel04.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        eth_04.AutoSize = True
+        eth_04.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        eth_04.Location = New System.Drawing.Point(97, 66)
+        eth_04.Name = "eth_04"
+        eth_04.Size = New System.Drawing.Size(10, 15)
+        eth_04.TabIndex = 53
+        eth_04.Text = ":"
+        eth_04.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'EthernetLabel01
+        'eth_01
         '
-        EthernetLabel01.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        EthernetLabel01.AutoSize = True
-        EthernetLabel01.Location = New System.Drawing.Point(57, 111)
-        EthernetLabel01.Name = "EthernetLabel01"
-        EthernetLabel01.Size = New System.Drawing.Size(14, 15)
-        EthernetLabel01.TabIndex = 61
-        EthernetLabel01.Text = "#"
+        eth_01.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        eth_01.AutoSize = True
+        eth_01.Location = New System.Drawing.Point(57, 111)
+        eth_01.Name = "eth_01"
+        eth_01.Size = New System.Drawing.Size(14, 15)
+        eth_01.TabIndex = 61
+        eth_01.Text = "#"
         '
         'eth_index
         '
@@ -902,17 +902,17 @@ Partial Class gövde
         eth_down.TabIndex = 58
         eth_down.TabStop = False
         '
-        'EthUpButton
+        'eth_up
         '
-        EthUpButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        EthUpButton.Cursor = System.Windows.Forms.Cursors.Hand
-        EthUpButton.Enabled = False
-        EthUpButton.Location = New System.Drawing.Point(13, 114)
-        EthUpButton.Name = "EthUpButton"
-        EthUpButton.Size = New System.Drawing.Size(16, 16)
-        EthUpButton.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        EthUpButton.TabIndex = 57
-        EthUpButton.TabStop = False
+        eth_up.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        eth_up.Cursor = System.Windows.Forms.Cursors.Hand
+        eth_up.Enabled = False
+        eth_up.Location = New System.Drawing.Point(13, 114)
+        eth_up.Name = "eth_up"
+        eth_up.Size = New System.Drawing.Size(16, 16)
+        eth_up.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        eth_up.TabIndex = 57
+        eth_up.TabStop = False
         '
         'eth_mac
         '
@@ -950,38 +950,38 @@ Partial Class gövde
         eth_model.TabStop = False
         eth_model.Text = "-"
         '
-        'EthernetLabel05
+        'eth_05
         '
-        EthernetLabel05.AutoSize = True
-        EthernetLabel05.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        EthernetLabel05.Location = New System.Drawing.Point(97, 87)
-        EthernetLabel05.Name = "EthernetLabel05"
-        EthernetLabel05.Size = New System.Drawing.Size(10, 15)
-        EthernetLabel05.TabIndex = 38
-        EthernetLabel05.Text = ":"
-        EthernetLabel05.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        eth_05.AutoSize = True
+        eth_05.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        eth_05.Location = New System.Drawing.Point(97, 87)
+        eth_05.Name = "eth_05"
+        eth_05.Size = New System.Drawing.Size(10, 15)
+        eth_05.TabIndex = 38
+        eth_05.Text = ":"
+        eth_05.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'EthernetLabel03
+        'eth_03
         '
-        EthernetLabel03.AutoSize = True
-        EthernetLabel03.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        EthernetLabel03.Location = New System.Drawing.Point(97, 45)
-        EthernetLabel03.Name = "EthernetLabel03"
-        EthernetLabel03.Size = New System.Drawing.Size(10, 15)
-        EthernetLabel03.TabIndex = 36
-        EthernetLabel03.Text = ":"
-        EthernetLabel03.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        eth_03.AutoSize = True
+        eth_03.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        eth_03.Location = New System.Drawing.Point(97, 45)
+        eth_03.Name = "eth_03"
+        eth_03.Size = New System.Drawing.Size(10, 15)
+        eth_03.TabIndex = 36
+        eth_03.Text = ":"
+        eth_03.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'EthernetLabel02
+        'eth_02
         '
-        EthernetLabel02.AutoSize = True
-        EthernetLabel02.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        EthernetLabel02.Location = New System.Drawing.Point(97, 24)
-        EthernetLabel02.Name = "EthernetLabel02"
-        EthernetLabel02.Size = New System.Drawing.Size(10, 15)
-        EthernetLabel02.TabIndex = 34
-        EthernetLabel02.Text = ":"
-        EthernetLabel02.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        eth_02.AutoSize = True
+        eth_02.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        eth_02.Location = New System.Drawing.Point(97, 24)
+        eth_02.Name = "eth_02"
+        eth_02.Size = New System.Drawing.Size(10, 15)
+        eth_02.TabIndex = 34
+        eth_02.Text = ":"
+        eth_02.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'eth_mac_l
         '
@@ -1033,16 +1033,16 @@ Partial Class gövde
         eth_seri_l.Text = "-"
         eth_seri_l.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'MotherboardValue5Label
+        'mbo_05
         '
-        MotherboardValue5Label.AutoSize = True
-        MotherboardValue5Label.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        MotherboardValue5Label.Location = New System.Drawing.Point(101, 98)
-        MotherboardValue5Label.Name = "MotherboardValue5Label"
-        MotherboardValue5Label.Size = New System.Drawing.Size(10, 15)
-        MotherboardValue5Label.TabIndex = 46
-        MotherboardValue5Label.Text = ":"
-        MotherboardValue5Label.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        mbo_05.AutoSize = True
+        mbo_05.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        mbo_05.Location = New System.Drawing.Point(101, 98)
+        mbo_05.Name = "mbo_05"
+        mbo_05.Size = New System.Drawing.Size(10, 15)
+        mbo_05.TabIndex = 46
+        mbo_05.Text = ":"
+        mbo_05.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'hdd_g
         '
@@ -1053,29 +1053,29 @@ Partial Class gövde
         hdd_g.Controls.Add(hdd_yapı)
         hdd_g.Controls.Add(hdd_performans)
         hdd_g.Controls.Add(hdd_yapı_l)
-        hdd_g.Controls.Add(HddLabel10)
-        hdd_g.Controls.Add(HddLabel09)
+        hdd_g.Controls.Add(hdd_10)
+        hdd_g.Controls.Add(hdd_09)
         hdd_g.Controls.Add(hdd_performans_l)
         hdd_g.Controls.Add(hdd_üretici)
-        hdd_g.Controls.Add(HddLabel02)
+        hdd_g.Controls.Add(hdd_02)
         hdd_g.Controls.Add(hdd_üretici_l)
         hdd_g.Controls.Add(hdd_ısı)
         hdd_g.Controls.Add(hdd_boyut)
         hdd_g.Controls.Add(hdd_ısı_l)
-        hdd_g.Controls.Add(HddLabel08)
-        hdd_g.Controls.Add(HddFirmware)
+        hdd_g.Controls.Add(hdd_08)
+        hdd_g.Controls.Add(hdd_fw)
         hdd_g.Controls.Add(hdd_tür)
         hdd_g.Controls.Add(hdd_model)
-        hdd_g.Controls.Add(HddLabel01)
+        hdd_g.Controls.Add(hdd_01)
         hdd_g.Controls.Add(hdd_index)
         hdd_g.Controls.Add(hdd_down)
-        hdd_g.Controls.Add(HddUpButton)
+        hdd_g.Controls.Add(hdd_up)
         hdd_g.Controls.Add(hdd_07)
-        hdd_g.Controls.Add(HddValue6Label)
-        hdd_g.Controls.Add(HddValue5Label)
-        hdd_g.Controls.Add(HddLabel04)
+        hdd_g.Controls.Add(hdd_06)
+        hdd_g.Controls.Add(hdd_05)
+        hdd_g.Controls.Add(hdd_04)
         hdd_g.Controls.Add(hdd_boyut_l)
-        hdd_g.Controls.Add(HddFirmwareLabel)
+        hdd_g.Controls.Add(hdd_fw_l)
         hdd_g.Controls.Add(hdd_model_l)
         hdd_g.Controls.Add(hdd_tür_l)
         hdd_g.Location = New System.Drawing.Point(10, 143)
@@ -1163,26 +1163,26 @@ Partial Class gövde
         hdd_yapı_l.TabIndex = 264
         hdd_yapı_l.Text = "-"
         '
-        'HddLabel10
+        'hdd_10
         '
-        HddLabel10.AutoSize = True
-        HddLabel10.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        HddLabel10.Location = New System.Drawing.Point(97, 191)
-        HddLabel10.Name = "HddLabel10"
-        HddLabel10.Size = New System.Drawing.Size(10, 15)
-        HddLabel10.TabIndex = 265
-        HddLabel10.Text = ":"
+        hdd_10.AutoSize = True
+        hdd_10.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        hdd_10.Location = New System.Drawing.Point(97, 191)
+        hdd_10.Name = "hdd_10"
+        hdd_10.Size = New System.Drawing.Size(10, 15)
+        hdd_10.TabIndex = 265
+        hdd_10.Text = ":"
         '
-        'HddLabel09
+        'hdd_09
         '
-        HddLabel09.AutoSize = True
-        HddLabel09.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        HddLabel09.Location = New System.Drawing.Point(97, 170)
-        HddLabel09.Name = "HddLabel09"
-        HddLabel09.Size = New System.Drawing.Size(10, 15)
-        HddLabel09.TabIndex = 262
-        HddLabel09.Text = ":"
-        HddLabel09.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        hdd_09.AutoSize = True
+        hdd_09.ForeColor = System.Drawing.SystemColors.ControlDarkDark
+        hdd_09.Location = New System.Drawing.Point(97, 170)
+        hdd_09.Name = "hdd_09"
+        hdd_09.Size = New System.Drawing.Size(10, 15)
+        hdd_09.TabIndex = 262
+        hdd_09.Text = ":"
+        hdd_09.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'hdd_performans_l
         '

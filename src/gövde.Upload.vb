@@ -42,9 +42,9 @@ Partial Public Class gövde
             TextCollect(cpu_kullanım_l.Text, cpu_kullanım.Text)
             TextCollect(cpu_çarpan_l.Text, cpu_çarpan.Text)
             TextCollect(cpu_saat_l.Text, cpu_saat.Text)
-            TextCollect(cpu_fsb_l.Text, CpuFsbBox.Text)
+            TextCollect(cpu_fsb_l.Text, cpu_fsb.Text)
             TextCollect(cpu_vcore_l.Text, cpu_vcore.Text)
-            TextCollect(cpu_tdp_l.Text, CpuTdpBox.Text)
+            TextCollect(cpu_tdp_l.Text, cpu_tdp.Text)
             TextCollect(cpu_fan_l.Text, cpu_fan.Text)
             TextCollect(cpu_ısı_l.Text, cpu_ısı.Text)
             TextCollect("", "")
@@ -114,15 +114,15 @@ Partial Public Class gövde
             TextCollect(vga_arabirim_l.Text, vga_arabirim.Text)
             TextCollect(vga_ram_l.Text, vga_ramsize.Text)
             TextCollect(vga_bus_l.Text, vga_bus.Text)
-            TextCollect(vga_gpu_l.Text, VideoGpu.Text)
+            TextCollect(vga_gpu_l.Text, vga_gpu.Text)
             TextCollect(VideoProcessNodeLabel.Text, VideoProcessNode.Text)
             TextCollect(vga_transistor_l.Text, vga_transistor.Text)
             TextCollect(vga_ısı_l.Text, vga_ısı.Text)
             TextCollect(VideoDdrStandardLabel.Text, VideoDdrStandard.Text)
             TextCollect(vga_bandw_l.Text, vga_bandw.Text)
-            TextCollect(vga_gpu_g.Text & " " & VideoGpuMaxLabel.Text, VideoGpuMax.Text)
+            TextCollect(vga_gpu_g.Text & " " & vga_gpumax_l.Text, vga_gpumax.Text)
             TextCollect(vga_gpu_g.Text & " " & vga_gpuhız_l.Text, vga_gpuhız.Text)
-            TextCollect(vga_gpu_g.Text & " " & VideoGpuOverclockLabel.Text, VideoGpuOverclock.Text)
+            TextCollect(vga_gpu_g.Text & " " & vga_gpuoc_l.Text, vga_gpuoc.Text)
             TextCollect(vga_shader_g.Text & " " & vga_shadermax_l.Text, vga_shadermax.Text)
             TextCollect(vga_shader_g.Text & " " & vga_shaderhız_l.Text, vga_shaderhız.Text)
             TextCollect(vga_shader_g.Text & " " & vga_shaderoc_l.Text, vga_shaderoc.Text)
@@ -135,18 +135,18 @@ Partial Public Class gövde
             TextCollect(vga_opengl_l.Text, vga_opengl.Text)
             TextCollect(vga_pixel_l.Text, vga_pixel.Text)
             TextCollect(vga_vshader_l.Text, vga_vshader.Text)
-            TextCollect(VgaScpuLabel.Text, VgaScpuBox.Text)
+            TextCollect(vga_scpu_l.Text, vga_scpu.Text)
             TextCollect(vga_texture_l.Text, vga_texture.Text)
             TextCollect(vga_raster_l.Text, vga_raster.Text)
             TextCollect(vga_flops_l.Text, vga_flops.Text)
             TextCollect(VideoPixelFillRateLabel.Text, VideoPixelFillRate.Text)
-            TextCollect(VgaTfrLabel.Text, VgaTfrBox.Text)
+            TextCollect(vga_tfr_l.Text, vga_tfr.Text)
             TextCollect(vga_shader_l.Text, vga_shader.Text)
             TextCollect(vga_vertex_l.Text, vga_vertex.Text)
             TextCollect(vga_vpipe_l.Text, vga_vpipe.Text)
             TextCollect(vga_ffpipe_l.Text, vga_ffpipe.Text)
             TextCollect(vga_pipeline_l.Text, vga_pipeline.Text)
-            TextCollect(VideoFanLabel.Text, VideoFan.Text)
+            TextCollect(vga_fan_l.Text, vga_fan.Text)
             TextCollect("", "")
         Next
         vga_index.Text = vga_indexo
@@ -158,12 +158,12 @@ Partial Public Class gövde
         TextCollect(mbo_kuzey_l.Text, mbo_kuzey.Text)
         TextCollect(mbo_güney_l.Text, mbo_güney.Text)
         TextCollect(mbo_slot_l.Text, mbo_slot.Text)
-        TextCollect(MotherboardVoltage12VLabel.Text, MotherboardVoltage12V.Text)
-        TextCollect(MotherboardVoltage3VLabel.Text, MotherboardVoltage3V.Text)
-        TextCollect(MotherboardVoltage5VLabel.Text, MotherboardVoltage5V.Text)
-        TextCollect(MotherboardStandby5VLabel.Text, MotherboardStandby5V.Text)
+        TextCollect(mbo_12v_l.Text, mbo_12v.Text)
+        TextCollect(mbo_3v_l.Text, mbo_3v.Text)
+        TextCollect(mbo_5v_l.Text, mbo_5v.Text)
+        TextCollect(mbo_5vsb_l.Text, mbo_5vsb.Text)
         TextCollect(mbo_ısı_l.Text, mbo_ısı.Text)
-        TextCollect(MotherboardFanLabel.Text, MotherboardFan.Text)
+        TextCollect(mbo_fan_l.Text, mbo_fan.Text)
         TextCollect("", "")
 
         'Sabit Disk
@@ -174,7 +174,7 @@ Partial Public Class gövde
             TextCollect(hdd_üretici_l.Text, hdd_üretici.Text)
             TextCollect(hdd_model_l.Text, hdd_model.Text)
             TextCollect(hdd_tür_l.Text, hdd_tür.Text)
-            TextCollect(HddFirmwareLabel.Text, HddFirmware.Text)
+            TextCollect(hdd_fw_l.Text, hdd_fw.Text)
             TextCollect(hdd_boyut_l.Text, hdd_boyut.Text)
             TextCollect(hdd_yapı_l.Text, hdd_yapı.Text)
             TextCollect(hdd_performans_l.Text, hdd_performans.Text)
@@ -187,7 +187,7 @@ Partial Public Class gövde
         Dim odd_indexo As Integer = CInt(odd_index.Text)
         For odd_i = 1 To odd_index.Tag
             odd_index.Text = odd_i
-            TextCollect(OddGroup.Text & " # " & odd_i, "---")
+            TextCollect(odd_g.Text & " # " & odd_i, "---")
             TextCollect(odd_model_l.Text, odd_model.Text)
             TextCollect(odd_tür_l.Text, odd_tür.Text)
             TextCollect("", "")
@@ -198,7 +198,7 @@ Partial Public Class gövde
         Dim eth_indexo As Integer = CInt(eth_index.Text)
         For eth_i = 1 To eth_index.Tag
             eth_index.Text = eth_i
-            TextCollect(EthernetGroup.Text & " # " & eth_i, "---")
+            TextCollect(eth_g.Text & " # " & eth_i, "---")
             TextCollect(eth_model_l.Text, eth_model.Text)
             TextCollect(eth_tür_l.Text, eth_tür.Text)
             TextCollect(eth_hız_l.Text, eth_ortak.Text)
@@ -321,9 +321,9 @@ Partial Public Class gövde
 
     End Sub
 
-    Private Sub up_lanlavio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UploadHardwareRadioButton.CheckedChanged
+    Private Sub up_lanlavio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles up_lanlavio.CheckedChanged
 
-        If UploadHardwareRadioButton.Checked Then
+        If up_lanlavio.Checked Then
             up_nick.Enabled = True
             up_pass.Enabled = True
         End If
@@ -393,7 +393,7 @@ Partial Public Class gövde
 
             End If
 
-            If UploadHardwareRadioButton.Checked Then
+            If up_lanlavio.Checked Then
 
                 Trace.WriteLine("Üye yüklemesi; " & up_nick.Text)
 

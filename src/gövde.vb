@@ -13,8 +13,8 @@ Partial Public Class gövde
   ''' <summary>
   ''' These four Private String fields start as Nothing, so any code that reads them must treat
   ''' Nothing, an empty string and a message alike. Each pairs by name with one worker:
-  ''' bw_yükleme, bw_performans, bw_winsat and bw_upload. bw_web, bw_info, UpnpWorker and
-  ''' WmiWorker have no such field. A worker can write one of these in DoWork and the form can
+  ''' bw_yükleme, bw_performans, bw_winsat and bw_upload. bw_web, bw_info, bw_upnp and
+  ''' bw_wmi have no such field. A worker can write one of these in DoWork and the form can
   ''' read it in RunWorkerCompleted without a lock, because RunWorkerCompleted is raised only
   ''' after DoWork has returned. A read made anywhere else while the worker is still running has
   ''' no such ordering.
@@ -31,8 +31,8 @@ Partial Public Class gövde
       load_logo.Image = My.Resources.logo_rma
       up_register.Tag = "http://www.service-portal.example/e-service/registration.aspx"
       up_forget.Tag = "http://www.service-portal.example/e-service/forget.aspx"
-      HwmaniaLinkLabel.Tag = "http://www.service-portal.example/blackbox"
-      HwmaniaLinkLabel.Text = "http://www.service-portal.example/blackbox"
+      hwmania.Tag = "http://www.service-portal.example/blackbox"
+      hwmania.Text = "http://www.service-portal.example/blackbox"
       bar_novalid.Tag = "http://www.service-portal.example/e-service/login.aspx"
     End If
     Trace.WriteLine("Resources")
@@ -67,9 +67,9 @@ Partial Public Class gövde
     Trace.WriteLine("Arayüz metinlerini yükleme; " & dd_ayar.GetValue("arayüz"))
     dd_lang = RenderTextField(Me)
     If dd_soft = "lorvarex" Then
-      UploadGroup.Text = "RMA Services Veri Yükleme"
+      up_g.Text = "RMA Services Veri Yükleme"
       up_anonim.Visible = False
-      UploadHardwareRadioButton.Visible = False
+      up_lanlavio.Visible = False
       up_nick_l.Location = New Point(30, 7)
       up_nick.Location = New Point(102, 4)
       up_pass_l.Location = New Point(30, 36)
@@ -223,8 +223,8 @@ Partial Public Class gövde
       sürüm.Text = sürüm.Text & " [" & dd_derleme.ToString & "]"
     End If
     notify.Text = Text
-    UpnpWorker.RunWorkerAsync()
-    WmiWorker.RunWorkerAsync()
+    bw_upnp.RunWorkerAsync()
+    bw_wmi.RunWorkerAsync()
     bw_yükleme.RunWorkerAsync()
   End Sub
 
@@ -243,9 +243,9 @@ Partial Public Class gövde
       ' Spins until both other workers finish, so this worker's completed handler runs only
       ' after disk, OS and network data are in place.
       Do
-      Loop While WmiWorker.IsBusy = True
+      Loop While bw_wmi.IsBusy = True
       Do
-      Loop While UpnpWorker.IsBusy = True
+      Loop While bw_upnp.IsBusy = True
     Catch ex As Exception
       ' Errors are kept as text and rethrown on the UI thread in RunWorkerCompleted. All three
       ' workers write this one field, so only the last error survives.
@@ -253,7 +253,7 @@ Partial Public Class gövde
     End Try
   End Sub
 
-  Private Sub bw_wmi_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles WmiWorker.DoWork
+  Private Sub bw_wmi_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles bw_wmi.DoWork
     Try
       hdd_start()
       odd_start()
@@ -295,7 +295,7 @@ Partial Public Class gövde
     End Try
   End Sub
 
-  Private Sub bw_upnp_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles UpnpWorker.DoWork
+  Private Sub bw_upnp_DoWork(ByVal sender As Object, ByVal e As DoWorkEventArgs) Handles bw_upnp.DoWork
     Try
       Trace.WriteLine("UpnP işlemleri")
       dd_network = New XmlDocument
@@ -414,7 +414,7 @@ Partial Public Class gövde
     sdksürüm.Text = dd_lang("derleme") & ": " & dd_sürüm
     If dd_soft = "blackbox" Then
       If dd_ayar.GetValue("post") = "lanlavio" Then
-        UploadHardwareRadioButton.Checked = True
+        up_lanlavio.Checked = True
         up_nick.ReadOnly = True
         up_fake.Visible = True
         up_nick.Text = dd_ayar.GetValue("user")
@@ -432,7 +432,7 @@ Partial Public Class gövde
         bar_novalid.Visible = True
       End If
     Else
-      UploadHardwareRadioButton.Checked = True
+      up_lanlavio.Checked = True
       ' Editions other than blackbox keep their settings under keys prefixed with the edition
       ' name.
       If dd_ayar.GetValue(dd_soft & "-post") = dd_soft Then

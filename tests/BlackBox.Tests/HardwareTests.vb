@@ -69,8 +69,8 @@ Public Class HardwareTests
             Assert.Equal("4|8|4 x 32 KB|4 x 32 KB|4 x 256 KB|8 MB|2267.00 MHz", String.Join("|", Form.cpu_çekirdek.Text, Form.cpu_thread.Text, Form.cpu_l1kod.Text, Form.cpu_l1veri.Text, Form.cpu_l2.Text, Form.cpu_l3.Text, Form.cpu_max.Text))
             Assert.Equal("2", Form.cpu_core.Items(3).SubItems(4).Text)
             Assert.Equal("-", Form.cpu_core.Items(4).SubItems(4).Text)
-            Shows("2380.10 MHz|+4.99 %|17.0 x|140.00 MHz|3080.10 MHz", Function() String.Join("|", Form.cpu_hız.Text, Form.cpu_oc.Text, Form.cpu_çarpan.Text, Form.cpu_saat.Text, Form.CpuFsbBox.Text))
-            Shows("1.10 V|42.0 °C|1850 RPM|63 W", Function() String.Join("|", Form.cpu_vcore.Text, Form.cpu_ısı.Text, Form.cpu_fan.Text, Form.CpuTdpBox.Text))
+            Shows("2380.10 MHz|+4.99 %|17.0 x|140.00 MHz|3080.10 MHz", Function() String.Join("|", Form.cpu_hız.Text, Form.cpu_oc.Text, Form.cpu_çarpan.Text, Form.cpu_saat.Text, Form.cpu_fsb.Text))
+            Shows("1.10 V|42.0 °C|1850 RPM|63 W", Function() String.Join("|", Form.cpu_vcore.Text, Form.cpu_ısı.Text, Form.cpu_fan.Text, Form.cpu_tdp.Text))
             Shows("2379.80 MHz|44.0 °C", Function() Form.cpu_core.Items(1).SubItems(1).Text & "|" & Form.cpu_core.Items(1).SubItems(3).Text)
 
             Click(Form.cpu_down)
@@ -99,7 +99,7 @@ Public Class HardwareTests
         Dim Text As String = Cut(Sample(), "[monitor 0]", "[Win32_Processor 0]", "")
         Dim Form As gövde = Open(Nothing, Machine(Cut(Text, "[processor 0]", "[memory]", Processors)))
         Try
-            Dim Labels As Func(Of String) = Function() String.Join("|", Form.cpu_fsb_l.Visible, Form.CpuQpi.Visible, Form.cpu_htlink.Visible)
+            Dim Labels As Func(Of String) = Function() String.Join("|", Form.cpu_fsb_l.Visible, Form.cpu_qpi.Visible, Form.cpu_htlink.Visible)
             Assert.Equal("True|False|False", Labels())
             Assert.Equal("Core2Quad", Form.cpu_logo.Tag)
             Assert.Equal("-|-|-|-|2 x 6144 KB", String.Join("|", Form.cpu_code.Text, Form.cpu_nm.Text, Form.cpu_l3.Text, Form.cpu_l1kod.Text, Form.cpu_l2.Text))
@@ -170,16 +170,16 @@ Public Class HardwareTests
         Dim Form As gövde = Open()
         Try
             ' Two database rows share the model; the GPU code name G94 picks the 65 nm one.
-            Assert.Equal("NVIDIA|gfx_geforce|GeForce 9600 GT|GeForce 9|G94|65 nm|505 M", String.Join("|", Form.vga_üretici.Text, Form.vga_logo.Tag, Form.vga_model.Text, Form.vga_seri.Text, Form.VideoGpu.Text, Form.VideoProcessNode.Text, Form.vga_transistor.Text))
-            Assert.Equal("PCI Express 2.0 x16|512 MB GDDR3|256 Bit|64|95 Watt", String.Join("|", Form.vga_arabirim.Text, Form.vga_ramsize.Text, Form.vga_bus.Text, Form.VgaScpuBox.Text, Form.vga_watt.Text))
+            Assert.Equal("NVIDIA|gfx_geforce|GeForce 9600 GT|GeForce 9|G94|65 nm|505 M", String.Join("|", Form.vga_üretici.Text, Form.vga_logo.Tag, Form.vga_model.Text, Form.vga_seri.Text, Form.vga_gpu.Text, Form.VideoProcessNode.Text, Form.vga_transistor.Text))
+            Assert.Equal("PCI Express 2.0 x16|512 MB GDDR3|256 Bit|64|95 Watt", String.Join("|", Form.vga_arabirim.Text, Form.vga_ramsize.Text, Form.vga_bus.Text, Form.vga_scpu.Text, Form.vga_watt.Text))
             Form.Tabs.SelectedTab = Form.tab_vga
-            Shows("3D|650.00 MHz|700.00 MHz|+7.69 %|1800.00 MHz|57.60 GB/s|336.00|11200 MP/s|58 °C|1650 RPM", Function() String.Join("|", Form.vga_profil.Text, Form.VideoGpuMax.Text, Form.vga_gpuhız.Text, Form.VideoGpuOverclock.Text, Form.VideoDdrStandard.Text, Form.vga_bandw.Text, Form.vga_flops.Text, Form.VideoPixelFillRate.Text, Form.vga_ısı.Text, Form.VideoFan.Text))
+            Shows("3D|650.00 MHz|700.00 MHz|+7.69 %|1800.00 MHz|57.60 GB/s|336.00|11200 MP/s|58 °C|1650 RPM", Function() String.Join("|", Form.vga_profil.Text, Form.vga_gpumax.Text, Form.vga_gpuhız.Text, Form.vga_gpuoc.Text, Form.VideoDdrStandard.Text, Form.vga_bandw.Text, Form.vga_flops.Text, Form.VideoPixelFillRate.Text, Form.vga_ısı.Text, Form.vga_fan.Text))
 
             ' Not in the database, and the library knows no name or memory size: WMI answers.
             Click(Form.vga_down)
             Assert.Equal("2", Form.vga_index.Text)
             Assert.False(Form.vga_down.Enabled)
-            Assert.Equal("ATI|gfx_ati|Radeon HD 4350|-|RV710|55 nm|-", String.Join("|", Form.vga_üretici.Text, Form.vga_logo.Tag, Form.vga_model.Text, Form.vga_seri.Text, Form.VideoGpu.Text, Form.VideoProcessNode.Text, Form.vga_transistor.Text))
+            Assert.Equal("ATI|gfx_ati|Radeon HD 4350|-|RV710|55 nm|-", String.Join("|", Form.vga_üretici.Text, Form.vga_logo.Tag, Form.vga_model.Text, Form.vga_seri.Text, Form.vga_gpu.Text, Form.VideoProcessNode.Text, Form.vga_transistor.Text))
             Assert.Equal("PCI Express x16|512 MB DDR2|64 Bit|-", String.Join("|", Form.vga_arabirim.Text, Form.vga_ramsize.Text, Form.vga_bus.Text, Form.vga_watt.Text))
             Shows("2D|110.00 MHz|-|-", Function() String.Join("|", Form.vga_profil.Text, Form.vga_gpuhız.Text, Form.vga_bandw.Text, Form.vga_shadermax.Text))
         Finally
@@ -200,7 +200,7 @@ Public Class HardwareTests
             "[display 3]" & vbLf & "name = Matrox G550" & vbLf & vbLf
         Dim Form As gövde = Open(Nothing, Machine(Cut(Sample(), "[display 0]", "[monitor 0]", Displays)))
         Try
-            Dim Shown As Func(Of String) = Function() String.Join("|", Form.vga_üretici.Text, Form.vga_logo.Tag, Form.vga_seri.Text, Form.VideoGpu.Text, Form.vga_arabirim.Text, Form.vga_ramsize.Text)
+            Dim Shown As Func(Of String) = Function() String.Join("|", Form.vga_üretici.Text, Form.vga_logo.Tag, Form.vga_seri.Text, Form.vga_gpu.Text, Form.vga_arabirim.Text, Form.vga_ramsize.Text)
             Assert.Equal("NVIDIA|gfx_geforce|GeForce 6|NV43|AGP 8X|512 MB GDDR3", Shown())
             Click(Form.vga_down)
             Assert.Equal("ATI|gfx_atihd5|Radeon HD 5k|Juniper XT|PCI Express 2.1 x16|512 MB GDDR5", Shown())
@@ -221,17 +221,17 @@ Public Class HardwareTests
         Try
             Assert.Equal("ASUSTeK Computer INC.|asus|Z8NA-D6 Rev 1.xx|Intel 5500 13|Intel 82801JR (ICH10R) 00|1102 - 09/25/2009", String.Join("|", Form.mbo_üretici.Text, Form.mbo_logo.Tag, Form.mbo_model.Text, Form.mbo_kuzey.Text, Form.mbo_güney.Text, Form.mbo_bios.Text))
             Assert.Equal("PCIE1 (x16) (In Use), PCIE2 (x8) (Available), PCIE3 (x16) (In Use), PCI1 (Available)", Form.mbo_slot.Text)
-            Assert.Equal("Western Digital|Caviar Blue|WDC WD6400AAKS-00A7B0|Fixed hard disk media|01.03B01|640 GB (596.17 GB)", String.Join("|", Form.hdd_üretici.Text, Form.hdd_seri.Text, Form.hdd_model.Text, Form.hdd_tür.Text, Form.HddFirmware.Text, Form.hdd_boyut.Text))
+            Assert.Equal("Western Digital|Caviar Blue|WDC WD6400AAKS-00A7B0|Fixed hard disk media|01.03B01|640 GB (596.17 GB)", String.Join("|", Form.hdd_üretici.Text, Form.hdd_seri.Text, Form.hdd_model.Text, Form.hdd_tür.Text, Form.hdd_fw.Text, Form.hdd_boyut.Text))
             Assert.Equal("3.5"" - SATA 3.0 Gb/s|7200 RPM - 16 MB - 8.9 msec", Form.hdd_yapı.Text & "|" & Form.hdd_performans.Text)
             Assert.Equal("TSSTcorp CDDVDW SH-S223C|DVD Writer / SB01", Form.odd_model.Text & "|" & Form.odd_tür.Text)
             Assert.Equal("64-bit / Service Pack 1", Form.win_sp.Text)
             Form.Tabs.SelectedTab = Form.tab_system
-            Shows("12.10 V|3.31 V|5.05 V|5.01 V|36 °C|1210 RPM|35 °C", Function() String.Join("|", Form.MotherboardVoltage12V.Text, Form.MotherboardVoltage3V.Text, Form.MotherboardVoltage5V.Text, Form.MotherboardStandby5V.Text, Form.mbo_ısı.Text, Form.MotherboardFan.Text, Form.hdd_ısı.Text))
+            Shows("12.10 V|3.31 V|5.05 V|5.01 V|36 °C|1210 RPM|35 °C", Function() String.Join("|", Form.mbo_12v.Text, Form.mbo_3v.Text, Form.mbo_5v.Text, Form.mbo_5vsb.Text, Form.mbo_ısı.Text, Form.mbo_fan.Text, Form.hdd_ısı.Text))
 
             ' A disk that is not in the database and has no temperature sensor.
             Click(Form.hdd_down)
             Assert.Equal("2|OCZ-VERTEX2|-|-|111.79 GB|-|-", String.Join("|", Form.hdd_index.Text, Form.hdd_model.Text, Form.hdd_üretici.Text, Form.HddCapacity.Text, Form.hdd_boyut.Text, Form.hdd_performans.Text, Form.hdd_ısı.Text))
-            Click(Form.HddUpButton)
+            Click(Form.hdd_up)
             Shows("35 °C", Function() Form.hdd_ısı.Text)
             Click(Form.odd_down)
             Assert.Equal("HL-DT-ST BD-RE BH10LS30|Blu-ray Writer / 1.00", Form.odd_model.Text & "|" & Form.odd_tür.Text)

@@ -22,7 +22,7 @@ Public Class LanguageTests
         Assert.Equal("Starten", Form.winsat_run.Text)
         Assert.Equal("Stopp", dd_lang("durdur"))
         Assert.Equal("SDK-Build: 7", Form.sdksürüm.Text)
-        Assert.Equal(Form.HwmaniaLinkLabel.Tag & "/en", Form.HwmaniaLinkLabel.Text)
+        Assert.Equal(Form.hwmania.Tag & "/en", Form.hwmania.Text)
         ' The performance rows are built again in the new language.
         Assert.Equal("Prozessor", Form.winsat_test.Items(0).Text)
         Assert.Equal("Komprimierung", Form.winsat_test.Items(0).SubItems(1).Text)
@@ -32,7 +32,7 @@ Public Class LanguageTests
 
         ' Turkish alone keeps the link as it is.
         Form.menü_tr.PerformClick()
-        Assert.Equal(Form.HwmaniaLinkLabel.Tag, Form.HwmaniaLinkLabel.Text)
+        Assert.Equal(Form.hwmania.Tag, Form.hwmania.Text)
         Assert.StartsWith("Sürüm: ", Form.sürüm.Text)
         Close(Form)
 

@@ -153,7 +153,7 @@ Public Class UiTests
             Dim Text As String = File.ReadAllText(Path.Combine(Folder, "bb.txt"))
             Assert.Contains(Main.cpu_model_l.Text & ": " & Main.cpu_model.Text, Text)
             For Each Pager In {Tuple.Create(Main.tab_cpu.Text, Main.cpu_index), Tuple.Create(Main.ram_spd_g.Text, Main.ram_index), Tuple.Create(Main.tab_vga.Text, Main.vga_index),
-                               Tuple.Create(Main.hdd_g.Text, Main.hdd_index), Tuple.Create(Main.OddGroup.Text, Main.odd_index), Tuple.Create(Main.EthernetGroup.Text, Main.eth_index)}
+                               Tuple.Create(Main.hdd_g.Text, Main.hdd_index), Tuple.Create(Main.odd_g.Text, Main.odd_index), Tuple.Create(Main.eth_g.Text, Main.eth_index)}
                 Assert.True(CInt(Pager.Item2.Tag) > 0, Pager.Item1)
                 For Page As Integer = 1 To CInt(Pager.Item2.Tag)
                     Assert.Contains(Pager.Item1 & " # " & Page & ": ---", Text)
@@ -216,7 +216,7 @@ Public Class UiTests
             Assert.Same(Main.cpu_logo.Image, Panel.cpu_logo.Image)
             Assert.Same(Main.mbo_logo.Image, Panel.mbo_logo.Image)
             Assert.Equal(Main.cpu_hız_l.Text, Panel.cpu_hız_l.Text)
-            Assert.Equal(Main.MotherboardVoltage12V.Text, Panel.mbo_12v.Text)
+            Assert.Equal(Main.mbo_12v.Text, Panel.mbo_12v.Text)
             Panel.cpu_hız.Text = ""
             Pump(Function() Panel.cpu_hız.Text <> "" AndAlso Panel.cpu_hız.Text = Main.cpu_hız.Text, 5)
             Raise(Panel.menü, "OnClick", EventArgs.Empty)
@@ -352,13 +352,13 @@ Public Class UiTests
             Assert.True(Main.Visible)
 
             ' Each link opens what its Tag holds: a web address, here a program that leaves a mark.
-            Assert.StartsWith("http://", CStr(Main.HwmaniaLinkLabel.Tag))
-            Assert.StartsWith("http://", CStr(Main.LogoPictureBox.Tag))
-            Main.HwmaniaLinkLabel.Tag = Opener
-            Raise(Main.HwmaniaLinkLabel, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Main.HwmaniaLinkLabel.Links(0)))
+            Assert.StartsWith("http://", CStr(Main.hwmania.Tag))
+            Assert.StartsWith("http://", CStr(Main.logo.Tag))
+            Main.hwmania.Tag = Opener
+            Raise(Main.hwmania, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Main.hwmania.Links(0)))
             Pump(Function() File.Exists(Marker) AndAlso File.ReadAllLines(Marker).Length = 1, 10)
-            Main.LogoPictureBox.Tag = Opener
-            Raise(Main.LogoPictureBox, "OnClick", EventArgs.Empty)
+            Main.logo.Tag = Opener
+            Raise(Main.logo, "OnClick", EventArgs.Empty)
             Pump(Function() File.ReadAllLines(Marker).Length = 2, 10)
 
             For Each Mark As Control In {Main.ram_performans_i}

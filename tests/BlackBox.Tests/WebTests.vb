@@ -196,7 +196,7 @@ Public Class WebTests
                              Tuple.Create("cpu", "model", CType(Form.cpu_model, Control)), Tuple.Create("cpu", "package", CType(Form.cpu_yapı, Control)),
                              Tuple.Create("cpu", "default_speed", CType(Form.cpu_max, Control)), Tuple.Create("mem", "type", CType(Form.ram_tür, Control)),
                              Tuple.Create("mem", "size", CType(Form.ram_boyut, Control)), Tuple.Create("gfx", "vendor", CType(Form.vga_üretici, Control)),
-                             Tuple.Create("gfx", "model", CType(Form.vga_model, Control)), Tuple.Create("gfx", "gpu", CType(Form.VideoGpu, Control)),
+                             Tuple.Create("gfx", "model", CType(Form.vga_model, Control)), Tuple.Create("gfx", "gpu", CType(Form.vga_gpu, Control)),
                              Tuple.Create("hdd", "model", CType(Form.hdd_model, Control)), Tuple.Create("hdd", "capacity", CType(Form.HddCapacity, Control)),
                              Tuple.Create("mobo", "vendor", CType(Form.mbo_üretici, Control)), Tuple.Create("mobo", "bios_date", CType(Form.mbo_bios_tarih, Control)),
                              Tuple.Create("os", "version", CType(Form.win_sürüm, Control)), Tuple.Create("os", "architecture", CType(Form.win_yapı, Control))}
@@ -243,7 +243,7 @@ Public Class WebTests
         Dim Form As gövde = Open()
         Try
             Form.Tabs.SelectedIndex = Form.Tabs.TabCount - 1
-            Form.UploadHardwareRadioButton.Checked = True
+            Form.up_lanlavio.Checked = True
             Form.up_nick.Text = "demo"
             Form.up_pass.Text = "wrong"
             Dim Count As Integer = Uploads().Length
@@ -297,7 +297,7 @@ Public Class WebTests
             Using FileAnswer(Form.save_file, Saved)
                 Form.menü_dosya.PerformClick()
             End Using
-            Form.UploadHardwareRadioButton.Checked = True
+            Form.up_lanlavio.Checked = True
             Form.up_nick.Text = "demo"
             Form.up_pass.Text = "demo"
             Using Boxes()
@@ -340,7 +340,7 @@ Public Class WebTests
                 Pump(Function() Crashes.Count > 0 AndAlso Not Form.bw_upload.IsBusy)
                 Assert.Contains("FormatException", Crashes(0))
                 Form.up_güncel.Checked = True
-                Form.UploadHardwareRadioButton.Checked = True
+                Form.up_lanlavio.Checked = True
                 Form.up_nick.Text = ""
                 Form.up_pass.Text = "demo"
                 Assert.Equal(CStr(dd_lang("login_response")), Upload(Form))
