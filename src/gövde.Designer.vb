@@ -1655,42 +1655,15 @@ Partial Public Class gövde
     End Sub
 
 
-    ''' <summary>
-    ''' Friend makes these fields visible anywhere in the assembly. WithEvents lets a Handles clause
-    ''' name them. Assigning a new control to the field moves those handlers from the old control to
-    ''' the new one, and assigning Nothing detaches them. Renaming a field breaks every Handles
-    ''' clause that names it.
-    ''' </summary>
     Friend WithEvents Tabs As System.Windows.Forms.TabControl
     Friend WithEvents tab_cpu As System.Windows.Forms.TabPage
     Friend WithEvents tab_ram As System.Windows.Forms.TabPage
-    ''' <summary>
-    ''' Tab pages refer to images in this list by ImageIndex or ImageKey. Removing or reordering
-    ''' images silently shifts index-based references onto other pictures, while key-based
-    ''' references follow the image.
-    ''' </summary>
     Friend WithEvents image_tabs As System.Windows.Forms.ImageList
     Friend WithEvents tab_system As System.Windows.Forms.TabPage
     Friend WithEvents tab_winsat As System.Windows.Forms.TabPage
     Friend WithEvents tab_son As System.Windows.Forms.TabPage
-    ''' <summary>
-    ''' A Panel shown on top of other controls also takes their mouse input for as long as it stays
-    ''' visible and in front.
-    ''' </summary>
     Friend WithEvents loading As System.Windows.Forms.Panel
-    ''' <summary>
-    ''' DoWork on a BackgroundWorker runs on a thread-pool thread, so it must not touch any control
-    ''' on this form. ProgressChanged and RunWorkerCompleted come back on the thread that started
-    ''' the worker, which is the UI thread when it is started from a form event. RunWorkerAsync
-    ''' throws InvalidOperationException while IsBusy is True, so a second start before the first
-    ''' run ends fails rather than queueing.
-    ''' </summary>
     Friend WithEvents bw_yükleme As System.ComponentModel.BackgroundWorker
-    ''' <summary>
-    ''' An ImageList scales every image it holds to its single ImageSize. Images of other sizes in
-    ''' image_mini, image_midi, image_bos or image_tabs are resized when added, not kept at their
-    ''' own size.
-    ''' </summary>
     Friend WithEvents image_mini As System.Windows.Forms.ImageList
     Friend WithEvents cpu_kullanım_l As System.Windows.Forms.Label
     Friend WithEvents cpu_19 As System.Windows.Forms.Label
@@ -1830,10 +1803,6 @@ Partial Public Class gövde
     Friend WithEvents hdd_ısı As System.Windows.Forms.TextBox
     Friend WithEvents hdd_ısı_l As System.Windows.Forms.Label
     Friend WithEvents hdd_08 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' A Label shows only the text it is given. A value longer than its AutoSize or fixed width
-    ''' allows is cut off, not wrapped, unless the Label's size permits wrapping.
-    ''' </summary>
     Friend WithEvents sdksürüm As System.Windows.Forms.Label
     Friend WithEvents sürüm As System.Windows.Forms.Label
     Friend WithEvents ram_gl As System.Windows.Forms.GroupBox
@@ -1847,14 +1816,7 @@ Partial Public Class gövde
     Friend WithEvents ram_performans_l As System.Windows.Forms.Label
     Friend WithEvents ram_slot_s As System.Windows.Forms.Label
     Friend WithEvents ram_performans_i As System.Windows.Forms.PictureBox
-    ''' <summary>
-    ''' A Label is drawn at its own bounds over its siblings only when it is in front of them in its
-    ''' parent's z-order.
-    ''' </summary>
     Friend WithEvents popup As System.Windows.Forms.Label
-    ''' <summary>
-    ''' up_register and up_forget raise only LinkClicked. Any navigation happens in the handler.
-    ''' </summary>
     Friend WithEvents up_register As System.Windows.Forms.LinkLabel
     Friend WithEvents up_forget As System.Windows.Forms.LinkLabel
     Friend WithEvents valid As System.Windows.Forms.PictureBox
@@ -2243,11 +2205,6 @@ Partial Public Class gövde
     Friend WithEvents bw_wmi As System.ComponentModel.BackgroundWorker
     Friend WithEvents eth_seri_l As Label
 
-    ''' <summary>
-    ''' These two are Private, while the other fields are Friend. Only code inside gövde can reach
-    ''' the logo and the progress bar; the Friend fields are reachable from anywhere in the
-    ''' assembly.
-    ''' </summary>
     Private WithEvents load_logo As System.Windows.Forms.PictureBox
     Private WithEvents load_bar As System.Windows.Forms.ProgressBar
     Friend WithEvents hdd_g As System.Windows.Forms.GroupBox

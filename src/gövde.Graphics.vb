@@ -25,11 +25,11 @@ Partial Public Class gövde
             If VGAModel = "" Then VGAModel = GetWin32String("Name")
 
             'sdk bus, link bilgisi
-            Dim amd_BusType As CPUIDSDK.BusTypes
-            Dim amd_Link As Integer
-            dd_sdk.GraphicBusLinkParameters(amd_BusType, amd_Link)
-            WriteLine("BusTypes: " & amd_BusType.ToString)
-            WriteLine("Link: " & amd_Link)
+            Dim VGABusType As CPUIDSDK.BusTypes
+            Dim VGALink As Integer
+            dd_sdk.GraphicBusLinkParameters(VGABusType, VGALink)
+            WriteLine("BusTypes: " & VGABusType.ToString)
+            WriteLine("Link: " & VGALink)
 
             'vga logo işlemleri
             Write("VGA logo: ")
@@ -80,7 +80,7 @@ Partial Public Class gövde
                 If VGANode.Count = 1 Then dd_gfx = VGANode(0)
             End If
             If (dd_gfx Is Nothing) And (VGANode.Count > 1) Then
-                Select Case amd_BusType
+                Select Case VGABusType
                     Case CPUIDSDK.BusTypes.PCIE
                         VGANode = dd_gfxxml.SelectNodes("/gfx/item[@model='" & VGAModel & "' and contains(@interface,'PCI-E')]")
                         If VGANode.Count = 1 Then dd_gfx = VGANode(0)
@@ -90,7 +90,7 @@ Partial Public Class gövde
                         If (dd_gfx Is Nothing) And (VGANode.Count > 1) Then
                             ' Among several AGP items, the exact interface string is built from
                             ' the link width, for example a link of 8 gives 'AGP 8X'.
-                            VGANode = dd_gfxxml.SelectNodes("/gfx/item[@model='" & VGAModel & "' and @interface = 'AGP " & amd_Link & "X']")
+                            VGANode = dd_gfxxml.SelectNodes("/gfx/item[@model='" & VGAModel & "' and @interface = 'AGP " & VGALink & "X']")
                             If VGANode.Count = 1 Then dd_gfx = VGANode(0)
                         End If
                     Case Else
@@ -105,11 +105,11 @@ Partial Public Class gövde
             If (dd_gfx Is Nothing) Then 'xml dataya bilgisi yoksa
                 DataBind(vga_seri, "-")
                 DataBind(vga_gpu, dd_sdk.DisplayAdapterCodeName(VGAIndexInt))
-                Select Case amd_BusType
-                    Case CPUIDSDK.BusTypes.AGP : DataBind(vga_arabirim, "AGP " & amd_Link & "x")
+                Select Case VGABusType
+                    Case CPUIDSDK.BusTypes.AGP : DataBind(vga_arabirim, "AGP " & VGALink & "x")
                     ' For example, a link of 16 gives "PCI-E x16", shown as "PCI Express x16".
                     ' This is the same wording the database path produces.
-                    Case CPUIDSDK.BusTypes.PCIE : DataBind(vga_arabirim, "PCI-E x" & amd_Link) : vga_arabirim.Text = vga_arabirim.Text.Replace("PCI-E", "PCI Express")
+                    Case CPUIDSDK.BusTypes.PCIE : DataBind(vga_arabirim, "PCI-E x" & VGALink) : vga_arabirim.Text = vga_arabirim.Text.Replace("PCI-E", "PCI Express")
                     Case Else : DataBind(vga_arabirim, "PCI")
                 End Select
                 ' The SDK value is multiplied by 1000 for nanometers, for example 0.055 gives 55
@@ -139,12 +139,12 @@ Partial Public Class gövde
                 DataBind(vga_vpipe, "-")
                 DataBind(vga_pipeline, "-")
             Else
-                Dim VGAType As System.Xml.XmlAttribute
+                Dim VGAAttribute As System.Xml.XmlAttribute
                 ' Attribute values are rewritten in place in dd_gfxxml, so decimal commas become
                 ' the current culture's separator. The implicit numeric conversions in
                 ' vga_realtime depend on this having run first.
-                For Each VGAType In dd_gfx.Attributes 'vga ondalıklı sayılardaki , kısmını sistemin ondalık ayırıcısı yapıyoruz
-                    VGAType.Value = VGAType.Value.Replace(",", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
+                For Each VGAAttribute In dd_gfx.Attributes 'vga ondalıklı sayılardaki , kısmını sistemin ondalık ayırıcısı yapıyoruz
+                    VGAAttribute.Value = VGAAttribute.Value.Replace(",", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
                 Next
 
                 'özel ati logosu
@@ -306,17 +306,17 @@ Partial Public Class gövde
         ' previous one.
         dd_hddxml.LoadXml(My.Resources.db_hdd)
 
-        Dim increase As Integer
-        Dim ManagementObject As System.Management.ManagementClass = GetManagementClass("Win32_DiskDrive")
+        Dim DiskCount As Integer
+        Dim DiskDrives As System.Management.ManagementClass = GetManagementClass("Win32_DiskDrive")
         ' A WMI failure is treated as zero disks.
-        Try : increase = ManagementObject.GetInstances.Count : Catch ex As Exception : increase = 0 : End Try
-        WriteLine("DiskDriveCount: " & increase)
+        Try : DiskCount = DiskDrives.GetInstances.Count : Catch ex As Exception : DiskCount = 0 : End Try
+        WriteLine("DiskDriveCount: " & DiskCount)
 
         ' Tag holds the disk count, which is also the last 1-based index. Text is set only when at
         ' least one disk exists, and the down button is enabled only with two or more.
-        hdd_index.Tag = increase
-        If increase > 0 Then hdd_index.Text = 1
-        If increase > 1 Then hdd_down.Enabled = True
+        hdd_index.Tag = DiskCount
+        If DiskCount > 0 Then hdd_index.Text = 1
+        If DiskCount > 1 Then hdd_down.Enabled = True
 
     End Sub
 #End Region

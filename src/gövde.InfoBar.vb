@@ -1,10 +1,8 @@
-#Region "Imports 'ları yapıştır"
 Imports System.IO
 Imports System.Reflection
 Imports System.Text
 Imports System.Threading
 Imports System.Xml
-#End Region
 
 Partial Public Class gövde
     Inherits Form
@@ -374,10 +372,9 @@ Partial Public Class gövde
         dd_sdk = New CPUIDSDK
         dd_sdk.CreateInstance()
 
-        Dim dd_count As Integer = 0
-        Dim dd_numacpus As Integer = 0
-        Dim dd_sysinfo As String = ""
-        Dim dd_Init As Boolean = dd_sdk.Init(sdk_folder, CPUIDSDK.ConfigFlag.Everything, dd_count, dd_numacpus)
+        Dim dd_error As Integer = 0
+        Dim dd_exterror As Integer = 0
+        Dim dd_Init As Boolean = dd_sdk.Init(sdk_folder, CPUIDSDK.ConfigFlag.Everything, dd_error, dd_exterror)
 
     End Sub
 
@@ -386,14 +383,14 @@ Partial Public Class gövde
         Trace.WriteLine("Sensor işlemleri")
         'Sensorler
         Dim dd_count As Integer = dd_sdk.HardwareMonitorsCount()
-        Dim dd_mclass As CPUIDSDK.MonitorClasses, dd_monname As String = "", dd_frequency As Integer = 0
+        Dim dd_mclass As CPUIDSDK.MonitorClasses, dd_monname As String = "", dd_sensorcount As Integer = 0
         Dim dd_sensname As String = ""
         Trace.WriteLine("Monitor count: " & dd_count)
         For x As Integer = 0 To dd_count - 1
             Try
 
                 'Temp sensörlerini buluyoruz
-                dd_monname = dd_sdk.HardwareMonitorName(x).ToString
+                dd_monname = dd_sdk.HardwareMonitorName(x)
                 dd_mclass = dd_sdk.HardwareMonitorClass(x)
 
                 Trace.WriteLine("Monitor: " & dd_monname)
@@ -406,10 +403,10 @@ Partial Public Class gövde
                         'Temperature
                         Try
                             Trace.Write("Temp sensor count: ")
-                            dd_frequency = dd_sdk.HardwareMonitorSensorsCount(x, CPUIDSDK.SensorClasses.Temprature)
-                            Trace.WriteLine(dd_frequency)
+                            dd_sensorcount = dd_sdk.HardwareMonitorSensorsCount(x, CPUIDSDK.SensorClasses.Temprature)
+                            Trace.WriteLine(dd_sensorcount)
 
-                            For y As Integer = 0 To dd_frequency - 1
+                            For y As Integer = 0 To dd_sensorcount - 1
 
                                 Dim dd_sencap As Integer = 0 : Dim dd_senmin As Single = 0
                                 Dim dd_senmax As Single = 0 : Dim dd_senval As Single
@@ -438,10 +435,10 @@ Partial Public Class gövde
                         'Fan
                         Try
                             Trace.Write("Fan sensor count: ")
-                            dd_frequency = dd_sdk.HardwareMonitorSensorsCount(x, CPUIDSDK.SensorClasses.Fan)
-                            Trace.WriteLine(dd_frequency)
+                            dd_sensorcount = dd_sdk.HardwareMonitorSensorsCount(x, CPUIDSDK.SensorClasses.Fan)
+                            Trace.WriteLine(dd_sensorcount)
 
-                            For y As Integer = 0 To dd_frequency - 1
+                            For y As Integer = 0 To dd_sensorcount - 1
                                 Dim dd_sencap As Integer = 0 : Dim dd_senmin As Single = 0
                                 Dim dd_senmax As Single = 0 : Dim dd_senval As Single
                                 If dd_sdk.HardwareMonitorSensorInfo(x, y, CPUIDSDK.SensorClasses.Fan, dd_sensname, dd_sencap, dd_senval, dd_senmin, dd_senmax) Then
@@ -468,10 +465,10 @@ Partial Public Class gövde
                         Try
 
                             Trace.Write("CPU power sensor count: ")
-                            dd_frequency = dd_sdk.HardwareMonitorSensorsCount(x, CPUIDSDK.SensorClasses.Power)
-                            Trace.WriteLine(dd_frequency)
+                            dd_sensorcount = dd_sdk.HardwareMonitorSensorsCount(x, CPUIDSDK.SensorClasses.Power)
+                            Trace.WriteLine(dd_sensorcount)
 
-                            For y As Integer = 0 To dd_frequency - 1
+                            For y As Integer = 0 To dd_sensorcount - 1
                                 Dim dd_sencap As Integer = 0 : Dim dd_senmin As Single = 0
                                 Dim dd_senmax As Single = 0 : Dim dd_senval As Single
                                 If dd_sdk.HardwareMonitorSensorInfo(x, y, CPUIDSDK.SensorClasses.Power, dd_sensname, dd_sencap, dd_senval, dd_senmin, dd_senmax) Then
@@ -491,10 +488,10 @@ Partial Public Class gövde
                         Try
 
                             Trace.Write("HDD temp sensor count: ")
-                            dd_frequency = dd_sdk.HardwareMonitorSensorsCount(x, CPUIDSDK.SensorClasses.Temprature)
-                            Trace.WriteLine(dd_frequency)
+                            dd_sensorcount = dd_sdk.HardwareMonitorSensorsCount(x, CPUIDSDK.SensorClasses.Temprature)
+                            Trace.WriteLine(dd_sensorcount)
 
-                            For y As Integer = 0 To dd_frequency - 1
+                            For y As Integer = 0 To dd_sensorcount - 1
                                 Dim dd_sencap As Integer = 0 : Dim dd_senmin As Single = 0
                                 Dim dd_senmax As Single = 0 : Dim dd_senval As Single
                                 If dd_sdk.HardwareMonitorSensorInfo(x, y, CPUIDSDK.SensorClasses.Temprature, dd_sensname, dd_sencap, dd_senval, dd_senmin, dd_senmax) Then

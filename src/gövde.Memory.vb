@@ -30,11 +30,11 @@ Partial Public Class gövde
             ' SPDModule Veriler
             ram_üretici.DataBind(modul.dd_sdk.SPDModuleManufacturer(mod_sayac))
 
-            Dim month As Integer
+            Dim week As Integer
             Dim year As Integer
-            modul.dd_sdk.SPDModuleManufacturingDate(mod_sayac, year, month)
-            ' Year is shown before month, each passed to ZeroAddForName with width 2.
-            ram_üretim.DataBind(modul.ZeroAddForName(year, 2) & " / " & modul.ZeroAddForName(month, 2))
+            modul.dd_sdk.SPDModuleManufacturingDate(mod_sayac, year, week)
+            ' Year is shown before week, each passed to ZeroAddForName with width 2.
+            ram_üretim.DataBind(modul.ZeroAddForName(year, 2) & " / " & modul.ZeroAddForName(week, 2))
 
             ram_kapasite.DataBind(modul.dd_sdk.SPDModuleSize(mod_sayac), " MB", "#0")
             ram_spdtür.DataBind(modul.dd_sdk.SPDModuleType(mod_sayac).ToString)
@@ -47,12 +47,12 @@ Partial Public Class gövde
             ram_dw.DataBind(modul.dd_sdk.SPDModuleDataWidth(mod_sayac), " Bit")
             ' RAM SPD
             Dim profiles As Integer
-            Dim x As Double
-            Dim expo As Double
+            Dim çarpan As Double
+            Dim cl As Double
             Dim freq As Double
             Dim voltaj As Double
-            Dim timingcl As Single
-            Dim timingtr As Single
+            Dim timingrcd As Single
+            Dim timingrp As Single
             Dim timingras As Single
             Dim timingrc As Single
 
@@ -60,8 +60,8 @@ Partial Public Class gövde
 
             ' These base timings feed only the SPD rows. The EPP and XMP calls below write their
             ' own timings into the same variables, so the SPD loop must run first.
-            timingcl = modul.dd_sdk.SPDModuleMinTRCD(mod_sayac)
-            timingtr = modul.dd_sdk.SPDModuleMinTRP(mod_sayac)
+            timingrcd = modul.dd_sdk.SPDModuleMinTRCD(mod_sayac)
+            timingrp = modul.dd_sdk.SPDModuleMinTRP(mod_sayac)
             timingras = modul.dd_sdk.SPDModuleMinTRAS(mod_sayac)
             timingrc = modul.dd_sdk.SPDModuleMinTRC(mod_sayac)
 
@@ -73,22 +73,22 @@ Partial Public Class gövde
             For j As Integer = 0 To profiles - 1
 
                 Trace.WriteLine("Profiles " & CStr(j))
-                modul.dd_sdk.SPDModuleProfileInfo(mod_sayac, j, freq, expo, voltaj)
+                modul.dd_sdk.SPDModuleProfileInfo(mod_sayac, j, freq, cl, voltaj)
                 Try
                     ' The factor MathSPD applies to each timing is the frequency divided by 1000,
                     ' so 800 MHz gives 0.8.
-                    x = freq / 1000
+                    çarpan = freq / 1000
                 Catch ex As Exception
-                    x = 0
+                    çarpan = 0
                 End Try
 
-                Trace.WriteLine("Profiles çarpan: " & CStr(x))
+                Trace.WriteLine("Profiles çarpan: " & CStr(çarpan))
 
                 ' A new item already holds its own text as sub-item 0, the frequency column. The
                 ' six added here take indices 1 to 6, and the numbers in the comments are the
                 ' column numbers.
                 Dim ram_spd_item As New ListViewItem
-                ram_spd_item.SubItems.Add("") ' 2 : expo
+                ram_spd_item.SubItems.Add("") ' 2 : cl
                 ram_spd_item.SubItems.Add("") ' 3 : trcd
                 ram_spd_item.SubItems.Add("") ' 4 : trp
                 ram_spd_item.SubItems.Add("") ' 5 : tras
@@ -96,11 +96,11 @@ Partial Public Class gövde
                 ram_spd_item.SubItems.Add("") ' 7 : v
 
                 ram_spd_item.DataBind(freq, " MHz", "#0")
-                ram_spd_item.SubItems(1).DataBind(expo)
-                ram_spd_item.SubItems(2).DataBind(modul.MathSPD(timingcl, x))
-                ram_spd_item.SubItems(3).DataBind(modul.MathSPD(timingtr, x))
-                ram_spd_item.SubItems(4).DataBind(modul.MathSPD(timingras, x))
-                ram_spd_item.SubItems(5).DataBind(modul.MathSPD(timingrc, x))
+                ram_spd_item.SubItems(1).DataBind(cl)
+                ram_spd_item.SubItems(2).DataBind(modul.MathSPD(timingrcd, çarpan))
+                ram_spd_item.SubItems(3).DataBind(modul.MathSPD(timingrp, çarpan))
+                ram_spd_item.SubItems(4).DataBind(modul.MathSPD(timingras, çarpan))
+                ram_spd_item.SubItems(5).DataBind(modul.MathSPD(timingrc, çarpan))
                 ram_spd_item.SubItems(6).DataBind(voltaj, " V", "#0.0")
                 ram_spd_item.ImageIndex = 2
 
@@ -110,28 +110,28 @@ Partial Public Class gövde
 
             ' RAM EPP
             Trace.WriteLine("SPDModule EPPProfiles")
-            Dim eposable As Double
-            profiles = modul.dd_sdk.SPDModuleEPPProfilesCount(mod_sayac, eposable)
+            Dim epprevision As Double
+            profiles = modul.dd_sdk.SPDModuleEPPProfilesCount(mod_sayac, epprevision)
 
             For j As Integer = 0 To profiles - 1
 
                 Trace.WriteLine("EPPProfiles " & CStr(j))
 
-                modul.dd_sdk.SPDModuleEPPProfileInfo(mod_sayac, j, freq, expo, timingcl, timingras, timingtr, timingrc, voltaj)
+                modul.dd_sdk.SPDModuleEPPProfileInfo(mod_sayac, j, freq, cl, timingrcd, timingras, timingrp, timingrc, voltaj)
 
                 ' Profiles that report no frequency add no row.
                 If freq > 0 Then
 
                     Try
-                        x = freq / 1000
+                        çarpan = freq / 1000
                     Catch ex As Exception
-                        x = 0
+                        çarpan = 0
                     End Try
 
-                    Trace.WriteLine("EPPProfiles çarpan: " & CStr(x))
+                    Trace.WriteLine("EPPProfiles çarpan: " & CStr(çarpan))
 
                     Dim ram_spd_item As New ListViewItem
-                    ram_spd_item.SubItems.Add("") ' 2 : expo
+                    ram_spd_item.SubItems.Add("") ' 2 : cl
                     ram_spd_item.SubItems.Add("") ' 3 : trcd
                     ram_spd_item.SubItems.Add("") ' 4 : trp
                     ram_spd_item.SubItems.Add("") ' 5 : tras
@@ -139,11 +139,11 @@ Partial Public Class gövde
                     ram_spd_item.SubItems.Add("") ' 7 : v
 
                     ram_spd_item.DataBind(freq, " MHz", "#0")
-                    ram_spd_item.SubItems(1).DataBind(expo)
-                    ram_spd_item.SubItems(2).DataBind(modul.MathSPD(timingcl, x))
-                    ram_spd_item.SubItems(3).DataBind(modul.MathSPD(timingtr, x))
-                    ram_spd_item.SubItems(4).DataBind(modul.MathSPD(timingras, x))
-                    ram_spd_item.SubItems(5).DataBind(modul.MathSPD(timingrc, x))
+                    ram_spd_item.SubItems(1).DataBind(cl)
+                    ram_spd_item.SubItems(2).DataBind(modul.MathSPD(timingrcd, çarpan))
+                    ram_spd_item.SubItems(3).DataBind(modul.MathSPD(timingrp, çarpan))
+                    ram_spd_item.SubItems(4).DataBind(modul.MathSPD(timingras, çarpan))
+                    ram_spd_item.SubItems(5).DataBind(modul.MathSPD(timingrc, çarpan))
                     ram_spd_item.SubItems(6).DataBind(voltaj, " V", "#0.0")
                     ram_spd_item.ImageIndex = 2
 
@@ -155,32 +155,32 @@ Partial Public Class gövde
 
             ' RAM XMP
             Trace.WriteLine("SPDModule XMPProfiles")
-            Dim xmpsupport As Integer
-            profiles = modul.dd_sdk.SPDModuleXMPProfilesCount(mod_sayac, xmpsupport)
+            Dim xmprevision As Integer
+            profiles = modul.dd_sdk.SPDModuleXMPProfilesCount(mod_sayac, xmprevision)
 
             For j As Integer = 0 To profiles - 1
 
                 Trace.WriteLine("XMPProfiles " & CStr(j))
-                modul.dd_sdk.SPDModuleXMPProfileInfo(mod_sayac, j, timingcl, timingras, timingtr, voltaj, 0, 0)
-                ' Each pass overwrites freq and expo, so the XMP row shows the last CL entry of
+                modul.dd_sdk.SPDModuleXMPProfileInfo(mod_sayac, j, timingrcd, timingras, timingrp, voltaj, 0, 0)
+                ' Each pass overwrites freq and cl, so the XMP row shows the last CL entry of
                 ' the profile; a profile without CL entries adds no row.
                 freq = 0
                 For clN As Integer = 0 To modul.dd_sdk.SPDModuleXMPProfileCLCount(mod_sayac, j) - 1
-                    modul.dd_sdk.SPDModuleXMPProfileCLInfos(mod_sayac, j, clN, freq, expo)
+                    modul.dd_sdk.SPDModuleXMPProfileCLInfos(mod_sayac, j, clN, freq, cl)
                 Next
 
                 If freq > 0 Then
 
                     Try
-                        x = freq / 1000
+                        çarpan = freq / 1000
                     Catch ex As Exception
-                        x = 0
+                        çarpan = 0
                     End Try
 
-                    Trace.WriteLine("XMPProfiles çarpan: " & CStr(x))
+                    Trace.WriteLine("XMPProfiles çarpan: " & CStr(çarpan))
 
                     Dim ram_spd_item As New ListViewItem
-                    ram_spd_item.SubItems.Add("") ' 2 : expo
+                    ram_spd_item.SubItems.Add("") ' 2 : cl
                     ram_spd_item.SubItems.Add("") ' 3 : trcd
                     ram_spd_item.SubItems.Add("") ' 4 : trp
                     ram_spd_item.SubItems.Add("") ' 5 : tras
@@ -188,10 +188,10 @@ Partial Public Class gövde
                     ram_spd_item.SubItems.Add("") ' 7 : v
 
                     ram_spd_item.DataBind(freq, " MHz", "#0")
-                    ram_spd_item.SubItems(1).DataBind(expo)
-                    ram_spd_item.SubItems(2).DataBind(modul.MathSPD(timingcl, x))
-                    ram_spd_item.SubItems(3).DataBind(modul.MathSPD(timingtr, x))
-                    ram_spd_item.SubItems(4).DataBind(modul.MathSPD(timingras, x))
+                    ram_spd_item.SubItems(1).DataBind(cl)
+                    ram_spd_item.SubItems(2).DataBind(modul.MathSPD(timingrcd, çarpan))
+                    ram_spd_item.SubItems(3).DataBind(modul.MathSPD(timingrp, çarpan))
+                    ram_spd_item.SubItems(4).DataBind(modul.MathSPD(timingras, çarpan))
                     ' The XMP info call supplies no tRC value, so that column gets 0.
                     ram_spd_item.SubItems(5).DataBind(0)
                     ram_spd_item.SubItems(6).DataBind(voltaj, " V", "#0.0")

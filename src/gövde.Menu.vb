@@ -130,8 +130,7 @@ Partial Public Class gövde
         save_file.Filter = dd_lang("hwmfile") & "|*.dat"
         save_file.FileName = "bb"
 
-        Dim save As DialogResult = save_file.ShowDialog
-        If save = Windows.Forms.DialogResult.OK Then
+        If save_file.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' func_xml rebuilds dd_dataxml before every save, so the file reflects the current
             ' data.
             Call func_xml()
@@ -150,8 +149,7 @@ Partial Public Class gövde
         save_file.Filter = dd_lang("xmlfile") & "|*.xml"
         save_file.FileName = ""
 
-        Dim save As DialogResult = save_file.ShowDialog
-        If save = Windows.Forms.DialogResult.OK Then
+        If save_file.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call func_xml()
             dd_dataxml.Save(save_file.FileName)
         End If
@@ -163,8 +161,7 @@ Partial Public Class gövde
         save_file.Filter = dd_lang("txtfile") & "|*.txt"
         save_file.FileName = ""
 
-        Dim save As DialogResult = save_file.ShowDialog
-        If save = Windows.Forms.DialogResult.OK Then
+        If save_file.ShowDialog = Windows.Forms.DialogResult.OK Then
             Call func_txt()
             Dim sw As IO.StreamWriter
             sw = IO.File.CreateText(save_file.FileName)
@@ -339,10 +336,10 @@ Partial Public Class gövde
         If e.Cancel Then Exit Sub
 
         For i As Integer = 0 To dd_counter.Length - 1
-            If dd_counter(i) Is Nothing = False Then dd_counter(i).Close()
+            If dd_counter(i) IsNot Nothing Then dd_counter(i).Close()
         Next
 
-        If dd_sdk Is Nothing = False Then
+        If dd_sdk IsNot Nothing Then
             dd_sdk.Close()
             dd_sdk.DestroyInstance()
         End If

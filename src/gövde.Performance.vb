@@ -170,56 +170,56 @@ Partial Public Class gövde
             ' For example, 7.0, 7.5, 6.0, 6.0, 6.5 and 5.9 sum to 38.9; divided by 6 that is 6.48,
             ' shown as 6.5.
             Dim pc_score As Single = (cpu_score + ram_score + gpu_score + d3_score + hd_score + hdd_score) / 6.0F
-            Dim app_score As Single
-            ' app_score ends as the largest of all seven scores and is the common reference for
+            Dim max_score As Single
+            ' max_score ends as the largest of all seven scores and is the common reference for
             ' every bar. It starts at 0, so when every score is 0 it stays 0. Since an average
             ' never exceeds the largest value, the pc line never changes it.
-            If pc_score > app_score Then app_score = pc_score
-            If cpu_score > app_score Then app_score = cpu_score
-            If ram_score > app_score Then app_score = ram_score
-            If gpu_score > app_score Then app_score = gpu_score
-            If d3_score > app_score Then app_score = d3_score
-            If hd_score > app_score Then app_score = hd_score
-            If hdd_score > app_score Then app_score = hdd_score
-            Dim bw As Int32 = 45
-            Dim aw As Int32 = 170
+            If pc_score > max_score Then max_score = pc_score
+            If cpu_score > max_score Then max_score = cpu_score
+            If ram_score > max_score Then max_score = ram_score
+            If gpu_score > max_score Then max_score = gpu_score
+            If d3_score > max_score Then max_score = d3_score
+            If hd_score > max_score Then max_score = hd_score
+            If hdd_score > max_score Then max_score = hdd_score
+            Dim label_gap As Int32 = 45
+            Dim bar_width As Int32 = 170
 
             ' calculate pc stats
             If pc_score = 0 Then winsat_pc.Text = "-" Else DataBind(winsat_pc, pc_score, "", "#0.0")
-            winsat_pc_c.Width = MathWinsat(pc_score, app_score, aw)
-            ' The score label sits bw (45) pixels right of the bar's width, so it follows the
+            winsat_pc_c.Width = MathWinsat(pc_score, max_score, bar_width)
+            ' The score label sits label_gap (45) pixels right of the bar's width, so it follows the
             ' bar's end. A 120-pixel bar puts the label at x = 165.
-            winsat_pc.Location = New Point(winsat_pc_c.Width + bw, winsat_pc.Location.Y)
+            winsat_pc.Location = New Point(winsat_pc_c.Width + label_gap, winsat_pc.Location.Y)
 
             ' calculate cpu stats
             If cpu_score = 0 Then winsat_cpu.Text = "-" Else DataBind(winsat_cpu, cpu_score, "", "#0.0")
-            winsat_cpu_c.Width = MathWinsat(cpu_score, app_score, aw)
-            winsat_cpu.Location = New Point(winsat_cpu_c.Width + bw, winsat_cpu.Location.Y)
+            winsat_cpu_c.Width = MathWinsat(cpu_score, max_score, bar_width)
+            winsat_cpu.Location = New Point(winsat_cpu_c.Width + label_gap, winsat_cpu.Location.Y)
 
             ' calculate ram stats
             If ram_score = 0 Then winsat_ram.Text = "-" Else DataBind(winsat_ram, ram_score, "", "#0.0")
-            winsat_ram_c.Width = MathWinsat(ram_score, app_score, aw)
-            winsat_ram.Location = New Point(winsat_ram_c.Width + bw, winsat_ram.Location.Y)
+            winsat_ram_c.Width = MathWinsat(ram_score, max_score, bar_width)
+            winsat_ram.Location = New Point(winsat_ram_c.Width + label_gap, winsat_ram.Location.Y)
 
             ' calculate vga stats
             If gpu_score = 0 Then winsat_vga.Text = "-" Else DataBind(winsat_vga, gpu_score, "", "#0.0")
-            winsat_vga_c.Width = MathWinsat(gpu_score, app_score, aw)
-            winsat_vga.Location = New Point(winsat_vga_c.Width + bw, winsat_vga.Location.Y)
+            winsat_vga_c.Width = MathWinsat(gpu_score, max_score, bar_width)
+            winsat_vga.Location = New Point(winsat_vga_c.Width + label_gap, winsat_vga.Location.Y)
 
             ' calculate 3d stats
             If d3_score = 0 Then winsat_3d.Text = "-" Else DataBind(winsat_3d, d3_score, "", "#0.0")
-            winsat_3d_c.Width = MathWinsat(d3_score, app_score, aw)
-            winsat_3d.Location = New Point(winsat_3d_c.Width + bw, winsat_3d.Location.Y)
+            winsat_3d_c.Width = MathWinsat(d3_score, max_score, bar_width)
+            winsat_3d.Location = New Point(winsat_3d_c.Width + label_gap, winsat_3d.Location.Y)
 
             ' calculate video stats
             If hd_score = 0 Then winsat_video.Text = "-" Else DataBind(winsat_video, hd_score, "", "#0.0")
-            winsat_video_c.Width = MathWinsat(hd_score, app_score, aw)
-            winsat_video.Location = New Point(winsat_video_c.Width + bw, winsat_video.Location.Y)
+            winsat_video_c.Width = MathWinsat(hd_score, max_score, bar_width)
+            winsat_video.Location = New Point(winsat_video_c.Width + label_gap, winsat_video.Location.Y)
 
             ' calculate hdd stats
             If hdd_score = 0 Then winsat_hdd.Text = "-" Else DataBind(winsat_hdd, hdd_score, "", "#0.0")
-            winsat_hdd_c.Width = MathWinsat(hdd_score, app_score, aw)
-            winsat_hdd.Location = New Point(winsat_hdd_c.Width + bw, winsat_hdd.Location.Y)
+            winsat_hdd_c.Width = MathWinsat(hdd_score, max_score, bar_width)
+            winsat_hdd.Location = New Point(winsat_hdd_c.Width + label_gap, winsat_hdd.Location.Y)
 
         End If
     End Sub
@@ -358,13 +358,6 @@ Partial Public Class gövde
             Dim fs_writer As StreamWriter
 
             If Not Directory.Exists(gadget_path) Then Directory.CreateDirectory(gadget_path)
-            My.Resources.gadget_background.Save(gadget_path & "background.png")
-            My.Resources.gadget_drag.Save(gadget_path & "drag.png")
-            My.Resources.gadget_icon.Save(gadget_path & "icon.png")
-            My.Resources.gadget_logo.Save(gadget_path & "logo.png")
-            My.Resources.gadget_left.Save(gadget_path & "left.png")
-            My.Resources.gadget_right.Save(gadget_path & "right.png")
-
             My.Resources.gadget_background.Save(gadget_path & "background.png")
             My.Resources.gadget_drag.Save(gadget_path & "drag.png")
             My.Resources.gadget_icon.Save(gadget_path & "icon.png")

@@ -10,8 +10,6 @@ Imports System.Windows.Forms.TabControl
 Partial Public Class gövde
     Inherits System.Windows.Forms.Form
 
-#Region "Karmaşık Parça"
-
 		<System.Diagnostics.DebuggerStepThrough()> _
 		Private Sub InitializeComponentPart5()
 			Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(gövde))
@@ -854,6 +852,5 @@ Partial Public Class gövde
 			Me.menü_shot.ShortcutKeyDisplayString = ""
 		End Sub
 
-#End Region
 
 End Class

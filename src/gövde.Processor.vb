@@ -120,33 +120,33 @@ Partial Public Class gövde
 
             DataBind(cpu_max, dd_cpumax, " MHz", "#0.00")
 
-            Dim assoc As Integer
+            Dim cache_count As Integer
             Dim cache_value As Double
-            ' ProcessorCacheParameters is called four times: level 1 with selector 1 and 2 for the
-            ' code and data boxes, then levels 2 and 3 with selector 3.
-            dd_sdk.ProcessorCacheParameters(cpu_indx, 1, 1, assoc, cache_value)
+            ' ProcessorCacheParameters is called four times: level 1 with the data and instruction
+            ' types for the code and data boxes, then levels 2 and 3 with the unified type.
+            dd_sdk.ProcessorCacheParameters(cpu_indx, 1, CPUIDSDK.CacheTypes.Data, cache_count, cache_value)
             DataBind(cpu_l1kod, cache_value, " KB", "#0")
-            DataBind(cpu_l1kodx, assoc)
-            ' When assoc is above 1 it is prefixed, giving text such as "4 x 32 KB"; a value of 1
-            ' leaves the plain size.
-            If (assoc > 1) Then cpu_l1kod.Text = assoc & " x " & cpu_l1kod.Text
+            DataBind(cpu_l1kodx, cache_count)
+            ' When cache_count is above 1 it is prefixed, giving text such as "4 x 32 KB"; a value
+            ' of 1 leaves the plain size.
+            If (cache_count > 1) Then cpu_l1kod.Text = cache_count & " x " & cpu_l1kod.Text
 
-            dd_sdk.ProcessorCacheParameters(cpu_indx, 1, 2, assoc, cache_value)
+            dd_sdk.ProcessorCacheParameters(cpu_indx, 1, CPUIDSDK.CacheTypes.Instruction, cache_count, cache_value)
             DataBind(cpu_l1veri, cache_value, " KB", "#0")
-            DataBind(cpu_l1verix, assoc)
-            If (assoc > 1) Then cpu_l1veri.Text = assoc & " x " & cpu_l1veri.Text
+            DataBind(cpu_l1verix, cache_count)
+            If (cache_count > 1) Then cpu_l1veri.Text = cache_count & " x " & cpu_l1veri.Text
 
-            dd_sdk.ProcessorCacheParameters(cpu_indx, 2, 3, assoc, cache_value)
+            dd_sdk.ProcessorCacheParameters(cpu_indx, 2, CPUIDSDK.CacheTypes.Unified, cache_count, cache_value)
             DataBind(cpu_l2, cache_value, " KB", "#0")
-            DataBind(cpu_l2x, assoc)
-            If (assoc > 1) Then cpu_l2.Text = assoc & " x " & cpu_l2.Text
+            DataBind(cpu_l2x, cache_count)
+            If (cache_count > 1) Then cpu_l2.Text = cache_count & " x " & cpu_l2.Text
 
-            dd_sdk.ProcessorCacheParameters(cpu_indx, 3, 3, assoc, cache_value)
+            dd_sdk.ProcessorCacheParameters(cpu_indx, 3, CPUIDSDK.CacheTypes.Unified, cache_count, cache_value)
             ' The size arrives in KB and is shown in MB, e.g. 8192 becomes "8 MB". "#0" rounds, so
             ' 1536 shows as "2 MB".
             DataBind(cpu_l3, cache_value / 1024, " MB", "#0")
-            DataBind(cpu_l3x, assoc)
-            If (assoc > 1) Then cpu_l3.Text = assoc & " x " & cpu_l3.Text
+            DataBind(cpu_l3x, cache_count)
+            If (cache_count > 1) Then cpu_l3.Text = cache_count & " x " & cpu_l3.Text
 
             ' Every row is reset to a dimmed dash first, so rows beyond this processor's core
             ' count stay marked inactive.
@@ -244,13 +244,13 @@ Partial Public Class gövde
         Trace.WriteLine("RAM işlemleri")
 
         Dim ram_index_value As Integer
-        Dim ram_skt As Integer
-        Dim ram_clt As Integer
-        Dim ram_rcdt As Integer
+        Dim ram_usedslots As Integer
+        Dim ram_slotmap As Integer
+        Dim ram_maxmodule As Integer
         Dim ram_slots As Integer
 
         DataBind(ram_modül, dd_sdk.SPDModuleCount())
-        dd_sdk.MemorySlotsConfig(ram_slots, ram_skt, ram_clt, ram_rcdt)
+        dd_sdk.MemorySlotsConfig(ram_slots, ram_usedslots, ram_slotmap, ram_maxmodule)
         DataBind(ram_slot, ram_slots)
         DataBind(ram_boyut, dd_sdk.MemorySize(), " MB", "#0")
         DataBind(ram_kanal, dd_sdk.MemoryChannel().ToString())

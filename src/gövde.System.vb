@@ -5,10 +5,6 @@ Imports System.Management
 Partial Public Class gövde
     Inherits System.Windows.Forms.Form
 
-#Region "Alanlar"
-
-#End Region
-
 
     Private Sub hdd_index_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hdd_index.TextChanged
         If hdd_index.Tag Is Nothing Then Exit Sub

@@ -338,9 +338,7 @@ Partial Public Class gövde
         open_file.Filter = dd_lang.Item("hwmfile") & "|*.dat"
         open_file.FileName = ""
 
-        Dim open_file_result = open_file.ShowDialog()
-
-        If open_file_result = Windows.Forms.DialogResult.OK Then
+        If open_file.ShowDialog() = Windows.Forms.DialogResult.OK Then
             up_adres.Text = open_file.FileName
             up_dosya.Checked = True
         End If
@@ -402,8 +400,6 @@ Partial Public Class gövde
                 login.Append("&" & "data[username]=" & HttpUtility.UrlEncode(up_nick.Text))
                 login.Append("&" & "data[password]=" & up_pass.Tag)
 
-
-                dd_data = ""
 
                 If dd_soft = "cizgirma" Then
                     dd_data = WebRequest("http://id.example/api/partnerLogin", login.ToString)

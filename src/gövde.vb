@@ -11,13 +11,7 @@ Partial Public Class gövde
   Inherits System.Windows.Forms.Form
 
   ''' <summary>
-  ''' These four Private String fields start as Nothing, so any code that reads them must treat
-  ''' Nothing, an empty string and a message alike. Each pairs by name with one worker:
-  ''' bw_yükleme, bw_performans, bw_winsat and bw_upload. bw_web, bw_info, bw_upnp and
-  ''' bw_wmi have no such field. A worker can write one of these in DoWork and the form can
-  ''' read it in RunWorkerCompleted without a lock, because RunWorkerCompleted is raised only
-  ''' after DoWork has returned. A read made anywhere else while the worker is still running has
-  ''' no such ordering.
+  ''' Worker errors, kept as text in DoWork and shown in the crash dialog by RunWorkerCompleted.
   ''' </summary>
   Private bw_yükleme_hata As String
   Private bw_performans_hata As String
@@ -247,7 +241,7 @@ Partial Public Class gövde
       Do
       Loop While bw_upnp.IsBusy = True
     Catch ex As Exception
-      ' Errors are kept as text and rethrown on the UI thread in RunWorkerCompleted. All three
+      ' Errors are kept as text and shown on the UI thread in RunWorkerCompleted. All three
       ' workers write this one field, so only the last error survives.
       bw_yükleme_hata = ex.ToString
     End Try
@@ -407,7 +401,7 @@ Partial Public Class gövde
   End Sub
 
   Private Sub bw_yükleme_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bw_yükleme.RunWorkerCompleted
-    ' Rethrows the worker error with its full text as the message.
+    ' Shows the worker error, with its full text, in the crash dialog.
     If bw_yükleme_hata IsNot Nothing Then
       ErrorDialog(Me, New Threading.ThreadExceptionEventArgs(New Exception(bw_yükleme_hata))) : Exit Sub
     End If
