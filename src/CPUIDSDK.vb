@@ -1,6 +1,5 @@
 Imports System.Runtime.InteropServices
 Imports System.Text
-Imports System.Web
 
 Public Class CPUIDSDK
 
@@ -63,7 +62,8 @@ Public Class CPUIDSDK
     End Enum
     ''' <summary>
     ''' EvaluationError and DriverError take 1 and 2 by auto-numbering, and the later codes jump to
-    ''' 4 and 8. Every code is therefore a single bit. Init returns these codes as a plain Integer.
+    ''' 4 and 8. Every nonzero code is therefore a single bit. Init writes these codes into its
+    ''' ByRef ErrorCode argument.
     ''' </summary>
     Public Enum ErrorCode
         [NoError] = 0
@@ -73,7 +73,8 @@ Public Class CPUIDSDK
         [LockedError] = &H8
     End Enum
     ''' <summary>
-    ''' Evaluation2 takes 2 by auto-numbering. Init returns this code as a plain Integer too.
+    ''' Evaluation2 takes 2 by auto-numbering. Init writes this code into its ByRef
+    ''' ExtendedErrorCode argument.
     ''' </summary>
     Public Enum ExtendedErrorCode
         [Evaluation1] = 1
@@ -309,7 +310,7 @@ Public Class CPUIDSDK
     ''' </summary>
     Public Enum SensorClasses
         [Voltage] = &H100
-        [Temprature] = &H200
+        [Temperature] = &H200
         [Fan] = &H400
         [Current] = &H800
         [Power] = &H1000
@@ -327,8 +328,8 @@ Public Class CPUIDSDK
     End Enum
     ''' <summary>
     ''' Each sensor type carries its SensorClasses value in the low bits and an ordinal in the top
-    ''' byte. VoltageVCore &amp;H1000100 holds Voltage (&amp;H100), TempratureCPU &amp;H1000200
-    ''' holds Temprature (&amp;H200), and FanCPU &amp;H1000400 holds Fan (&amp;H400).
+    ''' byte. VoltageVCore &amp;H1000100 holds Voltage (&amp;H100), TemperatureCPU &amp;H1000200
+    ''' holds Temperature (&amp;H200), and FanCPU &amp;H1000400 holds Fan (&amp;H400).
     ''' </summary>
     Public Enum SensorTypes
         [VoltageVCore] = &H1000100
@@ -339,7 +340,7 @@ Public Class CPUIDSDK
         [VoltageM12V] = &H6000100
         [Voltage5VSB] = &H7000100
         [VoltageDRAM] = &H8000100
-        [TempratureCPU] = &H1000200
+        [TemperatureCPU] = &H1000200
         [FanCPU] = &H1000400
     End Enum
     ''' <summary>
@@ -361,7 +362,7 @@ Public Class CPUIDSDK
     ''' </summary>
     Public Function IsDefined(ByVal Value As Single) As Boolean
 
-        If Value = 0.0F Then
+        If Value = CPUIDSDK.UndefinedSingle Then
             Return False
 
         End If
@@ -373,7 +374,7 @@ Public Class CPUIDSDK
     ''' </summary>
     Public Function IsDefined(ByVal Value As Double) As Boolean
 
-        If Value = 0.0R Then
+        If Value = CPUIDSDK.UndefinedSingle Then
             Return False
 
         End If
@@ -386,7 +387,7 @@ Public Class CPUIDSDK
     ''' </summary>
     Public Function IsDefined(ByVal Value As Integer) As Boolean
 
-        If Value = 0 Then
+        If Value = CPUIDSDK.UndefinedInteger Then
             Return False
 
         End If
@@ -395,7 +396,7 @@ Public Class CPUIDSDK
     End Function
     Public Function IsDefined(ByVal Value As UInteger) As Boolean
 
-        If Value = 0 Then
+        If Value = CPUIDSDK.UndefinedInteger Then
             Return False
 
         End If
@@ -404,7 +405,7 @@ Public Class CPUIDSDK
     End Function
     Public Function IsDefined(ByVal Value As Short) As Boolean
 
-        If Value = 0 Then
+        If Value = CPUIDSDK.UndefinedInteger Then
             Return False
 
         End If
@@ -413,7 +414,7 @@ Public Class CPUIDSDK
     End Function
     Public Function IsDefined(ByVal Value As UShort) As Boolean
 
-        If Value = 0 Then
+        If Value = CPUIDSDK.UndefinedInteger Then
             Return False
 
         End If
@@ -422,7 +423,7 @@ Public Class CPUIDSDK
     End Function
     Public Function IsDefined(ByVal Value As SByte) As Boolean
 
-        If Value = 0 Then
+        If Value = CPUIDSDK.UndefinedInteger Then
             Return False
 
         End If
@@ -431,7 +432,7 @@ Public Class CPUIDSDK
     End Function
     Public Function IsDefined(ByVal Value As Byte) As Boolean
 
-        If Value = 0 Then
+        If Value = CPUIDSDK.UndefinedInteger Then
             Return False
 
         End If
@@ -439,9 +440,8 @@ Public Class CPUIDSDK
         Return True
     End Function
     ''' <summary>
-    ''' Entry points into the 32-bit and 64-bit library builds. The empty bodies never run, because
-    ''' DllImport routes the call. P/Invoke loads the DLL on the first call, so only the build that
-    ''' matches the process bitness has to be present.
+    ''' Entry points into the 32-bit and 64-bit library builds. P/Invoke loads the DLL on the first
+    ''' call, so only the build that matches the process bitness has to be present.
     ''' </summary>
     <DllImport("HWMBlackBoxX86.dll", EntryPoint:="QueryInterface", ExactSpelling:=True, CharSet:=CharSet.Ansi, SetLastError:=True)> _
     Private Shared Function QueryInterfaceX86(ByVal Code As Integer) As IntPtr
@@ -672,7 +672,6 @@ Public Class CPUIDSDK
         Try
 
             Dim ProcessorID As Integer = Me.ProcessorID(ProcessorIndex)
-            Dim Result As String = CPUIDSDK.UndefinedString
 
             ' An ID of zero or below skips the search. That includes UndefinedInteger, which
             ' ProcessorID returns when the library fails.
@@ -699,7 +698,7 @@ Public Class CPUIDSDK
                 Next
             End If
 
-            Return Result
+            Return CPUIDSDK.UndefinedString
 
         Catch ex As Exception
 
@@ -961,14 +960,14 @@ Public Class CPUIDSDK
         End Try
     End Function
     ''' <summary>
-    ''' True only when the native call returns exactly 1. InstructionSet stays 0 when the entry
+    ''' True only when the native call returns exactly 1. Available stays 0 when the entry
     ''' point is missing, which reads as not available.
     ''' </summary>
     Public Function ProcessorInstructionSetAvailable(ByVal ProcessorIndex As Integer, ByVal Instruction As CPUIDSDK.InstructionSet) As Boolean
 
         Try
 
-            Dim InstructionSet As Integer
+            Dim Available As Integer
 
             Dim pointer As IntPtr = CPUIDSDK.QueryInterface(-2125133519)
 
@@ -976,11 +975,11 @@ Public Class CPUIDSDK
 
                 Dim IsProcessorInstructionSetAvailable As CPUIDSDK_fp_IsProcessorInstructionSetAvailable = DirectCast(Marshal.GetDelegateForFunctionPointer(pointer, GetType(CPUIDSDK_fp_IsProcessorInstructionSetAvailable)), CPUIDSDK_fp_IsProcessorInstructionSetAvailable)
 
-                InstructionSet = IsProcessorInstructionSetAvailable.Invoke(Me.MainPointer, ProcessorIndex, Instruction)
+                Available = IsProcessorInstructionSetAvailable.Invoke(Me.MainPointer, ProcessorIndex, Instruction)
 
             End If
 
-            If (InstructionSet = 1) Then
+            If (Available = 1) Then
 
                 Return True
 
@@ -1711,8 +1710,7 @@ Public Class CPUIDSDK
         End Try
     End Function
     ''' <summary>
-    ''' Mainboard strings follow the same copy rule as ProcessorName. They are Friend, so only this
-    ''' assembly can call them.
+    ''' Mainboard strings follow the same copy rule as ProcessorName.
     ''' </summary>
     Friend Function MainboardVendor() As String
 
@@ -3283,7 +3281,6 @@ Public Class CPUIDSDK
         Try
 
             Dim ProcessorID As Integer = Me.ProcessorID(ProcessorIndex)
-            Dim Result As String = CPUIDSDK.UndefinedString
 
             If ProcessorID > 0 Then
 
@@ -3305,7 +3302,7 @@ Public Class CPUIDSDK
                 Next
             End If
 
-            Return Result
+            Return CPUIDSDK.UndefinedString
 
         Catch ex As Exception
 
@@ -3323,21 +3320,20 @@ Public Class CPUIDSDK
 
         Try
 
-            Dim Result As String
-            Dim IsSet As String
+            Dim SSELabel As String
             ' Sets holds the finished text. The SSE group sits in it as the placeholder "XXX"
             ' until the loop ends, because later generations can still change that label.
             Dim Sets As New StringBuilder()
             Dim InstructionSets() As CPUIDSDK.InstructionSet = [Enum].GetValues(GetType(CPUIDSDK.InstructionSet))
 
-            ' IsSet holds the growing SSE label, such as "SSE (1" and then "SSE (1-2". An empty
-            ' IsSet means no SSE generation has been seen yet, which the later cases test for.
-            IsSet = ""
+            ' SSELabel holds the growing SSE label, such as "SSE (1" and then "SSE (1-2". An empty
+            ' SSELabel means no SSE generation has been seen yet, which the later cases test for.
+            SSELabel = ""
 
             ' Enum.GetValues returns the members sorted by value, so the sets are visited in
             ' numeric order: SSE (5), SSE2 (6), SSE3 (7), SSSE3 (8), SSE4_1 (9). SSSE3 falls to
-            ' Case Else and is listed on its own. The placeholder was written before it, so SSE,
-            ' SSE2, SSE3, SSSE3 and SSE4_1 give "SSE (1-2-3-4.1), SSSE3".
+            ' Case Else and is listed on its own. The placeholder was written before it, so MMX,
+            ' SSE, SSE2, SSE3, SSSE3 and SSE4_1 give "MMX, SSE (1-2-3-4.1), SSSE3".
             For Each InstructionSet As CPUIDSDK.InstructionSet In InstructionSets
 
                 If Me.ProcessorInstructionSetAvailable(ProcessorIndex, InstructionSet) = True Then
@@ -3347,7 +3343,7 @@ Public Class CPUIDSDK
                         ' never extends an existing one.
                         Case CPUIDSDK.InstructionSet.ISet_SSE
 
-                            IsSet = "SSE (1"
+                            SSELabel = "SSE (1"
 
                             If Sets.Length > 0 Then
 
@@ -3360,9 +3356,9 @@ Public Class CPUIDSDK
                         Case CPUIDSDK.InstructionSet.ISet_SSE2
 
                             ' Only the generation that opens the group writes a placeholder, so
-                            ' the group appears exactly once in Sets however many generations are
+                            ' the group appears at most once in Sets however many generations are
                             ' found.
-                            If IsSet = "" Then
+                            If SSELabel = "" Then
 
                                 If Sets.Length > 0 Then
 
@@ -3370,14 +3366,14 @@ Public Class CPUIDSDK
 
                                 End If
 
-                                IsSet = "SSE (2"
+                                SSELabel = "SSE (2"
                             Else
 
-                                IsSet = IsSet & "-2"
+                                SSELabel = SSELabel & "-2"
                             End If
                         Case CPUIDSDK.InstructionSet.ISet_SSE3
 
-                            If IsSet = "" Then
+                            If SSELabel = "" Then
 
                                 If Sets.Length > 0 Then
 
@@ -3385,14 +3381,14 @@ Public Class CPUIDSDK
 
                                 End If
 
-                                IsSet = "SSE (3"
+                                SSELabel = "SSE (3"
                             Else
 
-                                IsSet = IsSet & "-3"
+                                SSELabel = SSELabel & "-3"
                             End If
                         Case CPUIDSDK.InstructionSet.ISet_SSE4_1
 
-                            If IsSet = "" Then
+                            If SSELabel = "" Then
 
                                 If Sets.Length > 0 Then
 
@@ -3400,14 +3396,14 @@ Public Class CPUIDSDK
 
                                 End If
 
-                                IsSet = "SSE (4.1"
+                                SSELabel = "SSE (4.1"
                             Else
 
-                                IsSet = IsSet & "-4.1"
+                                SSELabel = SSELabel & "-4.1"
                             End If
                         Case CPUIDSDK.InstructionSet.ISet_SSE4_2
 
-                            If IsSet = "" Then
+                            If SSELabel = "" Then
 
                                 If Sets.Length > 0 Then
 
@@ -3415,14 +3411,14 @@ Public Class CPUIDSDK
 
                                 End If
 
-                                IsSet = "SSE (4.2"
+                                SSELabel = "SSE (4.2"
                             Else
 
-                                IsSet = IsSet & "-4.2"
+                                SSELabel = SSELabel & "-4.2"
                             End If
                         Case CPUIDSDK.InstructionSet.ISet_SSE4A
 
-                            If IsSet = "" Then
+                            If SSELabel = "" Then
 
                                 If Sets.Length > 0 Then
 
@@ -3430,10 +3426,10 @@ Public Class CPUIDSDK
 
                                 End If
 
-                                IsSet = "SSE (4A"
+                                SSELabel = "SSE (4A"
                             Else
 
-                                IsSet = IsSet & "-4A"
+                                SSELabel = SSELabel & "-4A"
                             End If
                         ' Any set outside the SSE group is listed under its member name. The
                         ' "ISet_" prefix is dropped and underscores become dots, so
@@ -3453,18 +3449,18 @@ Public Class CPUIDSDK
             Next
             ' The placeholder is resolved only after every set has been checked, because the last
             ' generation found decides the final label.
-            If IsSet <> "" Then
+            If SSELabel <> "" Then
 
                 ' A hyphen means at least two generations were found, so the label keeps its
                 ' bracket: "SSE (1-2-3" is closed as "SSE (1-2-3)".
-                If IsSet.Contains("-") = True Then
+                If SSELabel.Contains("-") = True Then
 
-                    Return Sets.ToString().Replace("XXX", IsSet & ")")
+                    Return Sets.ToString().Replace("XXX", SSELabel & ")")
                 Else
 
                     ' A single generation drops the bracket. "SSE (1" becomes "SSE", "SSE (2"
                     ' becomes "SSE2" and "SSE (4.1" becomes "SSE4.1".
-                    Return Sets.ToString().Replace("XXX", IsSet.Replace(" (1", "").Replace(" (", ""))
+                    Return Sets.ToString().Replace("XXX", SSELabel.Replace(" (1", "").Replace(" (", ""))
                 End If
 
             End If
@@ -3481,8 +3477,7 @@ Public Class CPUIDSDK
     End Function
     ''' <summary>
     ''' These delegate signatures define what native code reads and writes. objptr is the instance
-    ''' handle, and ByRef passes a pointer to the variable. Changing a parameter's type or order
-    ''' changes what the native function receives.
+    ''' handle.
     ''' </summary>
     Private Delegate Sub CPUIDSDK_fp_Close(ByVal objptr As IntPtr)
     Private Delegate Function CPUIDSDK_fp_CreateInstance() As IntPtr
@@ -3543,7 +3538,6 @@ Public Class CPUIDSDK
     Private Delegate Function CPUIDSDK_fp_GetProcessorCoreCount(ByVal objptr As IntPtr, ByVal _proc_index As Integer) As Integer
     Private Delegate Function CPUIDSDK_fp_GetProcessorCoreTemperature(ByVal objptr As IntPtr, ByVal _proc_index As Integer, ByVal _core_index As Integer) As Single
     Private Delegate Function CPUIDSDK_fp_GetProcessorCoreThreadCount(ByVal objptr As IntPtr, ByVal _proc_index As Integer, ByVal _core_index As Integer) As Integer
-    Private Delegate Function CPUIDSDK_fp_GetProcessorFamily(ByVal objptr As IntPtr, ByVal _proc_index As Integer) As Integer
     Private Delegate Function CPUIDSDK_fp_GetProcessorID(ByVal objptr As IntPtr, ByVal _proc_index As Integer) As Integer
     Private Delegate Function CPUIDSDK_fp_GetProcessorManufacturingProcess(ByVal objptr As IntPtr, ByVal _proc_index As Integer) As Single
     Private Delegate Function CPUIDSDK_fp_GetProcessorMaxCacheLevel(ByVal objptr As IntPtr, ByVal _proc_index As Integer) As Integer

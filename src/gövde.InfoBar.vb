@@ -403,14 +403,14 @@ Partial Public Class gövde
                         'Temperature
                         Try
                             Trace.Write("Temp sensor count: ")
-                            dd_sensorcount = dd_sdk.HardwareMonitorSensorsCount(x, CPUIDSDK.SensorClasses.Temprature)
+                            dd_sensorcount = dd_sdk.HardwareMonitorSensorsCount(x, CPUIDSDK.SensorClasses.Temperature)
                             Trace.WriteLine(dd_sensorcount)
 
                             For y As Integer = 0 To dd_sensorcount - 1
 
                                 Dim dd_sencap As Integer = 0 : Dim dd_senmin As Single = 0
                                 Dim dd_senmax As Single = 0 : Dim dd_senval As Single
-                                If dd_sdk.HardwareMonitorSensorInfo(x, y, CPUIDSDK.SensorClasses.Temprature, dd_sensname, dd_sencap, dd_senval, dd_senmin, dd_senmax) Then
+                                If dd_sdk.HardwareMonitorSensorInfo(x, y, CPUIDSDK.SensorClasses.Temperature, dd_sensname, dd_sencap, dd_senval, dd_senmin, dd_senmax) Then
 
                                     If dd_sensname.Contains("CPU") Then
                                         sensor_cputmp = New sensor(x, y, dd_sensname, dd_senval)
@@ -488,13 +488,13 @@ Partial Public Class gövde
                         Try
 
                             Trace.Write("HDD temp sensor count: ")
-                            dd_sensorcount = dd_sdk.HardwareMonitorSensorsCount(x, CPUIDSDK.SensorClasses.Temprature)
+                            dd_sensorcount = dd_sdk.HardwareMonitorSensorsCount(x, CPUIDSDK.SensorClasses.Temperature)
                             Trace.WriteLine(dd_sensorcount)
 
                             For y As Integer = 0 To dd_sensorcount - 1
                                 Dim dd_sencap As Integer = 0 : Dim dd_senmin As Single = 0
                                 Dim dd_senmax As Single = 0 : Dim dd_senval As Single
-                                If dd_sdk.HardwareMonitorSensorInfo(x, y, CPUIDSDK.SensorClasses.Temprature, dd_sensname, dd_sencap, dd_senval, dd_senmin, dd_senmax) Then
+                                If dd_sdk.HardwareMonitorSensorInfo(x, y, CPUIDSDK.SensorClasses.Temperature, dd_sensname, dd_sencap, dd_senval, dd_senmin, dd_senmax) Then
                                     Dim dd_senhdd As New sensor(x, y, dd_monname, dd_senval)
 
                                     If sensor_hdd Is Nothing Then

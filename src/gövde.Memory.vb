@@ -351,7 +351,7 @@ Partial Public Class gövde
         ' With no sensor, these boxes keep whatever they held before.
         If Not sensor_mbotmp Is Nothing Then
             ' value is shared, so it is read and bound before the fan call overwrites it.
-            dd_sdk.HardwareMonitorSensorInfo(sensor_mbotmp.Monitor, sensor_mbotmp.Index, CPUIDSDK.SensorClasses.Temprature, Nothing, 0, value, 0, 0)
+            dd_sdk.HardwareMonitorSensorInfo(sensor_mbotmp.Monitor, sensor_mbotmp.Index, CPUIDSDK.SensorClasses.Temperature, Nothing, 0, value, 0, 0)
             mbo_ısı.DynamicDataBind(value, " °C", "#0")
         End If
         If Not sensor_mbofan Is Nothing Then

@@ -207,7 +207,7 @@ Partial Public Class gövde
         ' object exists.
         Dim sensor_value As Single
         If (sensor_cputmp IsNot Nothing) Then
-            dd_sdk.HardwareMonitorSensorInfo(sensor_cputmp.Monitor, sensor_cputmp.Index, CPUIDSDK.SensorClasses.Temprature, Nothing, Nothing, sensor_value, Nothing, Nothing)
+            dd_sdk.HardwareMonitorSensorInfo(sensor_cputmp.Monitor, sensor_cputmp.Index, CPUIDSDK.SensorClasses.Temperature, Nothing, Nothing, sensor_value, Nothing, Nothing)
             DynamicDataBind(cpu_ısı, sensor_value, " °C", "#0.0")
         End If
 

@@ -64,7 +64,7 @@ Partial Public Class gövde
     Private Sub hdd_realtime()
         Dim rt As Single
         If sensor_hddtmp IsNot Nothing Then
-            dd_sdk.HardwareMonitorSensorInfo(sensor_hddtmp.Monitor, sensor_hddtmp.Index, CPUIDSDK.SensorClasses.Temprature, Nothing, Nothing, rt, Nothing, Nothing)
+            dd_sdk.HardwareMonitorSensorInfo(sensor_hddtmp.Monitor, sensor_hddtmp.Index, CPUIDSDK.SensorClasses.Temperature, Nothing, Nothing, rt, Nothing, Nothing)
             DynamicDataBind(hdd_ısı, rt, " °C", "#0")
         End If
     End Sub

@@ -15,17 +15,17 @@ Public Class probe
     ''' and reading.
     ''' </summary>
     Private Sub fonksiyon_yükleme()
-        Dim voltaj As Single
-        Dim type As Integer
-        Dim name As String
-        Dim count As Integer
-        Dim count2 As Integer
-        Dim x As Boolean
-        Dim xx As String
-        Dim irm As Integer
-        Dim irm2 As Integer
-        Dim irm3 As Integer
-        Dim irm4 As Integer
+        Dim sensor_value As Single
+        Dim raw_value As Integer
+        Dim monitor_name As String
+        Dim monitor_count As Integer
+        Dim sensor_count As Integer
+        Dim found As Boolean
+        Dim sensor_name As String
+        Dim monitor_index As Integer
+        Dim voltage_index As Integer
+        Dim temp_index As Integer
+        Dim fan_index As Integer
         Dim ekle As New ListViewItem
         ' Eight fixed rows come first, read through the sensor type and arguments 0, 0. They
         ' appear before any per-monitor rows.
@@ -54,38 +54,38 @@ Public Class probe
         Me.liste.Items.Add(ekle)
         '
         '
-        xx = ""
-        count = dd_sdk.HardwareMonitorsCount
-        For irm = 0 To count - 1
-            name = dd_sdk.HardwareMonitorName(irm)
+        sensor_name = ""
+        monitor_count = dd_sdk.HardwareMonitorsCount
+        For monitor_index = 0 To monitor_count - 1
+            monitor_name = dd_sdk.HardwareMonitorName(monitor_index)
             ' A heading row for each monitor, with the sensor and reading columns left empty.
-            ekle = New ListViewItem : ekle.Text = name : ekle.SubItems.Add(dd_sdk.HardwareMonitorClass(irm).ToString) : ekle.SubItems.Add("") : ekle.SubItems.Add("")
+            ekle = New ListViewItem : ekle.Text = monitor_name : ekle.SubItems.Add(dd_sdk.HardwareMonitorClass(monitor_index).ToString) : ekle.SubItems.Add("") : ekle.SubItems.Add("")
             Me.liste.Items.Add(ekle)
-            count2 = dd_sdk.HardwareMonitorSensorsCount(irm, CPUIDSDK.SensorClasses.Voltage)
-            For irm2 = 0 To count2 - 1
-                ' The same xx and voltaj variables hold the result for every sensor class. A row
-                ' is added only when the call returns True, so a failed read adds nothing.
-                x = dd_sdk.HardwareMonitorSensorInfo(irm, irm2, CPUIDSDK.SensorClasses.Voltage, xx, type, voltaj, 0, 0)
-                If x Then
-                    ekle = New ListViewItem : ekle.Text = name & " Voltage" : ekle.SubItems.Add(dd_sdk.HardwareMonitorClass(irm).ToString) : ekle.SubItems.Add(xx) : ekle.SubItems.Add(voltaj)
+            sensor_count = dd_sdk.HardwareMonitorSensorsCount(monitor_index, CPUIDSDK.SensorClasses.Voltage)
+            For voltage_index = 0 To sensor_count - 1
+                ' The same sensor_name and sensor_value variables hold the result for every sensor
+                ' class. A row is added only when the call returns True, so a failed read adds nothing.
+                found = dd_sdk.HardwareMonitorSensorInfo(monitor_index, voltage_index, CPUIDSDK.SensorClasses.Voltage, sensor_name, raw_value, sensor_value, 0, 0)
+                If found Then
+                    ekle = New ListViewItem : ekle.Text = monitor_name & " Voltage" : ekle.SubItems.Add(dd_sdk.HardwareMonitorClass(monitor_index).ToString) : ekle.SubItems.Add(sensor_name) : ekle.SubItems.Add(sensor_value)
                     Me.liste.Items.Add(ekle)
                 End If
             Next
-            count2 = dd_sdk.HardwareMonitorSensorsCount(irm, CPUIDSDK.SensorClasses.Temprature)
-            For irm3 = 0 To count2 - 1
-                x = dd_sdk.HardwareMonitorSensorInfo(irm, irm3, CPUIDSDK.SensorClasses.Temprature, xx, type, voltaj, 0, 0)
-                If x Then
-                    ekle = New ListViewItem : ekle.Text = name & " Temp" : ekle.SubItems.Add(dd_sdk.HardwareMonitorClass(irm).ToString) : ekle.SubItems.Add(xx) : ekle.SubItems.Add(voltaj)
+            sensor_count = dd_sdk.HardwareMonitorSensorsCount(monitor_index, CPUIDSDK.SensorClasses.Temperature)
+            For temp_index = 0 To sensor_count - 1
+                found = dd_sdk.HardwareMonitorSensorInfo(monitor_index, temp_index, CPUIDSDK.SensorClasses.Temperature, sensor_name, raw_value, sensor_value, 0, 0)
+                If found Then
+                    ekle = New ListViewItem : ekle.Text = monitor_name & " Temp" : ekle.SubItems.Add(dd_sdk.HardwareMonitorClass(monitor_index).ToString) : ekle.SubItems.Add(sensor_name) : ekle.SubItems.Add(sensor_value)
                     Me.liste.Items.Add(ekle)
                 End If
             Next
-            count2 = dd_sdk.HardwareMonitorSensorsCount(irm, CPUIDSDK.SensorClasses.Fan)
-            For irm4 = 0 To count2 - 1
-                x = dd_sdk.HardwareMonitorSensorInfo(irm, irm4, CPUIDSDK.SensorClasses.Fan, xx, type, voltaj, 0, 0)
+            sensor_count = dd_sdk.HardwareMonitorSensorsCount(monitor_index, CPUIDSDK.SensorClasses.Fan)
+            For fan_index = 0 To sensor_count - 1
+                found = dd_sdk.HardwareMonitorSensorInfo(monitor_index, fan_index, CPUIDSDK.SensorClasses.Fan, sensor_name, raw_value, sensor_value, 0, 0)
                 ' Fans are also skipped when the reading is zero or less. Stopped or absent fans
                 ' therefore never get a row, unlike voltages and temperatures.
-                If x And voltaj > 0 Then
-                    ekle = New ListViewItem : ekle.Text = name & " Fan" : ekle.SubItems.Add(dd_sdk.HardwareMonitorClass(irm).ToString) : ekle.SubItems.Add(xx) : ekle.SubItems.Add(voltaj)
+                If found And sensor_value > 0 Then
+                    ekle = New ListViewItem : ekle.Text = monitor_name & " Fan" : ekle.SubItems.Add(dd_sdk.HardwareMonitorClass(monitor_index).ToString) : ekle.SubItems.Add(sensor_name) : ekle.SubItems.Add(sensor_value)
                     Me.liste.Items.Add(ekle)
                 End If
             Next

@@ -1,7 +1,6 @@
 ''' <summary>
 ''' Holds one sensor reading, identified by the monitor it belongs to and its position within that
-''' monitor. The constructor copies the four arguments into the properties unchanged. Nothing checks
-''' them, so negative indexes or a Nothing name are kept as given.
+''' monitor.
 ''' </summary>
 Public Class sensor
     Sub New(ByVal MonitorIndex As Integer, ByVal SensorIndex As Integer, ByVal SensorName As String, ByVal SensorValue As Single)

@@ -191,7 +191,7 @@ FLT(dtrcd, D, "trcd")
 FLT(dtrp, D, "trp")
 FLT(dtras, D, "tras")
 FLT(dtrc, D, "trc")
-/* The wrapper reads the returned Integer as a pointer to text, so 0 (no text) is the only safe answer. */
+/* The status that SPDModuleManufacturingDate returns; its caller ignores it. */
 static int ddate(H h, int d, int *year, int *week) { *year = I(D(d, "date"), 0), *week = I(D(d, "date"), 1); return 0; }
 INT(dwidth, D, "data_width")
 static int nspd(H h, int d) { return nkey(S("dimm", d), "spd"); }
