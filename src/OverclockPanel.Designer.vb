@@ -72,7 +72,7 @@ Partial Class OverclockPanel
         Me.mbo_12v = New System.Windows.Forms.TextBox()
         Me.mbo_12v_l = New System.Windows.Forms.Label()
         Me.vga_logo = New System.Windows.Forms.PictureBox()
-        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.ara_03 = New System.Windows.Forms.Panel()
         Me.mbo_3v = New System.Windows.Forms.TextBox()
         Me.mbo_3v_l = New System.Windows.Forms.Label()
         Me.mbo_5v = New System.Windows.Forms.TextBox()
@@ -650,13 +650,13 @@ Partial Class OverclockPanel
         Me.vga_logo.TabIndex = 347
         Me.vga_logo.TabStop = False
         '
-        'Panel1
+        'ara_03
         '
-        Me.Panel1.BackColor = System.Drawing.Color.Gainsboro
-        Me.Panel1.Location = New System.Drawing.Point(16, 441)
-        Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(805, 1)
-        Me.Panel1.TabIndex = 346
+        Me.ara_03.BackColor = System.Drawing.Color.Gainsboro
+        Me.ara_03.Location = New System.Drawing.Point(16, 441)
+        Me.ara_03.Name = "ara_03"
+        Me.ara_03.Size = New System.Drawing.Size(805, 1)
+        Me.ara_03.TabIndex = 346
         '
         'mbo_3v
         '
@@ -959,7 +959,7 @@ Partial Class OverclockPanel
         Me.Controls.Add(Me.mbo_3v)
         Me.Controls.Add(Me.mbo_3v_l)
         Me.Controls.Add(Me.vga_logo)
-        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.ara_03)
         Me.Controls.Add(Me.mbo_12v)
         Me.Controls.Add(Me.mbo_12v_l)
         Me.Controls.Add(Me.mbo_logo)
@@ -1072,7 +1072,7 @@ Partial Class OverclockPanel
     Friend WithEvents mbo_12v As System.Windows.Forms.TextBox
     Friend WithEvents mbo_12v_l As System.Windows.Forms.Label
     Friend WithEvents vga_logo As System.Windows.Forms.PictureBox
-    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents ara_03 As System.Windows.Forms.Panel
     Friend WithEvents mbo_3v As System.Windows.Forms.TextBox
     Friend WithEvents mbo_3v_l As System.Windows.Forms.Label
     Friend WithEvents mbo_5v As System.Windows.Forms.TextBox

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Read-only mirror of the main window's readings. Nothing is written back to dd_gövde except menu
-''' state.
+''' state, and the main window is shown again on close.
 ''' </summary>
 Public Class OverclockPanel
 

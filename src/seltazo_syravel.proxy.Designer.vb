@@ -22,7 +22,7 @@ Partial Class proxy
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.ServerPortInput = New System.Windows.Forms.NumericUpDown()
+        Me.port = New System.Windows.Forms.NumericUpDown()
         Me.port_l = New System.Windows.Forms.Label()
         Me.sunucu_l = New System.Windows.Forms.Label()
         Me.sunucu = New System.Windows.Forms.TextBox()
@@ -30,19 +30,19 @@ Partial Class proxy
         Me.kaydet = New System.Windows.Forms.Button()
         Me.kapat = New System.Windows.Forms.Button()
         Me.login_l = New System.Windows.Forms.Label()
-        Me.UserNameBox = New System.Windows.Forms.TextBox()
+        Me.ad = New System.Windows.Forms.TextBox()
         Me.parola = New System.Windows.Forms.TextBox()
-        CType(Me.ServerPortInput, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.port, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'ServerPortInput
+        'port
         '
-        Me.ServerPortInput.Location = New System.Drawing.Point(101, 41)
-        Me.ServerPortInput.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
-        Me.ServerPortInput.Name = "ServerPortInput"
-        Me.ServerPortInput.Size = New System.Drawing.Size(52, 23)
-        Me.ServerPortInput.TabIndex = 19
-        Me.ServerPortInput.Value = New Decimal(New Integer() {80, 0, 0, 0})
+        Me.port.Location = New System.Drawing.Point(101, 41)
+        Me.port.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        Me.port.Name = "port"
+        Me.port.Size = New System.Drawing.Size(52, 23)
+        Me.port.TabIndex = 19
+        Me.port.Value = New Decimal(New Integer() {80, 0, 0, 0})
         '
         'port_l
         '
@@ -107,12 +107,12 @@ Partial Class proxy
         Me.login_l.TabIndex = 26
         Me.login_l.Text = "-"
         '
-        'UserNameBox
+        'ad
         '
-        Me.UserNameBox.Location = New System.Drawing.Point(101, 70)
-        Me.UserNameBox.Name = "UserNameBox"
-        Me.UserNameBox.Size = New System.Drawing.Size(113, 23)
-        Me.UserNameBox.TabIndex = 25
+        Me.ad.Location = New System.Drawing.Point(101, 70)
+        Me.ad.Name = "ad"
+        Me.ad.Size = New System.Drawing.Size(113, 23)
+        Me.ad.TabIndex = 25
         '
         'parola
         '
@@ -129,11 +129,11 @@ Partial Class proxy
         Me.ClientSize = New System.Drawing.Size(344, 140)
         Me.Controls.Add(Me.parola)
         Me.Controls.Add(Me.login_l)
-        Me.Controls.Add(Me.UserNameBox)
+        Me.Controls.Add(Me.ad)
         Me.Controls.Add(Me.kaydet)
         Me.Controls.Add(Me.kapat)
         Me.Controls.Add(Me.local)
-        Me.Controls.Add(Me.ServerPortInput)
+        Me.Controls.Add(Me.port)
         Me.Controls.Add(Me.port_l)
         Me.Controls.Add(Me.sunucu_l)
         Me.Controls.Add(Me.sunucu)
@@ -141,12 +141,12 @@ Partial Class proxy
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Name = "proxy"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        CType(Me.ServerPortInput, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.port, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents ServerPortInput As System.Windows.Forms.NumericUpDown
+    Friend WithEvents port As System.Windows.Forms.NumericUpDown
     Friend WithEvents port_l As System.Windows.Forms.Label
     Friend WithEvents sunucu_l As System.Windows.Forms.Label
     Friend WithEvents sunucu As System.Windows.Forms.TextBox
@@ -154,6 +154,6 @@ Partial Class proxy
     Friend WithEvents kaydet As System.Windows.Forms.Button
     Friend WithEvents kapat As System.Windows.Forms.Button
     Friend WithEvents login_l As System.Windows.Forms.Label
-    Friend WithEvents UserNameBox As System.Windows.Forms.TextBox
+    Friend WithEvents ad As System.Windows.Forms.TextBox
     Friend WithEvents parola As System.Windows.Forms.TextBox
 End Class

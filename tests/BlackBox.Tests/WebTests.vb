@@ -122,9 +122,9 @@ Public Class WebTests
             Using Watch(Function(F) TypeOf F Is proxy,
                         Sub(F)
                             Dim P As proxy = DirectCast(F, proxy)
-                            Shown = P.sunucu.Text & " " & P.ServerPortInput.Value & " " & P.local.Checked & " " & P.UserNameBox.Text
+                            Shown = P.sunucu.Text & " " & P.port.Value & " " & P.local.Checked & " " & P.ad.Text
                             P.local.Checked = True
-                            P.UserNameBox.Text = "ad"
+                            P.ad.Text = "ad"
                             P.parola.Text = "parola"
                             P.kaydet.PerformClick()
                         End Sub)
